@@ -1,0 +1,50 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents StatusBar As System.Windows.Forms.StatusStrip
+    Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OrgMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ReportMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowInfoMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddExhMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DelExhMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WinnersMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClassesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SearchMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScoreMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EndClassMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OrgDetailMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MembershipMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PointsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PayoutsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrnMemReportsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MemRostMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MemProfMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MemAgeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MergeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SSTab1 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab1 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab2 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab3 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab4 As System.Windows.Forms.TabPage
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Txt1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,56 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents LastActionNote As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents RecCnt As System.Windows.Forms.Label
+    Friend WithEvents Grid_E As System.Windows.Forms.DataGridView
+    Friend WithEvents CanBut As System.Windows.Forms.Button
+    Friend WithEvents OKBut As System.Windows.Forms.Button
+    Friend WithEvents UpdBut As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ExhNo As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents ExhRecCnt As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents T_1 As System.Windows.Forms.ListBox
+    Friend WithEvents T_5 As System.Windows.Forms.ListBox
+    Friend WithEvents T_4 As System.Windows.Forms.ListBox
+    Friend WithEvents T_3 As System.Windows.Forms.ListBox
+    Friend WithEvents T_2 As System.Windows.Forms.ListBox
+    Friend WithEvents T_6 As System.Windows.Forms.ListBox
+    Friend WithEvents L_6 As System.Windows.Forms.ListBox
+    Friend WithEvents L_5 As System.Windows.Forms.ListBox
+    Friend WithEvents L_4 As System.Windows.Forms.ListBox
+    Friend WithEvents L_3 As System.Windows.Forms.ListBox
+    Friend WithEvents L_2 As System.Windows.Forms.ListBox
+    Friend WithEvents L_1 As System.Windows.Forms.ListBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents LstScrPrnt As System.Windows.Forms.Label
+    Friend WithEvents AveCls As System.Windows.Forms.Label
+    Friend WithEvents TotClsUsd As System.Windows.Forms.Label
+    Friend WithEvents TotHor As System.Windows.Forms.Label
+    Friend WithEvents TotEn As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents CDbx As System.Windows.Forms.Label
+    Friend WithEvents SrchRecCnt As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents SrxhWrd As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Txt12 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt11 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt10 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt9 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt8 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt7 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt6 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt5 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt4 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt3 As System.Windows.Forms.TextBox
+    Friend WithEvents TmrBluBx As System.Windows.Forms.Timer
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents MultiClsBut As System.Windows.Forms.Button
+    Friend WithEvents LookUpMem As System.Windows.Forms.Button
+    Friend WithEvents StateDef As System.Windows.Forms.Button
+    Friend WithEvents TmrSizer As System.Windows.Forms.Timer
+    Friend WithEvents DemModLbl As System.Windows.Forms.Label
+    Friend WithEvents TmrClonNam As System.Windows.Forms.Timer
+    Friend WithEvents TmrHorsPik As System.Windows.Forms.Timer
+    Friend WithEvents OpnClsses As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents ClsdClsses As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents MTclsses As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents ImportMembersMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PicBxTst As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelToSpeedUpBlink As System.Windows.Forms.Panel
+    Friend WithEvents DLbox As System.Windows.Forms.PictureBox
+    Friend WithEvents RegDeclare As System.Windows.Forms.Label
+    Friend WithEvents AboutBELTADORMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RegisterMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BluBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Txt2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents ShowHorsLstBut As System.Windows.Forms.Button
+    Friend WithEvents ExportShowPointsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Grid_P As System.Windows.Forms.DataGridView
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CompressTimer As System.Windows.Forms.Timer
+    Friend WithEvents FindMem As System.Windows.Forms.Button
+    Friend WithEvents BackupMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreateBackupMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RestoreFromBackupMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RecentFilesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LstPayPrnt As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents SchemesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadSchemeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveSchemeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EditShowFeesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GndsFees As System.Windows.Forms.Button
+    Friend WithEvents WhtBox As System.Windows.Forms.PictureBox
+    Friend WithEvents TmrWhtBx As System.Windows.Forms.Timer
+End Class

@@ -1,0 +1,655 @@
+Partial Class RptDivCallOut
+    Inherits dbAutoTrack.DataReports.Design.dbATReport
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'NOTE: The following procedure is required by the Report Designer
+    'It can be modified using the Report Designer.
+    'Do not modify it using the code editor.
+    Private components As System.ComponentModel.IContainer
+    Private WithEvents PageHeader As dbAutoTrack.DataReports.PageHeader
+    Private WithEvents Detail As dbAutoTrack.DataReports.Detail
+    Friend WithEvents lblPageNo As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents Fnote As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents RptTypN As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents DbATLabel2 As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents RepDate As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents DbATLine4 As dbAutoTrack.DataReports.dbATLine
+    Friend WithEvents ShowDate As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents ShowName As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents DbATLabel1 As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents DbATLabel3 As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents RecCnt As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents DbATLabel10 As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents DbATLabel9 As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents DbATLabel8 As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents DbATLabel7 As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents DbATLabel6 As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents DbATLabel5 As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents DbATLabel4 As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents DbATLine2 As dbAutoTrack.DataReports.dbATLine
+    Friend WithEvents DbATLine1 As dbAutoTrack.DataReports.dbATLine
+    Friend WithEvents SC1 As dbAutoTrack.DataReports.dbATTextBox
+    Friend WithEvents SC5 As dbAutoTrack.DataReports.dbATTextBox
+    Friend WithEvents SC4 As dbAutoTrack.DataReports.dbATTextBox
+    Friend WithEvents SC6 As dbAutoTrack.DataReports.dbATTextBox
+    Friend WithEvents SC7 As dbAutoTrack.DataReports.dbATTextBox
+    Friend WithEvents SC2 As dbAutoTrack.DataReports.dbATTextBox
+    Friend WithEvents SC3 As dbAutoTrack.DataReports.dbATTextBox
+    Friend WithEvents ClassGroup As dbAutoTrack.DataReports.GroupHeader
+    Friend WithEvents ClassGroupFooter As dbAutoTrack.DataReports.GroupFooter
+    Friend WithEvents ClassGroupDeclare As dbAutoTrack.DataReports.dbATTextBox
+    Friend WithEvents DbATLine6 As dbAutoTrack.DataReports.dbATLine
+    Friend WithEvents ClassCnt As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents DbATLabel11 As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents DbATLabel12 As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents SC8 As dbAutoTrack.DataReports.dbATTextBox
+    Friend WithEvents DbATLine5 As dbAutoTrack.DataReports.dbATLine
+    Friend WithEvents DbATLabel13 As dbAutoTrack.DataReports.dbATLabel
+    Friend WithEvents SC9 As dbAutoTrack.DataReports.dbATTextBox
+    Friend WithEvents DivCnt As dbAutoTrack.DataReports.dbATTextBox
+    Friend WithEvents DbATLabel14 As dbAutoTrack.DataReports.dbATLabel
+    Private WithEvents PageFooter As dbAutoTrack.DataReports.PageFooter
+
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.PageHeader = New dbAutoTrack.DataReports.PageHeader
+        Me.DbATLabel13 = New dbAutoTrack.DataReports.dbATLabel
+        Me.DbATLabel12 = New dbAutoTrack.DataReports.dbATLabel
+        Me.ClassCnt = New dbAutoTrack.DataReports.dbATLabel
+        Me.DbATLabel11 = New dbAutoTrack.DataReports.dbATLabel
+        Me.DbATLabel10 = New dbAutoTrack.DataReports.dbATLabel
+        Me.DbATLabel9 = New dbAutoTrack.DataReports.dbATLabel
+        Me.DbATLabel8 = New dbAutoTrack.DataReports.dbATLabel
+        Me.DbATLabel7 = New dbAutoTrack.DataReports.dbATLabel
+        Me.DbATLabel6 = New dbAutoTrack.DataReports.dbATLabel
+        Me.DbATLabel5 = New dbAutoTrack.DataReports.dbATLabel
+        Me.DbATLabel4 = New dbAutoTrack.DataReports.dbATLabel
+        Me.DbATLine2 = New dbAutoTrack.DataReports.dbATLine
+        Me.DbATLine1 = New dbAutoTrack.DataReports.dbATLine
+        Me.DbATLabel3 = New dbAutoTrack.DataReports.dbATLabel
+        Me.RecCnt = New dbAutoTrack.DataReports.dbATLabel
+        Me.RptTypN = New dbAutoTrack.DataReports.dbATLabel
+        Me.DbATLabel2 = New dbAutoTrack.DataReports.dbATLabel
+        Me.RepDate = New dbAutoTrack.DataReports.dbATLabel
+        Me.DbATLine4 = New dbAutoTrack.DataReports.dbATLine
+        Me.ShowDate = New dbAutoTrack.DataReports.dbATLabel
+        Me.ShowName = New dbAutoTrack.DataReports.dbATLabel
+        Me.DbATLabel1 = New dbAutoTrack.DataReports.dbATLabel
+        Me.Detail = New dbAutoTrack.DataReports.Detail
+        Me.SC9 = New dbAutoTrack.DataReports.dbATTextBox
+        Me.SC8 = New dbAutoTrack.DataReports.dbATTextBox
+        Me.SC6 = New dbAutoTrack.DataReports.dbATTextBox
+        Me.SC7 = New dbAutoTrack.DataReports.dbATTextBox
+        Me.SC2 = New dbAutoTrack.DataReports.dbATTextBox
+        Me.SC3 = New dbAutoTrack.DataReports.dbATTextBox
+        Me.SC5 = New dbAutoTrack.DataReports.dbATTextBox
+        Me.SC4 = New dbAutoTrack.DataReports.dbATTextBox
+        Me.SC1 = New dbAutoTrack.DataReports.dbATTextBox
+        Me.PageFooter = New dbAutoTrack.DataReports.PageFooter
+        Me.lblPageNo = New dbAutoTrack.DataReports.dbATLabel
+        Me.Fnote = New dbAutoTrack.DataReports.dbATLabel
+        Me.ClassGroup = New dbAutoTrack.DataReports.GroupHeader
+        Me.ClassGroupDeclare = New dbAutoTrack.DataReports.dbATTextBox
+        Me.ClassGroupFooter = New dbAutoTrack.DataReports.GroupFooter
+        Me.DivCnt = New dbAutoTrack.DataReports.dbATTextBox
+        Me.DbATLabel14 = New dbAutoTrack.DataReports.dbATLabel
+        Me.DbATLine5 = New dbAutoTrack.DataReports.dbATLine
+        Me.DbATLine6 = New dbAutoTrack.DataReports.dbATLine
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Controls.AddRange(New dbAutoTrack.DataReports.dbATControl() {Me.DbATLabel13, Me.DbATLabel12, Me.ClassCnt, Me.DbATLabel11, Me.DbATLabel10, Me.DbATLabel9, Me.DbATLabel8, Me.DbATLabel7, Me.DbATLabel6, Me.DbATLabel5, Me.DbATLabel4, Me.DbATLine2, Me.DbATLine1, Me.DbATLabel3, Me.RecCnt, Me.RptTypN, Me.DbATLabel2, Me.RepDate, Me.DbATLine4, Me.ShowDate, Me.ShowName, Me.DbATLabel1})
+        Me.PageHeader.Height = 93.0!
+        Me.PageHeader.IsDirty = False
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'DbATLabel13
+        '
+        Me.DbATLabel13.ForeColor = System.Drawing.Color.Blue
+        Me.DbATLabel13.Height = 18.0!
+        Me.DbATLabel13.Left = 156.0!
+        Me.DbATLabel13.Name = "DbATLabel13"
+        Me.DbATLabel13.Parent = Me.PageHeader
+        Me.DbATLabel13.Text = "Time"
+        Me.DbATLabel13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.DbATLabel13.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DbATLabel13.Top = 66.0!
+        Me.DbATLabel13.Width = 66.048!
+        Me.DbATLabel13.WordWrap = False
+        '
+        'DbATLabel12
+        '
+        Me.DbATLabel12.ForeColor = System.Drawing.Color.Blue
+        Me.DbATLabel12.Height = 18.0!
+        Me.DbATLabel12.Left = 18.0!
+        Me.DbATLabel12.Name = "DbATLabel12"
+        Me.DbATLabel12.Parent = Me.PageHeader
+        Me.DbATLabel12.Text = "Div"
+        Me.DbATLabel12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.DbATLabel12.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DbATLabel12.Top = 66.0!
+        Me.DbATLabel12.Width = 24.0!
+        Me.DbATLabel12.WordWrap = False
+        '
+        'ClassCnt
+        '
+        Me.ClassCnt.ForeColor = System.Drawing.Color.Black
+        Me.ClassCnt.Height = 18.0!
+        Me.ClassCnt.Left = 390.0!
+        Me.ClassCnt.Name = "ClassCnt"
+        Me.ClassCnt.Parent = Me.PageHeader
+        Me.ClassCnt.Text = ""
+        Me.ClassCnt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.ClassCnt.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ClassCnt.Top = 30.0!
+        Me.ClassCnt.Width = 42.0!
+        Me.ClassCnt.WordWrap = False
+        '
+        'DbATLabel11
+        '
+        Me.DbATLabel11.ForeColor = System.Drawing.Color.Gray
+        Me.DbATLabel11.Height = 18.0!
+        Me.DbATLabel11.Left = 288.0!
+        Me.DbATLabel11.Name = "DbATLabel11"
+        Me.DbATLabel11.Parent = Me.PageHeader
+        Me.DbATLabel11.Text = "Classes in Show"
+        Me.DbATLabel11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.DbATLabel11.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DbATLabel11.Top = 30.0!
+        Me.DbATLabel11.Width = 102.0!
+        '
+        'DbATLabel10
+        '
+        Me.DbATLabel10.ForeColor = System.Drawing.Color.Blue
+        Me.DbATLabel10.Height = 18.0!
+        Me.DbATLabel10.Left = 240.0!
+        Me.DbATLabel10.Name = "DbATLabel10"
+        Me.DbATLabel10.Parent = Me.PageHeader
+        Me.DbATLabel10.Text = "Exh. No."
+        Me.DbATLabel10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.DbATLabel10.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DbATLabel10.Top = 66.0!
+        Me.DbATLabel10.Width = 66.048!
+        Me.DbATLabel10.WordWrap = False
+        '
+        'DbATLabel9
+        '
+        Me.DbATLabel9.ForeColor = System.Drawing.Color.Blue
+        Me.DbATLabel9.Height = 18.0!
+        Me.DbATLabel9.Left = 588.0!
+        Me.DbATLabel9.Name = "DbATLabel9"
+        Me.DbATLabel9.Parent = Me.PageHeader
+        Me.DbATLabel9.Text = "Exhibitor Name"
+        Me.DbATLabel9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.DbATLabel9.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DbATLabel9.Top = 66.0!
+        Me.DbATLabel9.Width = 246.0!
+        Me.DbATLabel9.WordWrap = False
+        '
+        'DbATLabel8
+        '
+        Me.DbATLabel8.ForeColor = System.Drawing.Color.Blue
+        Me.DbATLabel8.Height = 18.0!
+        Me.DbATLabel8.Left = 324.0!
+        Me.DbATLabel8.Name = "DbATLabel8"
+        Me.DbATLabel8.Parent = Me.PageHeader
+        Me.DbATLabel8.Text = "Horse Name"
+        Me.DbATLabel8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.DbATLabel8.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DbATLabel8.Top = 66.0!
+        Me.DbATLabel8.Width = 245.952!
+        Me.DbATLabel8.WordWrap = False
+        '
+        'DbATLabel7
+        '
+        Me.DbATLabel7.ForeColor = System.Drawing.Color.Blue
+        Me.DbATLabel7.Height = 18.0!
+        Me.DbATLabel7.Left = 114.048!
+        Me.DbATLabel7.Name = "DbATLabel7"
+        Me.DbATLabel7.Parent = Me.PageHeader
+        Me.DbATLabel7.Text = "Place"
+        Me.DbATLabel7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.DbATLabel7.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DbATLabel7.Top = 66.0!
+        Me.DbATLabel7.Width = 36.0!
+        Me.DbATLabel7.WordWrap = False
+        '
+        'DbATLabel6
+        '
+        Me.DbATLabel6.ForeColor = System.Drawing.Color.Blue
+        Me.DbATLabel6.Height = 18.0!
+        Me.DbATLabel6.Left = 60.0!
+        Me.DbATLabel6.Name = "DbATLabel6"
+        Me.DbATLabel6.Parent = Me.PageHeader
+        Me.DbATLabel6.Text = "Class"
+        Me.DbATLabel6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.DbATLabel6.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DbATLabel6.Top = 66.0!
+        Me.DbATLabel6.Width = 36.0!
+        Me.DbATLabel6.WordWrap = False
+        '
+        'DbATLabel5
+        '
+        Me.DbATLabel5.ForeColor = System.Drawing.Color.Blue
+        Me.DbATLabel5.Height = 18.0!
+        Me.DbATLabel5.Left = 858.0!
+        Me.DbATLabel5.Name = "DbATLabel5"
+        Me.DbATLabel5.Parent = Me.PageHeader
+        Me.DbATLabel5.Text = "Mem. No."
+        Me.DbATLabel5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.DbATLabel5.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DbATLabel5.Top = 66.0!
+        Me.DbATLabel5.Width = 78.096!
+        Me.DbATLabel5.WordWrap = False
+        '
+        'DbATLabel4
+        '
+        Me.DbATLabel4.ForeColor = System.Drawing.Color.Blue
+        Me.DbATLabel4.Height = 18.0!
+        Me.DbATLabel4.Left = 948.0!
+        Me.DbATLabel4.Name = "DbATLabel4"
+        Me.DbATLabel4.Parent = Me.PageHeader
+        Me.DbATLabel4.Text = "Points"
+        Me.DbATLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.DbATLabel4.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DbATLabel4.Top = 66.0!
+        Me.DbATLabel4.Width = 42.0!
+        Me.DbATLabel4.WordWrap = False
+        '
+        'DbATLine2
+        '
+        Me.DbATLine2.BorderBottomColor = System.Drawing.Color.Transparent
+        Me.DbATLine2.BorderLeftColor = System.Drawing.Color.Transparent
+        Me.DbATLine2.BorderRightColor = System.Drawing.Color.Transparent
+        Me.DbATLine2.BorderTopColor = System.Drawing.Color.Transparent
+        Me.DbATLine2.LineWeight = 1.0!
+        Me.DbATLine2.Name = "DbATLine2"
+        Me.DbATLine2.Parent = Me.PageHeader
+        Me.DbATLine2.X1 = 0.0!
+        Me.DbATLine2.X2 = 1013.952!
+        Me.DbATLine2.Y1 = 60.0!
+        Me.DbATLine2.Y2 = 60.0!
+        '
+        'DbATLine1
+        '
+        Me.DbATLine1.BorderBottomColor = System.Drawing.Color.Transparent
+        Me.DbATLine1.BorderLeftColor = System.Drawing.Color.Transparent
+        Me.DbATLine1.BorderRightColor = System.Drawing.Color.Transparent
+        Me.DbATLine1.BorderTopColor = System.Drawing.Color.Transparent
+        Me.DbATLine1.LineWeight = 1.0!
+        Me.DbATLine1.Name = "DbATLine1"
+        Me.DbATLine1.Parent = Me.PageHeader
+        Me.DbATLine1.X1 = 0.0!
+        Me.DbATLine1.X2 = 1013.952!
+        Me.DbATLine1.Y1 = 54.0!
+        Me.DbATLine1.Y2 = 54.0!
+        '
+        'DbATLabel3
+        '
+        Me.DbATLabel3.ForeColor = System.Drawing.Color.Gray
+        Me.DbATLabel3.Height = 18.0!
+        Me.DbATLabel3.Left = 492.0!
+        Me.DbATLabel3.Name = "DbATLabel3"
+        Me.DbATLabel3.Parent = Me.PageHeader
+        Me.DbATLabel3.Text = "Total Entries:"
+        Me.DbATLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.DbATLabel3.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DbATLabel3.Top = 30.0!
+        Me.DbATLabel3.Width = 78.0!
+        '
+        'RecCnt
+        '
+        Me.RecCnt.ForeColor = System.Drawing.Color.Black
+        Me.RecCnt.Height = 18.0!
+        Me.RecCnt.Left = 570.0!
+        Me.RecCnt.Name = "RecCnt"
+        Me.RecCnt.Parent = Me.PageHeader
+        Me.RecCnt.Text = ""
+        Me.RecCnt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.RecCnt.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecCnt.Top = 30.0!
+        Me.RecCnt.Width = 48.0!
+        Me.RecCnt.WordWrap = False
+        '
+        'RptTypN
+        '
+        Me.RptTypN.ForeColor = System.Drawing.Color.Black
+        Me.RptTypN.Height = 18.0!
+        Me.RptTypN.Left = 18.0!
+        Me.RptTypN.Name = "RptTypN"
+        Me.RptTypN.Parent = Me.PageHeader
+        Me.RptTypN.Text = ""
+        Me.RptTypN.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.RptTypN.TextFont = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RptTypN.Top = 30.0!
+        Me.RptTypN.Width = 192.0!
+        Me.RptTypN.WordWrap = False
+        '
+        'DbATLabel2
+        '
+        Me.DbATLabel2.ForeColor = System.Drawing.Color.Black
+        Me.DbATLabel2.Height = 18.0!
+        Me.DbATLabel2.Left = 678.0!
+        Me.DbATLabel2.Name = "DbATLabel2"
+        Me.DbATLabel2.Parent = Me.PageHeader
+        Me.DbATLabel2.Text = "Show Date:"
+        Me.DbATLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.DbATLabel2.TextFont = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DbATLabel2.Top = 30.0!
+        Me.DbATLabel2.Width = 84.0!
+        '
+        'RepDate
+        '
+        Me.RepDate.ForeColor = System.Drawing.Color.Gray
+        Me.RepDate.Height = 18.0!
+        Me.RepDate.Left = 858.0!
+        Me.RepDate.Name = "RepDate"
+        Me.RepDate.Parent = Me.PageHeader
+        Me.RepDate.Text = ""
+        Me.RepDate.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.RepDate.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RepDate.Top = 0.0!
+        Me.RepDate.Width = 132.0!
+        Me.RepDate.WordWrap = False
+        '
+        'DbATLine4
+        '
+        Me.DbATLine4.BorderBottomColor = System.Drawing.Color.Transparent
+        Me.DbATLine4.BorderLeftColor = System.Drawing.Color.Transparent
+        Me.DbATLine4.BorderRightColor = System.Drawing.Color.Transparent
+        Me.DbATLine4.BorderTopColor = System.Drawing.Color.Transparent
+        Me.DbATLine4.LineWeight = 2.0!
+        Me.DbATLine4.Name = "DbATLine4"
+        Me.DbATLine4.Parent = Me.PageHeader
+        Me.DbATLine4.X1 = 0.0!
+        Me.DbATLine4.X2 = 1013.952!
+        Me.DbATLine4.Y1 = 90.0!
+        Me.DbATLine4.Y2 = 90.0!
+        '
+        'ShowDate
+        '
+        Me.ShowDate.ForeColor = System.Drawing.Color.Black
+        Me.ShowDate.Height = 18.0!
+        Me.ShowDate.Left = 762.0!
+        Me.ShowDate.Name = "ShowDate"
+        Me.ShowDate.Parent = Me.PageHeader
+        Me.ShowDate.Text = ""
+        Me.ShowDate.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.ShowDate.TextFont = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ShowDate.Top = 30.0!
+        Me.ShowDate.Width = 114.0!
+        Me.ShowDate.WordWrap = False
+        '
+        'ShowName
+        '
+        Me.ShowName.ForeColor = System.Drawing.Color.Gray
+        Me.ShowName.Height = 18.0!
+        Me.ShowName.Left = 18.0!
+        Me.ShowName.Name = "ShowName"
+        Me.ShowName.Parent = Me.PageHeader
+        Me.ShowName.Text = ""
+        Me.ShowName.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.ShowName.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ShowName.Top = 0.0!
+        Me.ShowName.Width = 480.0!
+        Me.ShowName.WordWrap = False
+        '
+        'DbATLabel1
+        '
+        Me.DbATLabel1.ForeColor = System.Drawing.Color.Gray
+        Me.DbATLabel1.Height = 18.0!
+        Me.DbATLabel1.Left = 780.0!
+        Me.DbATLabel1.Name = "DbATLabel1"
+        Me.DbATLabel1.Parent = Me.PageHeader
+        Me.DbATLabel1.Text = "Report Date:"
+        Me.DbATLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.DbATLabel1.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DbATLabel1.Top = 0.0!
+        Me.DbATLabel1.Width = 78.0!
+        '
+        'Detail
+        '
+        Me.Detail.Controls.AddRange(New dbAutoTrack.DataReports.dbATControl() {Me.SC9, Me.SC8, Me.SC6, Me.SC7, Me.SC2, Me.SC3, Me.SC5, Me.SC4, Me.SC1})
+        Me.Detail.Height = 19.0!
+        Me.Detail.IsDirty = False
+        Me.Detail.KeepTogether = True
+        Me.Detail.Name = "Detail"
+        '
+        'SC9
+        '
+        Me.SC9.CanShrink = True
+        Me.SC9.Height = 18.0!
+        Me.SC9.Left = 161.952!
+        Me.SC9.Name = "SC9"
+        Me.SC9.Parent = Me.Detail
+        Me.SC9.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.SC9.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SC9.Top = 0.0!
+        Me.SC9.Width = 66.048!
+        Me.SC9.WordWrap = False
+        '
+        'SC8
+        '
+        Me.SC8.CanShrink = True
+        Me.SC8.Height = 18.0!
+        Me.SC8.Left = 30.048!
+        Me.SC8.Name = "SC8"
+        Me.SC8.Parent = Me.Detail
+        Me.SC8.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SC8.Top = 0.0!
+        Me.SC8.Width = 24.0!
+        Me.SC8.WordWrap = False
+        '
+        'SC6
+        '
+        Me.SC6.CanShrink = True
+        Me.SC6.Height = 18.0!
+        Me.SC6.Left = 864.048!
+        Me.SC6.Name = "SC6"
+        Me.SC6.Parent = Me.Detail
+        Me.SC6.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SC6.Top = 0.0!
+        Me.SC6.Width = 72.144!
+        Me.SC6.WordWrap = False
+        '
+        'SC7
+        '
+        Me.SC7.CanShrink = True
+        Me.SC7.Height = 18.0!
+        Me.SC7.Left = 948.0!
+        Me.SC7.Name = "SC7"
+        Me.SC7.Parent = Me.Detail
+        Me.SC7.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.SC7.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SC7.Top = 0.0!
+        Me.SC7.Width = 30.048!
+        Me.SC7.WordWrap = False
+        '
+        'SC2
+        '
+        Me.SC2.CanShrink = True
+        Me.SC2.Height = 18.0!
+        Me.SC2.Left = 126.048!
+        Me.SC2.Name = "SC2"
+        Me.SC2.Parent = Me.Detail
+        Me.SC2.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SC2.Top = 0.0!
+        Me.SC2.Width = 30.0!
+        Me.SC2.WordWrap = False
+        '
+        'SC3
+        '
+        Me.SC3.CanShrink = True
+        Me.SC3.Height = 18.0!
+        Me.SC3.Left = 246.0!
+        Me.SC3.Name = "SC3"
+        Me.SC3.Parent = Me.Detail
+        Me.SC3.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SC3.Top = 0.0!
+        Me.SC3.Width = 66.048!
+        Me.SC3.WordWrap = False
+        '
+        'SC5
+        '
+        Me.SC5.CanShrink = True
+        Me.SC5.Height = 18.0!
+        Me.SC5.Left = 593.952!
+        Me.SC5.Name = "SC5"
+        Me.SC5.Parent = Me.Detail
+        Me.SC5.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SC5.Top = 0.0!
+        Me.SC5.Width = 245.952!
+        Me.SC5.WordWrap = False
+        '
+        'SC4
+        '
+        Me.SC4.CanShrink = True
+        Me.SC4.Height = 18.0!
+        Me.SC4.Left = 330.048!
+        Me.SC4.Name = "SC4"
+        Me.SC4.Parent = Me.Detail
+        Me.SC4.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SC4.Top = 0.0!
+        Me.SC4.Width = 245.952!
+        Me.SC4.WordWrap = False
+        '
+        'SC1
+        '
+        Me.SC1.CanShrink = True
+        Me.SC1.Height = 18.0!
+        Me.SC1.Left = 78.0!
+        Me.SC1.Name = "SC1"
+        Me.SC1.Parent = Me.Detail
+        Me.SC1.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SC1.Top = 0.0!
+        Me.SC1.Width = 30.0!
+        Me.SC1.WordWrap = False
+        '
+        'PageFooter
+        '
+        Me.PageFooter.Controls.AddRange(New dbAutoTrack.DataReports.dbATControl() {Me.lblPageNo, Me.Fnote})
+        Me.PageFooter.Height = 27.0!
+        Me.PageFooter.IsDirty = False
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'lblPageNo
+        '
+        Me.lblPageNo.ForeColor = System.Drawing.Color.Gray
+        Me.lblPageNo.Height = 18.0!
+        Me.lblPageNo.Left = 876.0!
+        Me.lblPageNo.Name = "lblPageNo"
+        Me.lblPageNo.Parent = Me.PageFooter
+        Me.lblPageNo.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblPageNo.Top = 0.0!
+        Me.lblPageNo.Width = 126.0!
+        '
+        'Fnote
+        '
+        Me.Fnote.ForeColor = System.Drawing.Color.Gray
+        Me.Fnote.Height = 18.0!
+        Me.Fnote.Left = 36.0!
+        Me.Fnote.Name = "Fnote"
+        Me.Fnote.Parent = Me.PageFooter
+        Me.Fnote.Top = 0.0!
+        Me.Fnote.Width = 468.0!
+        '
+        'ClassGroup
+        '
+        Me.ClassGroup.Controls.AddRange(New dbAutoTrack.DataReports.dbATControl() {Me.ClassGroupDeclare})
+        Me.ClassGroup.Height = 31.0!
+        Me.ClassGroup.Index = 1
+        Me.ClassGroup.IsDirty = False
+        Me.ClassGroup.KeepTogether = True
+        Me.ClassGroup.Name = "ClassGroup"
+        Me.ClassGroup.NewPage = dbAutoTrack.DataReports.NewPage.Before
+        '
+        'ClassGroupDeclare
+        '
+        Me.ClassGroupDeclare.CanShrink = True
+        Me.ClassGroupDeclare.Height = 18.0!
+        Me.ClassGroupDeclare.Left = 54.0!
+        Me.ClassGroupDeclare.Name = "ClassGroupDeclare"
+        Me.ClassGroupDeclare.Parent = Me.ClassGroup
+        Me.ClassGroupDeclare.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ClassGroupDeclare.Top = 6.0!
+        Me.ClassGroupDeclare.Width = 150.0!
+        Me.ClassGroupDeclare.WordWrap = False
+        '
+        'ClassGroupFooter
+        '
+        Me.ClassGroupFooter.Controls.AddRange(New dbAutoTrack.DataReports.dbATControl() {Me.DivCnt, Me.DbATLabel14, Me.DbATLine5, Me.DbATLine6})
+        Me.ClassGroupFooter.Height = 40.0!
+        Me.ClassGroupFooter.IsDirty = False
+        Me.ClassGroupFooter.Name = "ClassGroupFooter"
+        '
+        'DivCnt
+        '
+        Me.DivCnt.Height = 18.0!
+        Me.DivCnt.Left = 936.0!
+        Me.DivCnt.Name = "DivCnt"
+        Me.DivCnt.Parent = Me.ClassGroupFooter
+        Me.DivCnt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.DivCnt.TextFont = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DivCnt.Top = 18.0!
+        Me.DivCnt.Width = 53.952!
+        Me.DivCnt.WordWrap = False
+        '
+        'DbATLabel14
+        '
+        Me.DbATLabel14.ForeColor = System.Drawing.Color.Blue
+        Me.DbATLabel14.Height = 18.0!
+        Me.DbATLabel14.Left = 780.0!
+        Me.DbATLabel14.Name = "DbATLabel14"
+        Me.DbATLabel14.Parent = Me.ClassGroupFooter
+        Me.DbATLabel14.Text = "Exhibitors in this division"
+        Me.DbATLabel14.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.DbATLabel14.TextFont = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DbATLabel14.Top = 18.0!
+        Me.DbATLabel14.Width = 143.952!
+        Me.DbATLabel14.WordWrap = False
+        '
+        'DbATLine5
+        '
+        Me.DbATLine5.BorderBottomColor = System.Drawing.Color.Transparent
+        Me.DbATLine5.BorderLeftColor = System.Drawing.Color.Transparent
+        Me.DbATLine5.BorderRightColor = System.Drawing.Color.Transparent
+        Me.DbATLine5.BorderTopColor = System.Drawing.Color.Transparent
+        Me.DbATLine5.LineWeight = 2.0!
+        Me.DbATLine5.Name = "DbATLine5"
+        Me.DbATLine5.Parent = Me.ClassGroupFooter
+        Me.DbATLine5.X1 = 0.0!
+        Me.DbATLine5.X2 = 1014.0!
+        Me.DbATLine5.Y1 = 6.0!
+        Me.DbATLine5.Y2 = 6.0!
+        '
+        'DbATLine6
+        '
+        Me.DbATLine6.BorderBottomColor = System.Drawing.Color.Transparent
+        Me.DbATLine6.BorderLeftColor = System.Drawing.Color.Transparent
+        Me.DbATLine6.BorderRightColor = System.Drawing.Color.Transparent
+        Me.DbATLine6.BorderTopColor = System.Drawing.Color.Transparent
+        Me.DbATLine6.LineWeight = 2.0!
+        Me.DbATLine6.Name = "DbATLine6"
+        Me.DbATLine6.Parent = Me.ClassGroupFooter
+        Me.DbATLine6.X1 = 0.0!
+        Me.DbATLine6.X2 = 1014.0!
+        Me.DbATLine6.Y1 = 12.0!
+        Me.DbATLine6.Y2 = 12.0!
+        '
+        'RptDivCallOut
+        '
+        Me.ReportWidth = 1027.0!
+        Me.Sections.AddRange(New dbAutoTrack.DataReports.Section() {Me.PageHeader, Me.ClassGroup, Me.Detail, Me.ClassGroupFooter, Me.PageFooter})
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+
+End Class
