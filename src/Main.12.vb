@@ -127,6 +127,7 @@ Partial Class Main
                     Else
                         fldval1 = Format(fldval1, "Short Date")
                     End If
+                    HRS("MemBirthday") = fldval1.ToString
                 End With
                 Dim err As Boolean = False
                 Try

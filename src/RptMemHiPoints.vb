@@ -1,5 +1,13 @@
 Public Class RptMemHiPoints
 
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the DataReports Designer.
+        InitializeComponent()
+
+    End Sub
+
     Private pageno As Integer
     Private Sub This_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         ' Reset per run so a reprint numbers from page 1.
