@@ -169,7 +169,7 @@ Partial Public Class Main
             If f_CsvAray(0) = "" OrElse f_CsvAray(1) = "" OrElse f_CsvAray(2) = "" OrElse _
                    f_CsvAray(4) = "" OrElse f_CsvAray(5) = "" OrElse f_CsvAray(6) = "" Then
                 BadRO = True
-                MyFileCRLog.WriteLine("Member import> CSV Row " & CSVPtr & " has bad data; not added")
+                If DoesMemFile Then MyFileCRLog.WriteLine("Member import> CSV Row " & CSVPtr & " has bad data; not added")
             Else
                 ' Blank or non-numeric points and fee balance become 0, a bad start date becomes
                 ' today, and a bad birthday becomes blank.
@@ -251,7 +251,7 @@ Partial Public Class Main
                 Next
                 If f_CsvAray(0) = "" OrElse f_CsvAray(1) = "" Then
                     BadRO = True
-                    MyFileCRLog.WriteLine("Horse import> CSV Row " & CSVPtr & " has bad data; not added")
+                    If DoesMemFile Then MyFileCRLog.WriteLine("Horse import> CSV Row " & CSVPtr & " has bad data; not added")
                 End If
                 If BadRO = False Then
                     MemCsv_V.RowFilter = "MemNum = '" & Replace(f_CsvAray(0), "'", "''") & "'"
@@ -291,7 +291,7 @@ EndMsgEd:
             Process.Start(JustPath & "CSV import log.txt")
         End If
         Call pKill(JustPath & "Schema.ini")
-        Call pKill(JustPathH & "Schema.ini")
+        If DoesHrseFile Then Call pKill(JustPathH & "Schema.ini")
         AdoRecSetCR = Nothing
         ' Restores the working directory captured at the start, since the file dialogs can change
         ' it.
