@@ -959,8 +959,8 @@ Public Class MOS
 
     ''' <summary>
     ''' Counts the leading run of rows that share the median (column 2) rank of row 1. Example:
-    ''' medians 2, 2, 3 give two candidates. If every row up to f_CalToHld shares that rank, the
-    ''' loop ends without setting the count, so it stays zero and CalMedian returns empty.
+    ''' medians 2, 2, 3 give two candidates. If every row up to f_CalToHld shares that rank, all
+    ''' of them are candidates.
     ''' </summary>
     Private Sub GetCandidates(ByVal place As Integer)
         ' ------------------------------------------------------------------------------------
@@ -977,6 +977,7 @@ Public Class MOS
                 Exit Sub
             End If
         Next
+        f_CountOfCandidates = LocCnt
     End Sub
 
     ''' <summary>
