@@ -282,7 +282,7 @@ Public Class PayOutFrm
         End With
     End Sub
     '
-    Private Sub BoxVals_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub BoxVals_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MinExh.KeyPress, MinMultiP.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             SendKeys.Send("{tab}")
         Else
