@@ -68,7 +68,7 @@ Public Class MosRsltDlg
     Private Sub SetStage4()
         Dim ClassNumInt, Indxct, StartOfRihtCol As Int32
         Dim newlabl As Label
-        Dim lbLocAct, XSpacer, YSpacer As Integer
+        Dim lbLocAct, XSpacer, YSpacer, m As Integer
         Dim NewName4 As Label
 
         XSpacer = 0
