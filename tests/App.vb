@@ -1,0 +1,52 @@
+Imports System.IO
+Imports GARVEBEX
+
+''' <summary>
+''' Test helper: starts the program's main form once, as the program does, and gives each test a
+''' fresh program folder made from the shipped data templates.
+''' </summary>
+Friend Module App
+    Private Started As Boolean
+    Private ReadOnly Templates As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "x").TrimEnd("x"c)
+
+    ''' <summary>The program's main form (its default instance, which the program's code uses).</summary>
+    ReadOnly Property MainForm As Main
+        Get
+            Return GARVEBEX.My.MyProject.Forms.Main
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Shows Main (once), closes any open show, and points the program folder at a new temporary
+    ''' copy of the templates. Returns that folder (with a trailing separator).
+    ''' </summary>
+    Function Fresh() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "garvebex-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(dir)
+        For Each f In {"Base ns.dat", "BELTADOR ns.org", "BELTADOR Sch.dat"}
+            File.Copy(Templates & f, dir & f)
+        Next
+        Ui.Run(Sub()
+                   If Not Started Then
+                       ' The program takes its folder from the base directory, which a started exe
+                       ' ends with a separator and the test host does not.
+                       Dim setup = CType(GetType(AppDomain).GetProperty("SetupInformationNoCopy", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(AppDomain.CurrentDomain), AppDomainSetup)
+                       setup.ApplicationBase = Templates
+                       MainForm.Show()
+                       Started = True
+                   End If
+                   If pCurShowName <> "" Then MainForm.CloseMenuItem.PerformClick()
+                   pBELTADORPath = dir
+                   P_GetOrgData()
+               End Sub)
+        Return dir
+    End Function
+
+    ''' <summary>Makes and opens a new show in dir through File > New.</summary>
+    Function NewShow(ByVal dir As String) As String
+        Dim show As String = dir & "Test.beltador"
+        Ui.Answer(Ui.FilePick(show))
+        Ui.Run(Sub() MainForm.NewMenuItem.PerformClick())
+        Return show
+    End Function
+End Module
