@@ -1,6 +1,6 @@
 -- Scheme template "BELTADOR Sch.dat": Save Scheme copies it to a *.hsas file and refills these three tables
--- from the organisation file with INSERT ... SELECT *, Load Scheme copies them back. The three tables must
--- stay column for column the same as in Org.sql. Types as in Show.sql.
+-- from the organisation file with INSERT ... SELECT *, Load Scheme copies them back. Org.sql reads this file
+-- for the same three tables. Types as in Show.sql.
 
 CREATE TABLE OrgData_tbl (OrgName TEXT COLLATE NOCASE NOT NULL DEFAULT '' PRIMARY KEY,
   OrgAdd1 TEXT COLLATE NOCASE NOT NULL DEFAULT '', OrgAdd2 TEXT COLLATE NOCASE NOT NULL DEFAULT '',
