@@ -34,7 +34,6 @@ Public Class CusHiPnts
             Select Case CType(f_LblAray.Item(j - 1), Label).BackColor
                 Case Color.Khaki
                     SelState = True
-                    pMultiSelUsed = True
             End Select
 
             ' Each class number 1 to pTotClassUsed is expected to have a row here, since Item(0)

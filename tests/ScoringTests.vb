@@ -66,10 +66,20 @@ Friend Module ScoringSteps
     End Sub
 
     Function Rows(ByVal file As String, ByVal sql As String) As DataRowCollection
+        ' Read row by row: DataTable.Load would merge rows sharing a key column.
         Dim t As New DataTable
         Using cn As Common.DbConnection = P_GetOleDBConn(file, M), cmd = cn.CreateCommand()
             cmd.CommandText = sql
-            t.Load(cmd.ExecuteReader())
+            Using rd = cmd.ExecuteReader()
+                For i = 0 To rd.FieldCount - 1
+                    t.Columns.Add(rd.GetName(i), GetType(Object))
+                Next
+                While rd.Read()
+                    Dim v(rd.FieldCount - 1) As Object
+                    rd.GetValues(v)
+                    t.Rows.Add(v)
+                End While
+            End Using
         End Using
         Return t.Rows
     End Function
