@@ -1266,6 +1266,8 @@ Public Class MOS
     ''' f_CalToHld is at least f_GridRowLim, all rows stay visible.
     ''' </summary>
     Private Sub HideUnusedRows()
+        ' Mono validates every box when the form closes, after a calculation has detached the grid.
+        If Grid_MOS.Rows.Count < f_GridRowLim Then Exit Sub
         For LocCnt As Integer = 0 To f_GridRowLim - 1
             Grid_MOS.Rows(LocCnt).Visible = True
         Next

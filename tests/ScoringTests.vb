@@ -114,9 +114,6 @@ Friend Module ScoringSteps
                       Next
                       m.OkCalBut.PerformClick()
                       won.AddRange(m.WinLstBx.Items.Cast(Of String).Select(Function(s) s.Trim()).Where(Function(s) s <> ""))
-                      ' Mono validates every box when a form closes (.NET only the focused one);
-                      ' CalTo's check would then touch the grid rows the calculation detached.
-                      m.CalTo.CausesValidation = False
                       m.OkCalBut.PerformClick()
                   End Sub)
         Ui.Run(Sub() App.MainForm.MOSButt.PerformClick())
