@@ -568,7 +568,8 @@ Public Class MOS
         ' The log file name includes the class and this date; File.CreateText overwrites an
         ' earlier log for the same class and date.
         LocDateOfEvent = Format(pDateOfEvent, "M-d-yyyy")
-        ' Create report file to show how decisions were made
+        ' Create report file to show how decisions were made (the log folder too, as End Class does)
+        System.IO.Directory.CreateDirectory(pBELTADORPath & "BELTADOR Class Log")
         f_mosWrite = System.IO.File.CreateText(pBELTADORPath & "BELTADOR Class Log\Class " & pMOSclass & " MOS Log " & LocDateOfEvent & ".txt")
         ' Print out heading
         With f_mosWrite
