@@ -88,6 +88,7 @@ Public Class MembersTests
     Private Shared Sub OnMemForm(ByVal act As Action(Of MemForm), ByVal ParamArray more() As Action(Of Form))
         Ui.Answer(Later(Of MemForm)(Sub(m)
                                         act(m)
+                                        If Not m.DoneBut.Enabled Then Throw New Exception("Done is disabled")
                                         m.DoneBut.PerformClick()
                                     End Sub))
         Ui.Answer(more)
@@ -104,7 +105,7 @@ Public Class MembersTests
         AddMember(org, "C3", "Cy Young", DBNull.Value)
         Dim seen As New List(Of String)
         ' Finds move down the list: Mono's grid keeps the earlier row selected too and lists the
-        ' lowest one first.
+        ' last one first.
         OnMemForm(Sub(m)
                       seen.Add(m.ExhCntLb.Text & "|" & m.Tm.Text & "|" & m.Tn.Text & "|" & m.AgeLbl.Text)
                       m.FindNamBut.PerformClick()
@@ -144,5 +145,132 @@ Public Class MembersTests
                      {r(0)("MemNum"), r(0)("MemNam"), r(0)("MemCity"), r(0)("MemZip"), r(0)("MemBirthday")})
         Assert.Equal(4.0, CDbl(r(0)("MemPoints")))
         Assert.Equal(Today, CDate(r(0)("MemStartDat")).Date)
+    End Sub
+
+    Private Shared Function Members(ByVal dir As String) As String
+        Return String.Join(",", Rows(OrgFile(dir), "SELECT MemNum, MemNam, MemPoints, MemFeeBal FROM Members_tbl ORDER BY MemNum").Cast(Of DataRow).
+                           Select(Function(r) r(0) & ":" & r(1) & ":" & r(2) & ":" & r(3)))
+    End Function
+
+    Private Shared Function Horses(ByVal dir As String) As String
+        Return String.Join(",", Rows(OrgFile(dir), "SELECT MemNumH, MemHNam FROM Horses_tbl ORDER BY MemNumH, MemHNam").Cast(Of DataRow).
+                           Select(Function(r) r(0) & ":" & r(1)))
+    End Function
+
+    <Fact>
+    Public Sub J20_UpdateMemberMovesItsHorses()
+        Dim dir = App.Fresh()
+        AddMember(OrgFile(dir), "A1", "Ann Smith", DBNull.Value, "Flash", "Dash")
+        AddMember(OrgFile(dir), "B2", "Bob Jones", DBNull.Value, "Echo")
+        OnMemForm(Sub(m)
+                      m.Tm.Text = "A9"
+                      m.Tn.Text = "Ann New"
+                      m.Tpt.Text = "12.5"
+                      m.UpdBut.PerformClick()
+                  End Sub)
+        Assert.Equal("A9:Ann New:12.5:15,B2:Bob Jones:10:15", Members(dir))
+        Assert.Equal("A9:Dash,A9:Flash,B2:Echo", Horses(dir))
+    End Sub
+
+    <Fact>
+    Public Sub J21_DeleteMemberAndItsHorses()
+        Dim dir = App.Fresh()
+        AddMember(OrgFile(dir), "A1", "Ann Smith", DBNull.Value, "Flash")
+        AddMember(OrgFile(dir), "B2", "Bob Jones", DBNull.Value, "Echo")
+        Dim okBeforeAlt As Boolean = True
+        OnMemForm(Sub(m) m.Delete2.PerformClick(),
+                  Sub(f)
+                      Dim d = CType(f, DelMem)
+                      okBeforeAlt = d.OKcom.Enabled
+                      d.OKcom.Enabled = True ' what ALT does
+                      d.OKcom.PerformClick()
+                  End Sub)
+        Assert.False(okBeforeAlt)
+        Assert.Equal("B2:Bob Jones:10:15", Members(dir))
+        Assert.Equal("B2:Echo", Horses(dir))
+    End Sub
+
+    <Fact>
+    Public Sub J22_ResetMembershipZeroesPointsAndAddsFeeToBalance()
+        Dim dir = App.Fresh()
+        Exec(OrgFile(dir), "UPDATE OrgData_tbl SET OrgMemFee = 40")
+        Ui.Run(Sub() P_GetOrgData())
+        AddMember(OrgFile(dir), "A1", "Ann Smith", DBNull.Value)
+        AddMember(OrgFile(dir), "B2", "Bob Jones", DBNull.Value)
+        OnMemForm(Sub(m) m.Reset.PerformClick(),
+                  Sub(f)
+                      Dim r = CType(f, ResetFrm)
+                      r.Check1.Checked = True
+                      r.Check3.Checked = True
+                      r.OKcom.Enabled = True ' what ALT does
+                      r.OKcom.PerformClick()
+                  End Sub)
+        Assert.Equal("A1:Ann Smith:0:55,B2:Bob Jones:0:55", Members(dir))
+    End Sub
+
+    <Fact>
+    Public Sub J23_EditMemberHorses()
+        Dim dir = App.Fresh()
+        AddMember(OrgFile(dir), "A1", "Ann Smith", DBNull.Value, "Flash")
+        Dim msgs As New List(Of String)
+        OnMemForm(Sub(m) m.EditH.PerformClick(),
+                  Later(Of EditHorses)(Sub(h)
+                                           h.AddNew3.PerformClick()
+                                           h.AddNew3.PerformClick()
+                                           h.Grid_H.Rows(1).Selected = True ' Blaze, Flash
+                                           h.Delete3.PerformClick()
+                                           h.DonButt.PerformClick()
+                                       End Sub),
+                  AnswerInput("Blaze"), AnswerInput("Flash"), Ui.Press("OK", msgs), Ui.Press("Yes", msgs))
+        Assert.Equal("A1:Blaze", Horses(dir))
+        Assert.StartsWith("Duplicate horse name", msgs(0))
+        Assert.StartsWith("Delete horse named Flash from member no. A1", msgs(1))
+    End Sub
+
+    ''' <summary>Answers an InputBox with text.</summary>
+    Private Shared Function AnswerInput(ByVal text As String) As Action(Of Form)
+        Return Sub(f)
+                   Ui.AllControls(f).OfType(Of TextBox).First().Text = text
+                   Ui.Click(f, "OK")
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub MemberEntryChecksAndDemoLimit()
+        Dim dir = App.Fresh()
+        For i = 1 To 15
+            AddMember(OrgFile(dir), "M" & Format(i, "00"), "Member " & i, DBNull.Value)
+        Next
+        Dim errs As New List(Of String)
+        Dim msgs As New List(Of String)
+        OnMemForm(Sub(m)
+                      m.AddNew2.PerformClick()
+                      Dim tryOk = Sub(box As TextBox, text As String)
+                                      box.Text = text
+                                      m.OKBut.PerformClick()
+                                      errs.Add(String.Join("", {m.Tm, m.Tn, m.Tc, m.Tpt, m.Tdat, m.Tbth}.Select(Function(b) m.ErrorProvider8.GetError(b))))
+                                  End Sub
+                      m.Ta1.Text = "1 Road"
+                      m.Ts.Text = "TX"
+                      m.Tz.Text = "75001"
+                      m.Tc.Text = "Town"
+                      tryOk(m.Tm, "m01")
+                      tryOk(m.Tm, "M1234567890123456")
+                      tryOk(m.Tm, "M16")
+                      m.Tn.Text = "Sixteen"
+                      tryOk(m.Tc, "")
+                      m.Tpt.Text = "ten"
+                      tryOk(m.Tc, "Town")
+                      m.Tbth.Text = "31/31/2000"
+                      tryOk(m.Tpt, "10")
+                      m.Tdat.Text = "soon"
+                      tryOk(m.Tbth, "")
+                      tryOk(m.Tdat, ShortDate(Today))
+                      m.AddNew2.PerformClick()
+                  End Sub, Ui.Press("OK", msgs))
+        Assert.Equal({"Member number already exsists", "Entry is blank or too long", "Entry is blank or too long",
+                      "Entry is blank or too long", "Entry is not numeric", "Entry is not a date", "Entry is not a date", ""}, errs)
+        Assert.Equal(16, Rows(OrgFile(dir), "SELECT * FROM Members_tbl").Count)
+        Assert.Equal({"Demo Limit Reached"}, msgs)
     End Sub
 End Class
