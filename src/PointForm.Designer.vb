@@ -60,7 +60,6 @@ Partial Class PointForm
         'OkButt
         '
         Me.OkButt.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.OkButt.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.OkButt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.OkButt.ForeColor = System.Drawing.Color.Black
         Me.OkButt.Location = New System.Drawing.Point(601, 502)

@@ -1,0 +1,238 @@
+Imports System.IO
+Imports GARVEBEX
+Imports Microsoft.Win32
+
+<Collection("UI")>
+Public Class OrgSettingsTests
+    Private Const RegKey As String = "SOFTWARE\System Tech\System Data\"
+
+    Private Shared Function Val1(ByVal file As String, ByVal sql As String) As Object
+        Return Rows(file, sql)(0)(0)
+    End Function
+
+    ''' <summary>
+    ''' Types text into a grid cell as the user does. (Mono's grid commits the typed text on
+    ''' EndEdit, but does not move to another cell after an edit, so one cell per dialog.)
+    ''' </summary>
+    Private Shared Sub TypeCell(ByVal g As DataGridView, ByVal row As Integer, ByVal col As Integer, ByVal text As String)
+        g.CurrentCell = g.Rows(row).Cells(col)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.EndEdit()
+    End Sub
+
+    <Fact>
+    Public Sub J24_ConfigurePoints()
+        Dim dir = App.Fresh()
+        Ui.Answer(Later(Of PointForm)(Sub(p)
+                                          TypeCell(p.Grid_Pnt, 1, 3, "2.5")
+                                          p.InterValu2.Text = "1.5"
+                                          p.FillIterate.PerformClick()
+                                          p.OkButt.PerformClick()
+                                      End Sub))
+        Ui.Run(Sub() App.MainForm.PointsMenuItem.PerformClick())
+        Check()
+        Dim r = Rows(OrgFile(dir), "SELECT X2, X3, X4, X20 FROM Points_tbl WHERE Place = 2")(0)
+        Assert.Equal({0.0, 2.5, 4.0, 28.0}, r.ItemArray.Select(Function(v) CDbl(v)))
+    End Sub
+
+    <Fact>
+    Public Sub J25_ConfigurePayout()
+        Dim dir = App.Fresh()
+        Dim err As String = ""
+        Ui.Answer(Later(Of PayOutFrm)(Sub(p)
+                                          p.RB2.Checked = True
+                                          TypeCell(p.Grid_Pay, 0, 1, "50")
+                                          p.FillRow.PerformClick()
+                                          p.MinExh.Text = "four"
+                                          p.OkButt.PerformClick()
+                                          err = p.ErrorProvider7.GetError(p.MinExh)
+                                          p.MinExh.Text = "4"
+                                          p.MinMultiP.Text = "-0.5"
+                                          p.OkButt.PerformClick()
+                                      End Sub))
+        Ui.Run(Sub() App.MainForm.PayoutsMenuItem.PerformClick())
+        Check()
+        Assert.Equal("Must be a numeric value", err)
+        Dim o = Rows(OrgFile(dir), "SELECT IsPrcnt, CutOff, MinMultiP FROM OrgData_tbl")(0)
+        Assert.Equal({True, 4, 0.5}, {CBool(o(0)), CInt(o(1)), CDbl(o(2))})
+        Assert.Equal({True, 4, 0.5}, {pPayisPrcnt, pMinExhV, pMinMultiPv})
+        Dim r = Rows(OrgFile(dir), "SELECT P1, P20 FROM PaySch_tbl WHERE Place = 1")(0)
+        Assert.Equal({50.0, 50.0}, {CDbl(r(0)), CDbl(r(1))})
+    End Sub
+
+    <Fact>
+    Public Sub J26_SaveScheme()
+        Dim dir = App.Fresh()
+        Exec(OrgFile(dir), "UPDATE Points_tbl SET X5 = 7 WHERE Place = 2")
+        Exec(OrgFile(dir), "UPDATE OrgData_tbl SET CutOff = 3")
+        Ui.Answer(Ui.FilePick(dir & "Club.hsas"))
+        Ui.Run(Sub() App.MainForm.SaveSchemeMenuItem.PerformClick())
+        Assert.Equal(7.0, CDbl(Val1(dir & "Club.hsas", "SELECT X5 FROM Points_tbl WHERE Place = 2")))
+        Assert.Equal(20, Rows(dir & "Club.hsas", "SELECT * FROM PaySch_tbl").Count)
+        Assert.Equal(3, CInt(Val1(dir & "Club.hsas", "SELECT CutOff FROM OrgData_tbl")))
+        Assert.Equal("Club", pCurScmName)
+    End Sub
+
+    ''' <summary>A scheme file made from the shipped template, at the given version.</summary>
+    Private Shared Function MakeScheme(ByVal dir As String, ByVal name As String, ByVal ver As Double) As String
+        Dim f = dir & name & ".hsas"
+        File.Copy(dir & "BELTADOR Sch.dat", f)
+        Exec(f, "UPDATE Points_tbl SET X1 = 9 WHERE Place = 1")
+        Exec(f, "UPDATE PaySch_tbl SET P2 = 30 WHERE Place = 1")
+        Exec(f, "UPDATE OrgData_tbl SET CutOff = 5, MinMultiP = 0.25, IsPrcnt = ?, Version = ?", True, ver)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub J27_LoadScheme()
+        Dim dir = App.Fresh()
+        Dim f = MakeScheme(dir, "Spring", 4.2)
+        Ui.Answer(Ui.FilePick(f), Ui.Press("Yes"))
+        Ui.Run(Sub() App.MainForm.LoadSchemeMenuItem.PerformClick())
+        Dim org = OrgFile(dir)
+        Assert.Equal(9.0, CDbl(Val1(org, "SELECT X1 FROM Points_tbl WHERE Place = 1")))
+        Assert.Equal(30.0, CDbl(Val1(org, "SELECT P2 FROM PaySch_tbl WHERE Place = 1")))
+        Dim o = Rows(org, "SELECT CutOff, MinMultiP, IsPrcnt FROM OrgData_tbl")(0)
+        Assert.Equal({5.0, 0.25, 1.0}, {CDbl(o(0)), CDbl(o(1)), CDbl(CBool(o(2)) * -1)})
+        Assert.Contains("CurSchemeName=Spring", File.ReadAllText(dir & "BELTADOR.ini"))
+    End Sub
+
+    <Fact>
+    Public Sub SchemeAndBackupOfAnotherVersionAreRefused()
+        Dim dir = App.Fresh()
+        Dim org = OrgFile(dir)
+        Dim before = File.ReadAllBytes(org)
+        Dim msgs As New List(Of String)
+        Ui.Answer(Ui.FilePick(MakeScheme(dir, "Old", 4.1)), Ui.Press("Yes"), Ui.Press("OK", msgs))
+        Ui.Run(Sub() App.MainForm.LoadSchemeMenuItem.PerformClick())
+        Dim bak = dir & "Old.hsab"
+        File.Copy(org, bak)
+        Exec(bak, "UPDATE OrgData_tbl SET Version = 4.3")
+        AddMember(bak, "A1", "Ann Smith", DBNull.Value)
+        Ui.Answer(Ui.Press("Yes"), Ui.FilePick(bak), Ui.Press("OK", msgs))
+        Ui.Run(Sub() App.MainForm.RestoreFromBackupMenuItem.PerformClick())
+        Assert.Equal({"Scheme file is incorrect version", bak & "  is incorrect version"}, msgs)
+        Assert.Equal(before, File.ReadAllBytes(org))
+    End Sub
+
+    <Fact>
+    Public Sub J57_OrganizationDetailAndLogo()
+        Dim dir = App.Fresh()
+        Dim logo = dir & "logo.bmp"
+        Using b As New Bitmap(4, 4)
+            b.Save(logo, Imaging.ImageFormat.Bmp)
+        End Using
+        Dim err As String = ""
+        Ui.Answer(Later(Of OrgDataBELTADOR)(Sub(o)
+                                                o.OTxtNa.Text = "Valley Riders"
+                                                o.OTxtCt.Text = "Waco"
+                                                o.OTxtMf.Text = "ten"
+                                                o.OKBut.PerformClick()
+                                                err = o.ErrorProvider4.GetError(o.OTxtMf)
+                                                o.OTxtMf.Text = "25.5"
+                                                o.SetLogo.PerformClick()
+                                                o.LogoChkBx.Checked = True
+                                                o.OKBut.PerformClick()
+                                            End Sub), Ui.FilePick(logo))
+        Ui.Run(Sub() App.MainForm.OrgDetailMenuItem.PerformClick())
+        Check()
+        Assert.Equal("Must be a numeric value", err)
+        Dim r = Rows(OrgFile(dir), "SELECT OrgName, OrgCity, OrgMemFee, OrgLogo, UseLogo FROM OrgData_tbl")(0)
+        Assert.Equal({"Valley Riders", "Waco", "25.5", logo, "True"}, {r(0), r(1), CDbl(r(2)).ToString(), r(3), CBool(r(4)).ToString()})
+        Assert.Equal("Valley Riders", pOrgName)
+    End Sub
+
+    <Fact>
+    Public Sub J61_RegisterIsRefusedAndDemoModeStays()
+        Dim dir = App.Fresh()
+        Dim msgs As New List(Of String)
+        For Each nk In {({"Valley Riders Club", "ABCDE-12345-FGHIJ-67890"}), ({"0000000000", "00000000000"}), ({"Unregistered Org", "****-****-****-****-****"})}
+            Ui.Answer(Later(Of RegFrm)(Sub(r)
+                                           r.RegNamBx.Text = nk(0)
+                                           r.RegKeyBx.Text = nk(1)
+                                           r.OKcom.PerformClick()
+                                       End Sub), Ui.Press("OK", msgs))
+            Ui.Run(Sub() App.MainForm.RegisterMenuItem.PerformClick())
+            Check()
+        Next
+        Assert.Equal(Enumerable.Repeat("Invalid Registration Key", 3), msgs)
+        Assert.True(pDemMod)
+        Assert.True(App.MainForm.DemModLbl.Visible)
+        Assert.Equal("Demo org", Val1(OrgFile(dir), "SELECT RegName FROM OrgData_tbl"))
+    End Sub
+
+    <Fact>
+    Public Sub J62_UnregisterReturnsToDemoMode()
+        Dim dir = App.Fresh()
+        ' A PC registered before: the key in the registry and the name in the org file.
+        Dim hadKey = Registry.LocalMachine.OpenSubKey(RegKey) IsNot Nothing
+        Assert.True(P_WriteToReg(RegistryHive.LocalMachine, RegKey, "Data link", "ABCDEFGHIJK", ""))
+        Exec(OrgFile(dir), "UPDATE OrgData_tbl SET RegName = 'Valley Riders'")
+        Dim unRegOn As Boolean
+        Try
+            Ui.Run(Sub()
+                       pDemMod = False
+                       pRegNam = "Valley Riders"
+                       App.MainForm.DemModLbl.Visible = False
+                   End Sub)
+            Ui.Answer(Later(Of RegFrm)(Sub(r)
+                                           unRegOn = r.UnReg.Enabled
+                                           r.UnReg.PerformClick()
+                                       End Sub), Ui.Press("Yes"), Ui.Press("Yes"))
+            Ui.Run(Sub() App.MainForm.RegisterMenuItem.PerformClick())
+            Check()
+            Assert.True(unRegOn)
+            Assert.True(pDemMod)
+            Assert.True(App.MainForm.DemModLbl.Visible)
+            Assert.Equal("Unregistered", pRegNam)
+            Assert.Equal("Demo org", Val1(OrgFile(dir), "SELECT RegName FROM OrgData_tbl"))
+            Assert.Null(Registry.LocalMachine.OpenSubKey(RegKey).GetValue("Data link"))
+        Finally
+            If Not hadKey Then Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\System Tech", False)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J63_CreateMemberBackup()
+        Dim dir = App.Fresh()
+        AddMember(OrgFile(dir), "A1", "Ann Smith", DBNull.Value)
+        Ui.Answer(Ui.FilePick(dir & "Save1.hsab"))
+        Ui.Run(Sub() App.MainForm.CreateBackupMenuItem.PerformClick())
+        Assert.Equal(File.ReadAllBytes(OrgFile(dir)), File.ReadAllBytes(dir & "Save1.hsab"))
+    End Sub
+
+    <Fact>
+    Public Sub J64_RestoreFromBackup()
+        Dim dir = App.Fresh()
+        Dim bak = dir & "Save1.hsab"
+        File.Copy(OrgFile(dir), bak)
+        AddMember(bak, "A1", "Ann Smith", DBNull.Value)
+        Dim msgs As New List(Of String)
+        Ui.Answer(Ui.Press("Yes"), Ui.FilePick(bak), Ui.Press("OK", msgs))
+        Ui.Run(Sub() App.MainForm.RestoreFromBackupMenuItem.PerformClick())
+        Assert.Equal({"You must restart BELTADOR to load changes"}, msgs)
+        Assert.Equal("Ann Smith", Val1(OrgFile(dir), "SELECT MemNam FROM Members_tbl"))
+    End Sub
+
+    <Fact>
+    Public Sub J65_About()
+        App.Fresh()
+        Dim seen As String = ""
+        Ui.Answer(Sub(f)
+                      Dim a = CType(f, About)
+                      seen = a.CurHSAverLbl.Text & "|" & a.RegToVal.Text
+                      a.Xit.PerformClick()
+                  End Sub)
+        Ui.Run(Sub() App.MainForm.AboutBELTADORMenuItem.PerformClick())
+        Assert.Equal("Horse Show Assistant    v." & CStr(4.2) & "    b0|Unregistered", seen)
+    End Sub
+
+    <Fact>
+    Public Sub J66_ManualMissingDoesNothing()
+        Dim dir = App.Fresh()
+        Assert.False(File.Exists(dir & "beltador4man.pdf"))
+        ' Any dialog or exception fails Run.
+        Ui.Run(Sub() App.MainForm.BELTADORManualToolStripMenuItem.PerformClick())
+    End Sub
+End Class
