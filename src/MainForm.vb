@@ -22,7 +22,7 @@ Partial Public Class Main
         End With
         If shoPth <> "" Then
             ' Answering No leaves both files untouched.
-            msg = MsgBox("This will overwrite the current scheme data;  Are you sure ?", MsgBoxStyle.Question + MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "Horse Show Assistant")
+            msg = MsgBox("This will overwrite the current scheme data;  Are you sure ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Horse Show Assistant")
             If msg = MsgBoxResult.Yes Then
                 If shoPth <> "" Then
 

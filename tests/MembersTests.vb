@@ -1,40 +1,11 @@
 Imports GARVEBEX
 
 ''' <summary>
-''' Test helper: reads and writes the program's data files with SQL through its own P_GetOleDBConn.
+''' Test helpers for the member and org jobs (their SQL goes through Exec and Rows of ScoringSteps).
 ''' </summary>
 Friend Module OrgDb
     Function OrgFile(ByVal dir As String) As String
         Return dir & "BELTADOR ns.org"
-    End Function
-
-    Sub Exec(ByVal file As String, ByVal sql As String, ByVal ParamArray vals() As Object)
-        Dim c = P_GetOleDBConn(file, M)
-        Try
-            Dim cmd = c.CreateCommand()
-            cmd.CommandText = sql
-            For Each v In vals
-                Dim p = cmd.CreateParameter()
-                p.Value = v
-                cmd.Parameters.Add(p)
-            Next
-            cmd.ExecuteNonQuery()
-        Finally
-            c.Close()
-        End Try
-    End Sub
-
-    Function Rows(ByVal file As String, ByVal sql As String) As DataRowCollection
-        Dim c = P_GetOleDBConn(file, M)
-        Try
-            Dim cmd = c.CreateCommand()
-            cmd.CommandText = sql
-            Dim t As New DataTable
-            t.Load(cmd.ExecuteReader())
-            Return t.Rows
-        Finally
-            c.Close()
-        End Try
     End Function
 
     ''' <summary>Adds a member (and its horses) to an org file.</summary>
@@ -52,11 +23,11 @@ Friend Module OrgDb
 
     ''' <summary>
     ''' A dialog handler that runs act after the handler has returned (posted to the form), so
-    ''' that the dialogs act opens are answered too. What act throws is kept for Check. Xvfb has no
+    ''' that the dialogs act opens are answered too. What act throws is kept for CheckShown. Xvfb has no
     ''' window manager, so a shown dialog is never activated; the form's Activated handlers (which
     ''' several dialogs need) are raised here as activation would.
     ''' </summary>
-    Function Later(Of T As Form)(ByVal act As Action(Of T)) As Action(Of Form)
+    Function WhenShown(Of T As Form)(ByVal act As Action(Of T)) As Action(Of Form)
         Return Sub(f)
                    f.BeginInvoke(New Action(Sub()
                                                 Try
@@ -72,8 +43,8 @@ Friend Module OrgDb
 
     Private ReadOnly Failed As New List(Of Exception)
 
-    ''' <summary>Rethrows the first failure of a Later handler.</summary>
-    Sub Check()
+    ''' <summary>Rethrows the first failure of a WhenShown handler.</summary>
+    Sub CheckShown()
         If Failed.Count > 0 Then
             Dim ex = Failed(0)
             Failed.Clear()
@@ -86,14 +57,14 @@ End Module
 Public Class MembersTests
     ''' <summary>Opens the membership screen (F4 button) and runs act on it, then Done.</summary>
     Private Shared Sub OnMemForm(ByVal act As Action(Of MemForm), ByVal ParamArray more() As Action(Of Form))
-        Ui.Answer(Later(Of MemForm)(Sub(m)
+        Ui.Answer(WhenShown(Of MemForm)(Sub(m)
                                         act(m)
                                         If Not m.DoneBut.Enabled Then Throw New Exception("Done is disabled")
                                         m.DoneBut.PerformClick()
                                     End Sub))
         Ui.Answer(more)
         Ui.Run(Sub() App.MainForm.MembersButt.PerformClick())
-        Check()
+        CheckShown()
     End Sub
 
     <Fact>
@@ -214,7 +185,7 @@ Public Class MembersTests
         AddMember(OrgFile(dir), "A1", "Ann Smith", DBNull.Value, "Flash")
         Dim msgs As New List(Of String)
         OnMemForm(Sub(m) m.EditH.PerformClick(),
-                  Later(Of EditHorses)(Sub(h)
+                  WhenShown(Of EditHorses)(Sub(h)
                                            h.AddNew3.PerformClick()
                                            h.AddNew3.PerformClick()
                                            h.Grid_H.Rows(1).Selected = True ' Blaze, Flash

@@ -24,14 +24,14 @@ Public Class OrgSettingsTests
     <Fact>
     Public Sub J24_ConfigurePoints()
         Dim dir = App.Fresh()
-        Ui.Answer(Later(Of PointForm)(Sub(p)
+        Ui.Answer(WhenShown(Of PointForm)(Sub(p)
                                           TypeCell(p.Grid_Pnt, 1, 3, "2.5")
                                           p.InterValu2.Text = "1.5"
                                           p.FillIterate.PerformClick()
                                           p.OkButt.PerformClick()
                                       End Sub))
         Ui.Run(Sub() App.MainForm.PointsMenuItem.PerformClick())
-        Check()
+        CheckShown()
         Dim r = Rows(OrgFile(dir), "SELECT X2, X3, X4, X20 FROM Points_tbl WHERE Place = 2")(0)
         Assert.Equal({0.0, 2.5, 4.0, 28.0}, r.ItemArray.Select(Function(v) CDbl(v)))
     End Sub
@@ -40,7 +40,7 @@ Public Class OrgSettingsTests
     Public Sub J25_ConfigurePayout()
         Dim dir = App.Fresh()
         Dim err As String = ""
-        Ui.Answer(Later(Of PayOutFrm)(Sub(p)
+        Ui.Answer(WhenShown(Of PayOutFrm)(Sub(p)
                                           p.RB2.Checked = True
                                           TypeCell(p.Grid_Pay, 0, 1, "50")
                                           p.FillRow.PerformClick()
@@ -52,7 +52,7 @@ Public Class OrgSettingsTests
                                           p.OkButt.PerformClick()
                                       End Sub))
         Ui.Run(Sub() App.MainForm.PayoutsMenuItem.PerformClick())
-        Check()
+        CheckShown()
         Assert.Equal("Must be a numeric value", err)
         Dim o = Rows(OrgFile(dir), "SELECT IsPrcnt, CutOff, MinMultiP FROM OrgData_tbl")(0)
         Assert.Equal({True, 4, 0.5}, {CBool(o(0)), CInt(o(1)), CDbl(o(2))})
@@ -124,7 +124,7 @@ Public Class OrgSettingsTests
             b.Save(logo, Imaging.ImageFormat.Bmp)
         End Using
         Dim err As String = ""
-        Ui.Answer(Later(Of OrgDataBELTADOR)(Sub(o)
+        Ui.Answer(WhenShown(Of OrgDataBELTADOR)(Sub(o)
                                                 o.OTxtNa.Text = "Valley Riders"
                                                 o.OTxtCt.Text = "Waco"
                                                 o.OTxtMf.Text = "ten"
@@ -136,7 +136,7 @@ Public Class OrgSettingsTests
                                                 o.OKBut.PerformClick()
                                             End Sub), Ui.FilePick(logo))
         Ui.Run(Sub() App.MainForm.OrgDetailMenuItem.PerformClick())
-        Check()
+        CheckShown()
         Assert.Equal("Must be a numeric value", err)
         Dim r = Rows(OrgFile(dir), "SELECT OrgName, OrgCity, OrgMemFee, OrgLogo, UseLogo FROM OrgData_tbl")(0)
         Assert.Equal({"Valley Riders", "Waco", "25.5", logo, "True"}, {r(0), r(1), CDbl(r(2)).ToString(), r(3), CBool(r(4)).ToString()})
@@ -148,17 +148,19 @@ Public Class OrgSettingsTests
         Dim dir = App.Fresh()
         Dim msgs As New List(Of String)
         For Each nk In {({"Valley Riders Club", "ABCDE-12345-FGHIJ-67890"}), ({"0000000000", "00000000000"}), ({"Unregistered Org", "****-****-****-****-****"})}
-            Ui.Answer(Later(Of RegFrm)(Sub(r)
+            Ui.Answer(WhenShown(Of RegFrm)(Sub(r)
                                            r.RegNamBx.Text = nk(0)
                                            r.RegKeyBx.Text = nk(1)
                                            r.OKcom.PerformClick()
                                        End Sub), Ui.Press("OK", msgs))
             Ui.Run(Sub() App.MainForm.RegisterMenuItem.PerformClick())
-            Check()
+            CheckShown()
         Next
         Assert.Equal(Enumerable.Repeat("Invalid Registration Key", 3), msgs)
+        Dim shown As Boolean
+        Ui.Run(Sub() shown = App.MainForm.DemModLbl.Visible)
         Assert.True(pDemMod)
-        Assert.True(App.MainForm.DemModLbl.Visible)
+        Assert.True(shown)
         Assert.Equal("Demo org", Val1(OrgFile(dir), "SELECT RegName FROM OrgData_tbl"))
     End Sub
 
@@ -176,15 +178,17 @@ Public Class OrgSettingsTests
                        pRegNam = "Valley Riders"
                        App.MainForm.DemModLbl.Visible = False
                    End Sub)
-            Ui.Answer(Later(Of RegFrm)(Sub(r)
+            Ui.Answer(WhenShown(Of RegFrm)(Sub(r)
                                            unRegOn = r.UnReg.Enabled
                                            r.UnReg.PerformClick()
                                        End Sub), Ui.Press("Yes"), Ui.Press("Yes"))
             Ui.Run(Sub() App.MainForm.RegisterMenuItem.PerformClick())
-            Check()
+            CheckShown()
             Assert.True(unRegOn)
+            Dim shown As Boolean
+            Ui.Run(Sub() shown = App.MainForm.DemModLbl.Visible)
             Assert.True(pDemMod)
-            Assert.True(App.MainForm.DemModLbl.Visible)
+            Assert.True(shown)
             Assert.Equal("Unregistered", pRegNam)
             Assert.Equal("Demo org", Val1(OrgFile(dir), "SELECT RegName FROM OrgData_tbl"))
             Assert.Null(Registry.LocalMachine.OpenSubKey(RegKey).GetValue("Data link"))
@@ -224,7 +228,10 @@ Public Class OrgSettingsTests
                       seen = a.CurHSAverLbl.Text & "|" & a.RegToVal.Text
                       a.Xit.PerformClick()
                   End Sub)
-        Ui.Run(Sub() App.MainForm.AboutBELTADORMenuItem.PerformClick())
+        Ui.Run(Sub()
+                   P_ChkRegVal() ' as at start-up, after the org data
+                   App.MainForm.AboutBELTADORMenuItem.PerformClick()
+               End Sub)
         Assert.Equal("Horse Show Assistant    v." & CStr(4.2) & "    b0|Unregistered", seen)
     End Sub
 
