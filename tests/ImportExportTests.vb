@@ -3,15 +3,17 @@ Imports GARVEBEX
 
 <Collection("UI")>
 Public Class ImportExportTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Settle()
+    End Sub
+
     Private Shared Function Members(ByVal dir As String) As String
         Return String.Join(",", Rows(OrgFile(dir), "SELECT MemNum, MemNam, MemPoints, MemFeeBal, MemBirthday FROM Members_tbl ORDER BY MemNum").Cast(Of DataRow).
                            Select(Function(r) String.Join(":", r.ItemArray)))
     End Function
 
-    Private Shared Function Horses(ByVal dir As String) As String
-        Return String.Join(",", Rows(OrgFile(dir), "SELECT MemNumH, MemHNam FROM Horses_tbl ORDER BY MemNumH, MemHNam").Cast(Of DataRow).
-                           Select(Function(r) r(0) & ":" & r(1)))
-    End Function
 
     ''' <summary>An org file of an earlier version (the shipped template with another version).</summary>
     Private Shared Function OldOrg(ByVal dir As String, ByVal ver As Double) As String
@@ -44,7 +46,7 @@ Public Class ImportExportTests
         Ui.Answer(Ui.FilePick(old), Ui.Press("OK"))
         RunToViewer(Sub() App.MainForm.PrevVerMemImpMenuItem.PerformClick())
         Assert.Equal("A1:Ann Smith:10:15:" & ShortDate(New Date(1990, 5, 6)) & ",B2:Bob Jones:10:15:,C3:Cy Other:10:15:", Members(dir))
-        Assert.Equal("A1:Flash,C3:Echo", Horses(dir))
+        Assert.Equal("A1:Flash,C3:Echo", OrgHorses(dir))
         Dim log = File.ReadAllText(Path.GetDirectoryName(old) & "/Prev import log.txt")
         Assert.Contains("Could not add Member No. 'C3' because," & Environment.NewLine & "Member No. exsists", log)
         Assert.Contains("2 Members added" & Environment.NewLine & "1 Horses added" & Environment.NewLine & "2 Errors", log)
@@ -79,7 +81,7 @@ Public Class ImportExportTests
         RunToViewer(Sub() App.MainForm.CSVMemImpMenuItem.PerformClick())
         Assert.Equal("A1:Ann Smith:12:5:" & bd & ",C3:Cy Young:0:0:", Members(dir))
         Assert.Equal(Today, CDate(Rows(OrgFile(dir), "SELECT MemStartDat FROM Members_tbl WHERE MemNum = 'C3'")(0)(0)).Date)
-        Assert.Equal("A1:Flash", Horses(dir))
+        Assert.Equal("A1:Flash", OrgHorses(dir))
         Dim log = File.ReadAllLines(dir & "CSV import log.txt").Where(Function(l) l.Trim <> "")
         Assert.Equal({"Member import> CSV Row 3 has bad data; not added", "Member import> CSV Row 4 Member No. exsists; not added",
                       "Horse import> CSV Row 3 Matching member not found; not added", "Horse import> CSV Row 4 has bad data; not added",

@@ -17,7 +17,14 @@ Friend Module OrgDb
         Next
     End Sub
 
-    Function ShortDate(ByVal d As Date) As String
+    ''' <summary>The org's horses as "member:horse" in order.</summary>
+    Function OrgHorses(ByVal dir As String) As String
+        Return String.Join(",", Rows(OrgFile(dir), "SELECT MemNumH, MemHNam FROM Horses_tbl ORDER BY MemNumH, MemHNam").Cast(Of DataRow).
+                           Select(Function(r) r(0) & ":" & r(1)))
+    End Function
+
+    Function ShortDate(
+ByVal d As Date) As String
         Return Format(d, "Short Date")
     End Function
 
@@ -51,10 +58,24 @@ Friend Module OrgDb
             Throw New Exception(ex.ToString(), ex)
         End If
     End Sub
+    ''' <summary>
+    ''' Lets the dialog poll tick once with no dialog open. The poll forgets a dialog only when it
+    ''' sees it hidden, and it ticks only while a dialog runs; a dialog form the next test reuses
+    ''' (e.g. Main's SaveFileDialog1) would otherwise stay unanswered. Run after each test.
+    ''' </summary>
+    Sub Settle()
+        Ui.Run(Sub() Threading.Thread.Sleep(120))
+    End Sub
 End Module
 
 <Collection("UI")>
 Public Class MembersTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Settle()
+    End Sub
+
     ''' <summary>Opens the membership screen (F4 button) and runs act on it, then Done.</summary>
     Private Shared Sub OnMemForm(ByVal act As Action(Of MemForm), ByVal ParamArray more() As Action(Of Form))
         Ui.Answer(WhenShown(Of MemForm)(Sub(m)
@@ -123,10 +144,6 @@ Public Class MembersTests
                            Select(Function(r) r(0) & ":" & r(1) & ":" & r(2) & ":" & r(3)))
     End Function
 
-    Private Shared Function Horses(ByVal dir As String) As String
-        Return String.Join(",", Rows(OrgFile(dir), "SELECT MemNumH, MemHNam FROM Horses_tbl ORDER BY MemNumH, MemHNam").Cast(Of DataRow).
-                           Select(Function(r) r(0) & ":" & r(1)))
-    End Function
 
     <Fact>
     Public Sub J20_UpdateMemberMovesItsHorses()
@@ -140,7 +157,7 @@ Public Class MembersTests
                       m.UpdBut.PerformClick()
                   End Sub)
         Assert.Equal("A9:Ann New:12.5:15,B2:Bob Jones:10:15", Members(dir))
-        Assert.Equal("A9:Dash,A9:Flash,B2:Echo", Horses(dir))
+        Assert.Equal("A9:Dash,A9:Flash,B2:Echo", OrgHorses(dir))
     End Sub
 
     <Fact>
@@ -158,7 +175,7 @@ Public Class MembersTests
                   End Sub)
         Assert.False(okBeforeAlt)
         Assert.Equal("B2:Bob Jones:10:15", Members(dir))
-        Assert.Equal("B2:Echo", Horses(dir))
+        Assert.Equal("B2:Echo", OrgHorses(dir))
     End Sub
 
     <Fact>
@@ -193,7 +210,7 @@ Public Class MembersTests
                                            h.DonButt.PerformClick()
                                        End Sub),
                   AnswerInput("Blaze"), AnswerInput("Flash"), Ui.Press("OK", msgs), Ui.Press("Yes", msgs))
-        Assert.Equal("A1:Blaze", Horses(dir))
+        Assert.Equal("A1:Blaze", OrgHorses(dir))
         Assert.StartsWith("Duplicate horse name", msgs(0))
         Assert.StartsWith("Delete horse named Flash from member no. A1", msgs(1))
     End Sub

@@ -4,6 +4,12 @@ Imports Microsoft.Win32
 
 <Collection("UI")>
 Public Class OrgSettingsTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Settle()
+    End Sub
+
     Private Const RegKey As String = "SOFTWARE\System Tech\System Data\"
 
     Private Shared Function Val1(ByVal file As String, ByVal sql As String) As Object
