@@ -62,6 +62,8 @@ Friend Module Ui
     End Sub
 
     Private Sub OnPoll(ByVal sender As Object, ByVal e As EventArgs)
+        ' A dialog component (e.g. Main's SaveFileDialog1) reuses its form, so a closed one is new again.
+        Seen.RemoveAll(Function(s) Not s.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal AndAlso f.Visible AndAlso Not Seen.Contains(f) Then
                 Seen.Add(f)

@@ -1,0 +1,240 @@
+Imports GARVEBEX
+
+''' <summary>Helpers for the show, entry and class tests: the user's steps on the program's windows.</summary>
+Friend Module EntrySteps
+    ''' <summary>
+    ''' A key typed into a control. SendKeys reaches no window under Xvfb (no window manager makes
+    ''' one active), so the control's own key events are raised as a typed key raises them.
+    ''' </summary>
+    Sub TypeKey(ByVal box As Control, ByVal ch As Char)
+        box.Focus()
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ch)})
+        Application.DoEvents()
+    End Sub
+
+    Sub KeyDown(ByVal c As Control, ByVal key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
+    End Sub
+
+    ''' <summary>Add (toolbar), exhibitor number and Enter, fill the boxes, OK.</summary>
+    Sub AddEntry(ByVal exh As String, ByVal horse As String, ByVal name As String, ByVal cls As String, Optional ByVal member As String = "", Optional ByVal state As String = "OH")
+        StartAdd(exh)
+        With App.MainForm
+            .Txt2.Text = horse
+            .Txt3.Text = name
+            .Txt5.Text = cls
+            .Txt6.Text = member
+            .Txt8.Text = name
+            If state IsNot Nothing Then .Txt9.Text = state
+            .OKBut.PerformClick()
+        End With
+    End Sub
+
+    Sub StartAdd(ByVal exh As String)
+        App.MainForm.AddButt.PerformClick()
+        App.MainForm.Txt1.Text = exh
+        TypeKey(App.MainForm.Txt1, ChrW(13))
+    End Sub
+
+    ''' <summary>Types text into a grid cell and leaves it, so the grid's checks run.</summary>
+    Sub EditCell(ByVal g As DataGridView, ByVal row As Integer, ByVal col As String, ByVal text As String)
+        g.CurrentCell = g.Rows(row).Cells(col)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.EndEdit()
+    End Sub
+
+    ''' <summary>The rows of a table or query of the open show file.</summary>
+    Function ShowRows(ByVal sql As String) As DataRowCollection
+        Dim t As New DataTable
+        Using cn As Common.DbConnection = P_GetOleDBConn(pCurShowName, M), cmd = cn.CreateCommand()
+            cmd.CommandText = sql
+            t.Load(cmd.ExecuteReader())
+        End Using
+        Return t.Rows
+    End Function
+
+    ''' <summary>Changes the open show file behind the program's back (test set-up).</summary>
+    Sub ShowExec(ByVal sql As String)
+        Using cn As Common.DbConnection = P_GetOleDBConn(pCurShowName, M), cmd = cn.CreateCommand()
+            cmd.CommandText = sql
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>Closes and reopens the show through File > Open, so set-up changes are read.</summary>
+    Sub Reopen(ByVal show As String)
+        Ui.Answer(Ui.FilePick(show))
+        Ui.Run(Sub()
+                   App.MainForm.CloseMenuItem.PerformClick()
+                   App.MainForm.OpenMenuItem.PerformClick()
+               End Sub)
+    End Sub
+End Module
+
+<Collection("UI")>
+Public Class ShowAndEntriesTests
+    Private Shared Function Text(ByVal c As Func(Of Main, String)) As String
+        Dim s As String = Nothing
+        Ui.Run(Sub() s = c(App.MainForm))
+        Return s
+    End Function
+
+    <Fact>
+    Public Sub AddEntry()
+        App.NewShow(App.Fresh())
+        Ui.Run(Sub() EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "12"))
+        Dim r = EntrySteps.ShowRows("SELECT * FROM Entries_tbl")
+        Assert.Equal(1, r.Count)
+        Assert.Equal("Dobbin", r(0)("HorseName"))
+        Assert.Equal("Ann Lee", r(0)("ShowExhNam"))
+        Assert.Equal(12, CInt(r(0)("ClassNo")))
+        Assert.Equal("Exh. 101  (Dobbin) was added to class 12", Text(Function(m) m.LastActionNote.Text))
+        Assert.Equal("1", Text(Function(m) m.RecCnt.Text))
+    End Sub
+
+    <Fact>
+    Public Sub EntryChecksRefuseBadEntries()
+        App.NewShow(App.Fresh())
+        EntrySteps.ShowExec("UPDATE Class_tbl SET ClassEnded = 1 WHERE ClassNo = 20")
+        Dim errs As New List(Of String)
+        Ui.Run(Sub()
+                   Dim m = App.MainForm
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "12")
+                   EntrySteps.StartAdd("101")
+                   m.Txt3.Text = "Ann Lee" : m.Txt8.Text = "Ann Lee" : m.Txt9.Text = "OH"
+                   m.OKBut.PerformClick()                      ' no horse
+                   errs.Add(m.ErrorProvider1.GetError(m.Txt2))
+                   m.Txt2.Text = "Dobbin"
+                   For Each cls In {"", "x", "151", "0", "12", "20"}
+                       m.Txt5.Text = cls
+                       m.OKBut.PerformClick()
+                       errs.Add(m.ErrorProvider1.GetError(m.Txt5))
+                   Next
+                   m.Txt5.Text = "13" : m.Txt6.Text = "M-404"  ' no such member
+                   m.OKBut.PerformClick()
+                   errs.Add(m.ErrorProvider1.GetError(m.Txt6))
+                   m.Txt6.Text = "" : m.Txt9.Text = ""
+                   m.OKBut.PerformClick()
+                   errs.Add(m.ErrorProvider1.GetError(m.Txt9))
+                   m.CanBut.PerformClick()
+               End Sub)
+        Assert.Equal({"Blank entry or too long", "Blank entry", "Must be a numeric value", "Class number out of range",
+                      "Class number out of range", "Exhibitor already in this class", "Class has ended, can't change",
+                      "Member number not found", "Blank entry or too long"}, errs)
+        Assert.Equal(1, EntrySteps.ShowRows("SELECT * FROM Entries_tbl").Count)
+    End Sub
+
+    <Fact>
+    Public Sub DemoModeStopsAddingAfterSixteenRecords()
+        Dim show = App.NewShow(App.Fresh())
+        For i = 1 To 15
+            EntrySteps.ShowExec("INSERT INTO Entries_tbl (ShowExhNo, ShowExhNam, ClassNo, HorseName, OwnerName, OwnerState) VALUES ('" & i & "', 'N', 1, 'H', 'N', 'OH')")
+        Next
+        EntrySteps.Reopen(show)
+        Dim seen As New List(Of String)
+        Ui.Answer(Ui.Press("OK", seen))
+        Ui.Run(Sub()
+                   EntrySteps.AddEntry("16", "H", "N", "1")     ' the 16th record is still allowed
+                   App.MainForm.AddButt.PerformClick()
+                   Assert.False(pDoingAddNew)
+               End Sub)
+        Assert.Equal({"Demo Limit Reached"}, seen)
+        Assert.Equal(16, EntrySteps.ShowRows("SELECT * FROM Entries_tbl").Count)
+    End Sub
+
+    <Fact>
+    Public Sub EditEntry()
+        App.NewShow(App.Fresh())
+        Ui.Run(Sub()
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "12")
+                   App.MainForm.Txt2.Text = "Trigger"
+                   App.MainForm.Txt5.Text = "14"
+                   App.MainForm.UpdBut.PerformClick()
+               End Sub)
+        Dim r = EntrySteps.ShowRows("SELECT HorseName, ClassNo FROM Entries_tbl")
+        Assert.Equal(1, r.Count)
+        Assert.Equal("Trigger", r(0)("HorseName"))
+        Assert.Equal(14, CInt(r(0)("ClassNo")))
+        Assert.Equal("Entry for exhibitor No. 101  (Ann Lee)  in class 14 was updated", Text(Function(m) m.LastActionNote.Text))
+    End Sub
+
+    <Fact>
+    Public Sub EditChecksRefuseMovesIntoTakenOrOutOfEndedClasses()
+        App.NewShow(App.Fresh())
+        Dim errs As New List(Of String)
+        Ui.Run(Sub()
+                   Dim m = App.MainForm
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "12")
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "13")
+                   m.Txt5.Text = "12"                           ' the entry shown is class 13
+                   m.UpdBut.PerformClick()
+                   errs.Add(m.ErrorProvider1.GetError(m.Txt5))
+                   m.CanBut.PerformClick()
+                   EntrySteps.ShowExec("UPDATE Class_tbl SET ClassEnded = 1 WHERE ClassNo = 13")
+                   m.Txt5.Text = "14"
+                   m.UpdBut.PerformClick()
+                   errs.Add(m.ErrorProvider1.GetError(m.Txt5))
+                   m.CanBut.PerformClick()
+               End Sub)
+        Assert.Equal({"Exhibitor already in this class", "Old class has ended, can't change"}, errs)
+        Dim r = EntrySteps.ShowRows("SELECT ClassNo FROM Entries_tbl ORDER BY ClassNo")
+        Assert.Equal({12, 13}, r.Cast(Of DataRow).Select(Function(x) CInt(x(0))))
+    End Sub
+
+    <Fact>
+    Public Sub CancelAddAndEdit()
+        App.NewShow(App.Fresh())
+        Ui.Run(Sub()
+                   Dim m = App.MainForm
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "12")
+                   EntrySteps.StartAdd("102")
+                   m.Txt2.Text = "Flash"
+                   m.CanBut.PerformClick()
+                   Assert.False(pDoingAddNew)
+                   Assert.Equal("101", m.Txt1.Text)
+                   m.Txt2.Text = "Trigger"
+                   m.CanBut.PerformClick()
+                   Assert.Equal("Dobbin", m.Txt2.Text)
+                   Assert.True(m.AddButt.Enabled)
+               End Sub)
+        Dim r = EntrySteps.ShowRows("SELECT HorseName FROM Entries_tbl")
+        Assert.Equal(1, r.Count)
+        Assert.Equal("Dobbin", r(0)(0))
+    End Sub
+
+    ''' <summary>The delete dialog's answer: optionally "all entries", ALT (which enables OK), OK.</summary>
+    Private Shared Function DeleteAnswer(ByVal all As Boolean) As Action(Of Form)
+        Return Sub(f)
+                   Dim d = CType(f, DelExh)
+                   d.ReprtChk.Checked = False
+                   If all Then d.Option2.Checked = True
+                   EntrySteps.KeyDown(d, Keys.Menu)
+                   d.OKcom.PerformClick()
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub DeleteOneEntryThenAllOfExhibitor()
+        App.NewShow(App.Fresh())
+        Dim notes As New List(Of String)
+        Ui.Answer(DeleteAnswer(False), DeleteAnswer(True))
+        Ui.Run(Sub()
+                   Dim m = App.MainForm
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "3")
+                   EntrySteps.AddEntry("102", "Flash", "Bo Day", "3")
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "4")
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "5")
+                   m.DeleteButt.PerformClick()                  ' exhibitor 101, class 5 on screen
+                   notes.Add(m.LastActionNote.Text)
+                   m.DeleteButt.PerformClick()
+                   notes.Add(m.LastActionNote.Text)
+               End Sub)
+        Assert.Equal("Deleted 1 entry(s) for exhibitor 101", notes(0))
+        Assert.Equal("Deleted 2 entry(s) for exhibitor 101", notes(1))
+        Dim r = EntrySteps.ShowRows("SELECT ShowExhNo FROM Entries_tbl")
+        Assert.Equal({"102"}, r.Cast(Of DataRow).Select(Function(x) CStr(x(0))))
+        Dim c = EntrySteps.ShowRows("SELECT CanExhNo, CanClassNo, CanNew FROM CanClass_tbl ORDER BY CanClassNo")
+        Assert.Equal({"3 True", "4 True", "5 False"}, c.Cast(Of DataRow).Select(Function(x) x(1) & " " & CBool(x(2))))
+    End Sub
+End Class
