@@ -12,6 +12,10 @@ Friend Module EntrySteps
         Application.DoEvents()
     End Sub
 
+    Sub ClickOn(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     Sub KeyDown(ByVal c As Control, ByVal key As Keys)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
     End Sub
@@ -201,6 +205,170 @@ Public Class ShowAndEntriesTests
         Dim r = EntrySteps.ShowRows("SELECT HorseName FROM Entries_tbl")
         Assert.Equal(1, r.Count)
         Assert.Equal("Dobbin", r(0)(0))
+    End Sub
+
+
+    <Fact>
+    Public Sub EditShowInformation()
+        App.NewShow(App.Fresh())
+        Ui.Answer(Sub(f)
+                      Dim d = CType(f, ShoDataBELTADOR)
+                      d.ShoTxNam.Text = "Spring Show" : d.ShoTxCty.Text = "Dayton" : d.ShoTxSta.Text = "OH"
+                      d.ShoTxDat.Text = "5/17/2024" : d.ShoTxClss.Text = "40"
+                      d.OK_Button.PerformClick()
+                  End Sub)
+        Ui.Run(Sub() App.MainForm.ShowInfoMenuItem.PerformClick())
+        Dim r = EntrySteps.ShowRows("SELECT * FROM ShowData_tbl")(0)
+        Assert.Equal({"Spring Show", "Dayton", "OH", "40"}, {r("ShoName"), r("ShoCity"), r("ShoState"), CStr(r("TotClassUsed"))})
+        Assert.Equal(#5/17/2024#, CDate(r("DateOfEvent")))
+        Assert.Equal("Spring Show", Text(Function(m) m.ShoNam.Text))
+        Assert.Equal("40", Text(Function(m) m.TotClsUsd.Text))
+    End Sub
+
+    <Fact>
+    Public Sub ShowInformationChecks()
+        App.NewShow(App.Fresh())
+        Dim errs As New List(Of String)
+        Ui.Answer(Sub(f)
+                      Dim d = CType(f, ShoDataBELTADOR)
+                      d.ShoTxDat.Text = "5/40/2024"
+                      d.OK_Button.PerformClick()
+                      errs.Add(d.ErrorProvider2.GetError(d.ShoTxDat))
+                      d.ShoTxDat.Text = "5/17/2024"
+                      For Each n In {"x", "151", "11"}
+                          d.ShoTxClss.Text = n
+                          d.OK_Button.PerformClick()
+                          errs.Add(d.ErrorProvider2.GetError(d.ShoTxClss))
+                      Next
+                      errs.Add(CStr(d.Visible))
+                      d.Cancel_Button.PerformClick()
+                  End Sub)
+        Ui.Run(Sub()
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "12")
+                   App.MainForm.ShowInfoMenuItem.PerformClick()
+               End Sub)
+        Assert.Equal({"Value does not qualify as a date", "Must be a numeric value", "Class number out of range",
+                      "Exhibitors exsist in higher classes", "True"}, errs)
+        Assert.Equal(150, CInt(EntrySteps.ShowRows("SELECT TotClassUsed FROM ShowData_tbl")(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub ShowStatisticsAndClassCounts()
+        App.NewShow(App.Fresh())
+        EntrySteps.ShowExec("UPDATE Class_tbl SET ClassEnded = 1 WHERE ClassNo = 5")
+        EntrySteps.ShowExec("UPDATE Class_tbl SET ClassName = 'Halter & Showmanship' WHERE ClassNo = 27")
+        Ui.Run(Sub()
+                   Dim m = App.MainForm
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "1")
+                   EntrySteps.AddEntry("102", "Flash", "Bo Day", "1")
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "27")
+                   Assert.Equal({"3", "2", "149", "1", "148", "0.02"}, {m.TotEn.Text, m.TotHor.Text, m.OpnClsses.Text, m.ClsdClsses.Text, m.MTclsses.Text, m.AveCls.Text})
+                   Assert.Equal(2, CInt(m.L_1.Items(0)))
+                   Assert.Equal(1, CInt(m.L_2.Items(1)))
+                   Assert.Equal(0, CInt(m.L_1.Items(1)))
+                   m.SSTab1.SelectedIndex = 2
+                   Assert.Equal("Halter && Showmanship", m.CDbx.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BrowseAnExhibitorsEntries()
+        App.NewShow(App.Fresh())
+        Ui.Run(Sub()
+                   Dim m = App.MainForm
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "3")
+                   EntrySteps.AddEntry("102", "Flash", "Bo Day", "4")
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "7")
+                   m.SSTab1.SelectedIndex = 1
+                   Dim shown = m.Grid_E.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("ShowExhNo").Value & "/" & r.Cells("ClassNo").Value).ToArray()
+                   ' Leave the tab: under Mono each paint of Grid_E re-selects its row, which paints again.
+                   m.SSTab1.SelectedIndex = 0
+                   Assert.Equal({"101", "2"}, {m.ExhNo.Text, m.ExhRecCnt.Text})
+                   Assert.Equal({"101/3", "101/7"}, shown)
+               End Sub)
+    End Sub
+
+
+    <Fact>
+    Public Sub SearchEntries()
+        App.NewShow(App.Fresh())
+        Dim stayedOpen As Boolean
+        Ui.Answer(Sub(f)
+                      Dim d = CType(f, SearchDlg)
+                      d.SrchTxt.Text = "dob"
+                      EntrySteps.ClickOn(d.ClasChk)               ' a class search needs a number
+                      d.OKcom.PerformClick()
+                      stayedOpen = d.Visible
+                      EntrySteps.ClickOn(d.HorNamChk) : EntrySteps.ClickOn(d.ExhNumChk) : EntrySteps.ClickOn(d.ClasChk)
+                      d.OKcom.PerformClick()
+                  End Sub)
+        Dim found As New List(Of String)
+        Ui.Run(Sub()
+                   Dim m = App.MainForm
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "3")
+                   EntrySteps.AddEntry("102", "Flash", "Bo Day", "4")
+                   EntrySteps.AddEntry("103", "Big Dobby", "Cy Ott", "4")
+                   m.SearchButt.PerformClick()
+                   Assert.Equal({"2", "dob", "3"}, {m.SrchRecCnt.Text, m.SrxhWrd.Text, CStr(m.SSTab1.SelectedIndex)})
+                   For Each r As DataRowView In pSrch_dv
+                       found.Add(CStr(r("ShowExhNo")))
+                   Next
+               End Sub)
+        Assert.True(stayedOpen)
+        Assert.Equal({"101", "103"}, found)
+    End Sub
+
+    <Fact>
+    Public Sub NumericExhibitorSort()
+        Dim show = App.NewShow(App.Fresh())
+        For Each n In {"100", "9", "10"}
+            EntrySteps.ShowExec("INSERT INTO Entries_tbl (ShowExhNo, ShowExhNam, ClassNo, HorseName, OwnerName, OwnerState) VALUES ('" & n & "', 'N', 1, 'H', 'N', 'OH')")
+        Next
+        EntrySteps.Reopen(show)
+        Dim orders As New List(Of String)
+        Dim search As Action(Of Form) = Sub(f)
+                                            CType(f, SearchDlg).SrchTxt.Text = ""
+                                            CType(f, SearchDlg).OKcom.PerformClick()
+                                        End Sub
+        Ui.Answer(search, search)
+        Ui.Run(Sub()
+                   Dim m = App.MainForm
+                   For i = 1 To 2
+                       m.NumSortMenuItem.PerformClick()
+                       m.SearchButt.PerformClick()
+                       orders.Add(pExhNumSort & ": " & String.Join(" ", pSrch_dv.Cast(Of DataRowView).Select(Function(r) r("ShowExhNo"))))
+                   Next
+               End Sub)
+        Assert.Equal({"True: 9 10 100", "False: 10 100 9"}, orders)
+    End Sub
+
+    <Fact>
+    Public Sub DefaultOwnerState()
+        App.NewShow(App.Fresh())
+        Ui.Answer(Sub(f)
+                      Ui.AllControls(f).OfType(Of TextBox).First().Text = "Texas"
+                      Ui.Click(f, "OK")
+                  End Sub)
+        Ui.Run(Sub()
+                   App.MainForm.StateDef.PerformClick()
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "3", state:=Nothing)
+               End Sub)
+        Assert.Equal("Texas", pStatDef)
+        Assert.Equal("Texas", EntrySteps.ShowRows("SELECT OwnerState FROM Entries_tbl")(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub TimeEntryFormat()
+        App.Fresh()
+        Dim got As New List(Of String)
+        Ui.Run(Sub()
+                   Dim m = App.MainForm
+                   m.SecHundrethMenuItem.PerformClick()
+                   got.Add(m.SecHundrethMenuItem.Checked & " " & m.MinSecHundrethMenuItem.Checked & " " & P_FormatTimeIn("65.25"))
+                   m.MinSecHundrethMenuItem.PerformClick()
+                   got.Add(m.SecHundrethMenuItem.Checked & " " & m.MinSecHundrethMenuItem.Checked & " " & P_FormatTimeIn("1.05"))
+               End Sub)
+        Assert.Equal({"True False 00:01:05.250", "False True 00:01:05.000"}, got)
     End Sub
 
     ''' <summary>The delete dialog's answer: optionally "all entries", ALT (which enables OK), OK.</summary>
