@@ -12,6 +12,11 @@ Friend Module EntrySteps
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Raises a dialog's Activated, which Xvfb without a window manager does not.</summary>
+    Sub Activated(ByVal f As Form)
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
+    End Sub
+
     Sub ClickOn(ByVal c As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
@@ -40,12 +45,13 @@ Friend Module EntrySteps
         TypeKey(App.MainForm.Txt1, ChrW(13))
     End Sub
 
-    ''' <summary>Types text into a grid cell and leaves it, so the grid's checks run.</summary>
+    ''' <summary>Types text into a grid cell and presses Enter (ends the edit, moves a row down).</summary>
     Sub EditCell(ByVal g As DataGridView, ByVal row As Integer, ByVal col As String, ByVal text As String)
         g.CurrentCell = g.Rows(row).Cells(col)
         g.BeginEdit(True)
         g.EditingControl.Text = text
         g.EndEdit()
+        g.CurrentCell = g.Rows(row + 1).Cells(col)
     End Sub
 
     ''' <summary>The rows of a table or query of the open show file.</summary>
@@ -295,6 +301,7 @@ Public Class ShowAndEntriesTests
         Dim stayedOpen As Boolean
         Ui.Answer(Sub(f)
                       Dim d = CType(f, SearchDlg)
+                      EntrySteps.Activated(d)
                       d.SrchTxt.Text = "dob"
                       EntrySteps.ClickOn(d.ClasChk)               ' a class search needs a number
                       d.OKcom.PerformClick()
@@ -327,6 +334,7 @@ Public Class ShowAndEntriesTests
         EntrySteps.Reopen(show)
         Dim orders As New List(Of String)
         Dim search As Action(Of Form) = Sub(f)
+                                            EntrySteps.Activated(f)
                                             CType(f, SearchDlg).SrchTxt.Text = ""
                                             CType(f, SearchDlg).OKcom.PerformClick()
                                         End Sub
