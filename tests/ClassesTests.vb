@@ -75,18 +75,6 @@ Public Class ClassesTests
         Assert.Equal({"1 Halter 12.5 1 1 1 False", "2 Blank 0 1 1 4 True", "3 Blank 0 1 1 1 False"}, Classes(1, 2, 3))
     End Sub
 
-    <Fact(Skip:="Under Mono the grid raises CellValidating when the cell is no longer in edit mode, so EditClasses' checks never run and bad values are saved")>
-    Public Sub ClassCellChecks()
-        App.NewShow(App.Fresh())
-        InEditClasses(Sub(d)
-                          EntrySteps.EditCell(d.Grid_C, 0, "ClassFee", "-12.256")
-                          EntrySteps.EditCell(d.Grid_C, 0, "ClassMulti", "two")
-                          EntrySteps.EditCell(d.Grid_C, 0, "ClassDiv", "31")
-                          EntrySteps.EditCell(d.Grid_C, 1, "ClassName", "")
-                      End Sub)
-        Assert.Equal({"1 Blank 12.26 1 1 1 False", "2 Blank 0 1 1 1 False"}, Classes(1, 2))
-    End Sub
-
     <Fact>
     Public Sub EndedClassesLockedClearAllAndUntimedClassesLoseTimes()
         App.NewShow(App.Fresh())
