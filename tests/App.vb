@@ -32,6 +32,9 @@ Friend Module App
                        ' ends with a separator and the test host does not.
                        Dim setup = CType(GetType(AppDomain).GetProperty("SetupInformationNoCopy", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(AppDomain.CurrentDomain), AppDomainSetup)
                        setup.ApplicationBase = Templates
+                       ' Mono's file dialog reopens the folder it last used, and stops on a message
+                       ' of its own when that folder is gone; start the test run without that memory.
+                       File.Delete(Path.Combine(Environment.GetEnvironmentVariable("HOME"), ".mono", "mwf_config"))
                        MainForm.Show()
                        Started = True
                    End If
