@@ -28,12 +28,12 @@ Partial Public Class ImportClass
 
     Private Sub OKBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKBut.Click
         pICancel = False
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub CanBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CanBut.Click
         pICancel = True
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Function GetXLInName()

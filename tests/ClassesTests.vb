@@ -46,11 +46,11 @@ Public Class ClassesTests
     ''' <summary>Import in Edit Classes: pick the file, its first sheet, OK, confirm Yes.</summary>
     Private Shared Sub Import(ByVal xls As String)
         ' ImportClass is shown (and so found first) while its Load still waits on the file
-        ' dialog: answer that, then pick the sheet once Load has listed the sheets.
+        ' dialog: the file dialog is answered next, then the sheet is picked once Load has
+        ' listed the sheets.
         InEditClasses(Sub(d) d.ImportBut.PerformClick(),
                       Sub(f)
                           Dim ic = CType(f, ImportClass)
-                          Ui.FilePick(xls)(Application.OpenForms.Cast(Of Form).Last(Function(o) o.Modal AndAlso o.Visible))
                           Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
                           AddHandler t.Tick, Sub()
                                                  If ic.SheetsList.Items.Count = 0 Then Return
@@ -60,6 +60,7 @@ Public Class ClassesTests
                                              End Sub
                           t.Start()
                       End Sub,
+                      Ui.FilePick(xls),
                       Ui.Press("Yes"))
     End Sub
 
@@ -92,7 +93,7 @@ Public Class ClassesTests
         Assert.Equal({"1 Blank 0 1 1 1 False", "3 Blank 20 1 1 1 False", "5 Blank 0 1 1 1 False"}, Classes(1, 3, 5))
     End Sub
 
-    <Fact(Skip:="Hangs under Mono/Xvfb: ImportClass opens its file dialog from Load, inside Edit Classes; not yet driven to the end")>
+    <Fact>
     Public Sub ImportClassesFromExcel()
         Dim dir = App.Fresh()
         App.NewShow(dir)
@@ -100,11 +101,14 @@ Public Class ClassesTests
         Assert.Equal({"1 Halter 10 2 1.5 3 True", "2 Trail 15 1 1 2 False", "3 - - - Blank - - - 0 1 1 1 False"}, Classes(1, 2, 3))
     End Sub
 
-    <Fact(Skip:="Hangs under Mono/Xvfb: ImportClass opens its file dialog from Load, inside Edit Classes; not yet driven to the end")>
+    <Fact>
     Public Sub ImportChecksValuesAndKeepsEndedClassesFees()
         Dim dir = App.Fresh()
         App.NewShow(dir)
         EntrySteps.ShowExec("UPDATE Class_tbl SET ClassEnded = 1, ClassFee = 20 WHERE ClassNo = 2")
+        ' No file chosen cancels the import: no "Replace all" question, nothing written.
+        InEditClasses(Sub(d) d.ImportBut.PerformClick(), Sub(f) Return, Sub(f) Ui.Click(f, "Cancel"))
+        Assert.Equal({"1 Blank 0 1 1 1 False", "2 Blank 20 1 1 1 False"}, Classes(1, 2))
         Import(Workbook(dir, {"Halter", -5, 0, "x", 45, "N"}, {"Trail", 15, 3, 3, 2, "Y"}, {"", 1.234, 2, 2, 0}))
         Assert.Equal({"1 Halter 0 1 1 1 False", "2 Trail 20 1 1 2 False", "3 - - - Blank - - - 1.23 2 2 1 False"}, Classes(1, 2, 3))
     End Sub
