@@ -28,6 +28,36 @@ Public Class ShowFileTests
     End Sub
 
     <Fact>
+    Public Sub RecentFilesReopensTheShow()
+        Dim show = App.NewShow(App.Fresh())
+        Ui.Run(Sub()
+                   Dim m = App.MainForm
+                   m.CloseMenuItem.PerformClick()
+                   Dim recent = m.RecentFilesMenuItem.DropDownItems(0)
+                   Assert.Equal("&1 Test", recent.Text)
+                   recent.PerformClick()
+                   Assert.Equal(show, pCurShowName)
+                   Assert.Equal(" Horse Show Assistant  ->  Test.beltador", m.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpenClassLogHandsTheChosenLogToTheViewer()
+        Dim dir = App.Fresh()
+        IO.Directory.CreateDirectory(dir & "BELTADOR Class Log")
+        Dim log = IO.Path.Combine(dir & "BELTADOR Class Log", "Class 1.txt")
+        IO.File.WriteAllText(log, "Class 1")
+        Dim seen As New List(Of String)
+        Ui.Answer(Ui.FilePick(log), Ui.Press("OK", seen))
+        Ui.Run(Sub()
+                   App.MainForm.OpenLogFileMenuItem.PerformClick()
+                   Assert.Equal(dir & "BELTADOR Class Log\", App.MainForm.OpenFileDialog1.InitialDirectory)
+               End Sub)
+        ' Mono opens no document through Process.Start; the program reports that and goes on.
+        Assert.Equal({"Open show log file failed;  Access denied"}, seen)
+    End Sub
+
+    <Fact>
     Public Sub CloseShow()
         Dim show = App.NewShow(App.Fresh())
         Ui.Run(Sub()
