@@ -1,6 +1,7 @@
 Imports System.IO
 Imports GARVEBEX
 Imports Microsoft.Win32
+Imports System.Runtime.InteropServices
 
 <Collection("UI")>
 Public Class OrgSettingsTests
@@ -147,6 +148,72 @@ Public Class OrgSettingsTests
         Dim r = Rows(OrgFile(dir), "SELECT OrgName, OrgCity, OrgMemFee, OrgLogo, UseLogo FROM OrgData_tbl")(0)
         Assert.Equal({"Valley Riders", "Waco", "25.5", logo, "True"}, {r(0), r(1), CDbl(r(2)).ToString(), r(3), CBool(r(4)).ToString()})
         Assert.Equal("Valley Riders", pOrgName)
+    End Sub
+
+    <DllImport("libX11")> Private Shared Function XOpenDisplay(ByVal name As IntPtr) As IntPtr
+    End Function
+    <DllImport("libX11")> Private Shared Function XDefaultRootWindow(ByVal d As IntPtr) As IntPtr
+    End Function
+    <DllImport("libX11")> Private Shared Function XQueryTree(ByVal d As IntPtr, ByVal w As IntPtr, ByRef root As IntPtr, ByRef parent As IntPtr, ByRef kids As IntPtr, ByRef n As Integer) As Integer
+    End Function
+    <DllImport("libX11")> Private Shared Function XFetchName(ByVal d As IntPtr, ByVal w As IntPtr, ByRef name As IntPtr) As Integer
+    End Function
+    <DllImport("libX11")> Private Shared Function XInternAtom(ByVal d As IntPtr, ByVal name As String, ByVal onlyIfExists As Boolean) As IntPtr
+    End Function
+    <DllImport("libX11")> Private Shared Function XSendEvent(ByVal d As IntPtr, ByVal w As IntPtr, ByVal propagate As Boolean, ByVal mask As IntPtr, ByVal ev() As Long) As Integer
+    End Function
+    <DllImport("libX11")> Private Shared Function XFlush(ByVal d As IntPtr) As Integer
+    End Function
+    <DllImport("libX11")> Private Shared Function XCloseDisplay(ByVal d As IntPtr) As Integer
+    End Function
+
+    ''' <summary>The top-level X windows titled "Horse Show Assistant".</summary>
+    Private Shared Function MainWindows(ByVal d As IntPtr) As List(Of IntPtr)
+        Dim root, parent, kids, name As IntPtr, n As Integer
+        XQueryTree(d, XDefaultRootWindow(d), root, parent, kids, n)
+        Dim l As New List(Of IntPtr)
+        For i = 0 To n - 1
+            Dim w = Marshal.ReadIntPtr(kids, i * IntPtr.Size)
+            If XFetchName(d, w, name) <> 0 AndAlso Marshal.PtrToStringAnsi(name).Trim() = "Horse Show Assistant" Then l.Add(w)
+        Next
+        Return l
+    End Function
+
+    <Fact>
+    Public Sub J60_PreferencesAreKeptFromRunToRun()
+        ' Main saves the preferences while closing and then ends the process, so a copy of the
+        ' program runs here and is closed as a window manager closes a window.
+        Dim dir = Path.Combine(Path.GetTempPath(), "garvebex-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        For Each f In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory)
+            File.Copy(f, Path.Combine(dir, Path.GetFileName(f)))
+        Next
+        Dim prefs = {"ScorSkipPP=True", "ScorCopies= 3", "DefaultState=TX", "ShadeRows=True", "MOSCalLimit=7", "JudgeRotate=True", "TimeFormat=True"}
+        File.WriteAllLines(Path.Combine(dir, "BELTADOR.ini"), {"[Settings]"}.Concat(prefs))
+        Dim d = XOpenDisplay(IntPtr.Zero)
+        Dim others = MainWindows(d)
+        Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(dir, "GARVEBEX.exe") & """") With {.UseShellExecute = False}
+        psi.EnvironmentVariables("TMPDIR") = dir
+        Using p = Process.Start(psi)
+            Dim main = IntPtr.Zero
+            For i = 1 To 300
+                If p.WaitForExit(200) Then Exit For
+                main = MainWindows(d).Except(others).FirstOrDefault()
+                If main <> IntPtr.Zero Then Exit For
+            Next
+            ' ClientMessage WM_PROTOCOLS(WM_DELETE_WINDOW), format 32.
+            Dim ev(23) As Long
+            ev(0) = 33 : ev(3) = d.ToInt64() : ev(4) = main.ToInt64() : ev(6) = 32
+            ev(5) = XInternAtom(d, "WM_PROTOCOLS", False).ToInt64()
+            ev(7) = XInternAtom(d, "WM_DELETE_WINDOW", False).ToInt64()
+            XSendEvent(d, main, False, IntPtr.Zero, ev)
+            XFlush(d)
+            XCloseDisplay(d)
+            Assert.True(p.WaitForExit(60000))
+        End Using
+        Dim ini = File.ReadAllLines(Path.Combine(dir, "BELTADOR.ini"))
+        Assert.Equal(prefs, ini.Where(Function(l) prefs.Contains(l)))
+        Assert.Contains("PrintTitle=False", ini)
     End Sub
 
     <Fact>
