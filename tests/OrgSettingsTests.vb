@@ -167,22 +167,22 @@ Public Class OrgSettingsTests
     <DllImport("libX11")> Private Shared Function XCloseDisplay(ByVal d As IntPtr) As Integer
     End Function
 
-    ''' <summary>The top-level X windows titled "Horse Show Assistant".</summary>
-    Private Shared Function MainWindows(ByVal d As IntPtr) As List(Of IntPtr)
+    ''' <summary>The top-level X windows whose title starts "Horse Show Assistant", with their titles.</summary>
+    Private Shared Function MainWindows(ByVal d As IntPtr) As Dictionary(Of IntPtr, String)
         Dim root, parent, kids, name As IntPtr, n As Integer
         XQueryTree(d, XDefaultRootWindow(d), root, parent, kids, n)
-        Dim l As New List(Of IntPtr)
+        Dim l As New Dictionary(Of IntPtr, String)
         For i = 0 To n - 1
             Dim w = Marshal.ReadIntPtr(kids, i * IntPtr.Size)
-            If XFetchName(d, w, name) <> 0 AndAlso Marshal.PtrToStringAnsi(name).Trim() = "Horse Show Assistant" Then l.Add(w)
+            If XFetchName(d, w, name) <> 0 AndAlso Marshal.PtrToStringAnsi(name).Trim().StartsWith("Horse Show Assistant") Then l(w) = Marshal.PtrToStringAnsi(name).Trim()
         Next
         Return l
     End Function
 
     <Fact>
-    Public Sub J60_PreferencesAreKeptFromRunToRun()
+    Public Sub J2_J60_CommandLineOpensShowAndPreferencesAreKept()
         ' Main saves the preferences while closing and then ends the process, so a copy of the
-        ' program runs here and is closed as a window manager closes a window.
+        ' program runs here, given a show to open, and is closed as a window manager closes a window.
         Dim dir = Path.Combine(Path.GetTempPath(), "garvebex-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         For Each f In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory)
@@ -190,17 +190,21 @@ Public Class OrgSettingsTests
         Next
         Dim prefs = {"ScorSkipPP=True", "ScorCopies= 3", "DefaultState=TX", "ShadeRows=True", "MOSCalLimit=7", "JudgeRotate=True", "TimeFormat=True"}
         File.WriteAllLines(Path.Combine(dir, "BELTADOR.ini"), {"[Settings]"}.Concat(prefs))
+        File.Copy(Path.Combine(dir, "Base ns.dat"), Path.Combine(dir, "Test.beltador"))
         Dim d = XOpenDisplay(IntPtr.Zero)
-        Dim others = MainWindows(d)
-        Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(dir, "GARVEBEX.exe") & """") With {.UseShellExecute = False}
+        Dim others = MainWindows(d).Keys.ToList()
+        Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(dir, "GARVEBEX.exe") & """ """ & Path.Combine(dir, "Test.beltador") & """") With {.UseShellExecute = False}
         psi.EnvironmentVariables("TMPDIR") = dir
         Using p = Process.Start(psi)
-            Dim main = IntPtr.Zero
+            Dim main = IntPtr.Zero, title = ""
             For i = 1 To 300
                 If p.WaitForExit(200) Then Exit For
-                main = MainWindows(d).Except(others).FirstOrDefault()
-                If main <> IntPtr.Zero Then Exit For
+                For Each w In MainWindows(d).Where(Function(x) Not others.Contains(x.Key))
+                    main = w.Key : title = w.Value
+                Next
+                If title.EndsWith(".beltador") Then Exit For
             Next
+            Assert.Equal("Horse Show Assistant  ->  Test.beltador", title)
             ' ClientMessage WM_PROTOCOLS(WM_DELETE_WINDOW), format 32.
             Dim ev(23) As Long
             ev(0) = 33 : ev(3) = d.ToInt64() : ev(4) = main.ToInt64() : ev(6) = 32
