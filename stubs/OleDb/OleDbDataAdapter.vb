@@ -25,15 +25,6 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
-        Public Shadows Property InsertCommand As OleDbCommand
-            Get
-                Return DirectCast(MyBase.InsertCommand, OleDbCommand)
-            End Get
-            Set(value As OleDbCommand)
-                MyBase.InsertCommand = value
-            End Set
-        End Property
-
         Public Shadows Property UpdateCommand As OleDbCommand
             Get
                 Return DirectCast(MyBase.UpdateCommand, OleDbCommand)
