@@ -62,7 +62,7 @@ Public Class DelExh
     Handles MyBase.KeyDown
         ' Keys.Menu is the ALT key. KeyPreview lets the form see it whatever control has focus.
         ' Once enabled, OK stays enabled until the option changes.
-        If e.KeyValue = Keys.Menu Then
+        If e.KeyCode = Keys.Menu Then
             OKcom.Enabled = True
             e.Handled = True
         End If

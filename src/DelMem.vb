@@ -24,7 +24,7 @@ Public Class DelMem
     ''' any focused control. Once enabled, OK stays enabled.
     ''' </summary>
     Private Sub OKcom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
-        If e.KeyValue = Keys.Menu Then
+        If e.KeyCode = Keys.Menu Then
             OKcom.Enabled = True
             e.Handled = True
         End If

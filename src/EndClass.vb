@@ -130,7 +130,7 @@ Public Class EndClass
     Private Sub EndClass_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Key value 18 is Alt, which the form receives because KeyPreview is on. The button cannot
         ' be enabled while TimeWarn is showing.
-        If e.KeyValue = 18 And TimeWarn.Visible = 0 Then
+        If e.KeyCode = 18 And TimeWarn.Visible = 0 Then
             EndClss.Enabled = True
             e.Handled = True
         End If

@@ -43,7 +43,7 @@ Public Class ResetFrm
     ''' KeyPreview lets ALT reach here whatever control has focus.
     ''' </summary>
     Private Sub OKcom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyValue = Keys.Menu Then 'if  ALT  key is pressed
+        If e.KeyCode = Keys.Menu Then 'if  ALT  key is pressed
             OKcom.Enabled = Check1.Checked Or Check2.Checked Or Check3.Checked
         End If
     End Sub

@@ -170,7 +170,7 @@ Public Class MembersTests
                   Sub(f)
                       Dim d = CType(f, DelMem)
                       okBeforeAlt = d.OKcom.Enabled
-                      d.OKcom.Enabled = True ' what ALT does
+                      EntrySteps.KeyDown(d, Keys.Menu Or Keys.Alt) ' a lone ALT press as Mono delivers it
                       d.OKcom.PerformClick()
                   End Sub)
         Assert.False(okBeforeAlt)
@@ -190,7 +190,7 @@ Public Class MembersTests
                       Dim r = CType(f, ResetFrm)
                       r.Check1.Checked = True
                       r.Check3.Checked = True
-                      r.OKcom.Enabled = True ' what ALT does
+                      EntrySteps.KeyDown(r, Keys.Menu Or Keys.Alt)
                       r.OKcom.PerformClick()
                   End Sub)
         Assert.Equal("A1:Ann Smith:0:55,B2:Bob Jones:0:55", Members(dir))

@@ -129,7 +129,7 @@ Friend Module ScoringSteps
                       Dim ec = CType(f, EndClass)
                       ec.PreLog.Checked = False
                       ec.EndClssLst.SelectedIndex = CType(ec.EndClssLst.DataSource, DataTable).Rows.Cast(Of DataRow).ToList().FindIndex(Function(r) CInt(r("ClassNo")) = cls)
-                      Raise(ec, "OnKeyDown", New KeyEventArgs(Keys.Menu))
+                      Raise(ec, "OnKeyDown", New KeyEventArgs(Keys.Menu Or Keys.Alt))
                       ec.EndClss.PerformClick()
                   End Sub)
         Ui.Answer(more)
@@ -352,7 +352,7 @@ Public Class ScoringTests
         Dim blocked As Boolean
         Ui.Answer(Sub(f)
                       Dim ec = CType(f, EndClass)
-                      Raise(ec, "OnKeyDown", New KeyEventArgs(Keys.Menu))
+                      Raise(ec, "OnKeyDown", New KeyEventArgs(Keys.Menu Or Keys.Alt))
                       blocked = ec.TimeWarn.Visible And Not ec.EndClss.Enabled
                       ec.CanBut.PerformClick()
                   End Sub)

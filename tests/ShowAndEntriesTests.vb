@@ -385,7 +385,7 @@ Public Class ShowAndEntriesTests
                    Dim d = CType(f, DelExh)
                    d.ReprtChk.Checked = False
                    If all Then d.Option2.Checked = True
-                   EntrySteps.KeyDown(d, Keys.Menu)
+                   EntrySteps.KeyDown(d, Keys.Menu Or Keys.Alt) ' a lone ALT press as Mono delivers it
                    d.OKcom.PerformClick()
                End Sub
     End Function
