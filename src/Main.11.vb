@@ -513,6 +513,7 @@ Partial Public Class Main
                 .Dt6.DataField = "AmateurNo"
                 .Dt7.DataField = "RegNo"
                 .Dt9.DataField = "MemberNumber"
+                .Dt10.DataField = "Place"
 
                 '***************************************************
                 '*** Add this to any report.  Generally last line before DISP.

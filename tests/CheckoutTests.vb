@@ -4,13 +4,13 @@ Imports GARVEBEX
 Public Class CheckoutTests
     ''' <summary>
     ''' Exhibitor 101 (shown on Main, added last) in classes 1 ($20), 2 ($15) and 3 (no fee), with
-    ''' 2 stalls at $30 and 1 shavings at $8; class 1 ended with $25 paid to 101. Exhibitor 900 has
+    ''' 2 stalls at $30 (two equal charges) and 1 shavings at $8; class 1 ended with $25 paid to 101. Exhibitor 900 has
     ''' grounds fees only (3 shavings).
     ''' </summary>
     Private Shared Sub Setup()
         ShowWith("102/1", "101/1", "101/2", "101/3")
         Fees()
-        Exec(pCurShowName, "INSERT INTO Fees_tbl (FeeQty, FeeExhNum, FeeID) VALUES (2, '101', 1), (1, '101', 2), (3, '900', 2)")
+        Exec(pCurShowName, "INSERT INTO Fees_tbl (FeeQty, FeeExhNum, FeeID) VALUES (1, '101', 1), (1, '101', 1), (1, '101', 2), (3, '900', 2)")
         SetClass(1, 20) : SetClass(2, 15)
         Schedule("PaySch_tbl", "P2", 25, 10)
         SetPayRule(False, 0, 1)
@@ -81,7 +81,7 @@ Public Class CheckoutTests
         Assert.True(open)
         Assert.Equal("35.00 68.00 -25.00 103.00 0.00 -25.00", after)
         Assert.Equal("101:1 101:1 101:1 102:0", Col(pCurShowName, "SELECT ShowExhNo, ClassPaid FROM Entries_tbl ORDER BY ShowExhNo").Replace("True", "1").Replace("False", "0"))
-        Assert.Equal("1 1 0", Col(pCurShowName, "SELECT FeePaid FROM Fees_tbl ORDER BY FeeRecID").Replace("True", "1").Replace("False", "0"))
+        Assert.Equal("1 1 1 0", Col(pCurShowName, "SELECT FeePaid FROM Fees_tbl ORDER BY FeeRecID").Replace("True", "1").Replace("False", "0"))
     End Sub
 
     <Fact>
@@ -109,7 +109,7 @@ Public Class CheckoutTests
         Dim texts As New List(Of String)
         Checkout(Sub(c) c.ReceiptButt.PerformClick(), Viewer(texts))
         Assert.Contains("Receipt Statement", texts)
-        Assert.Contains("Stall", texts) : Assert.Contains("60.00", texts) : Assert.Contains("-25.00", texts)
+        Assert.Contains("Stall", texts) : Assert.Contains("68.00", texts) : Assert.Contains("-25.00", texts)
         ' The receipt's total is the checkout balance.
         Assert.Contains("78.00", texts)
         Assert.Empty(Rows(pCurShowName, "SELECT * FROM InvRpt_tbl"))

@@ -12,7 +12,7 @@ Imports Rpt = dbAutoTrack.DataReports.Design.dbATReport
 Public Class ReportsTests
     ' Three classes (1 and 2 ended, 3 open), three exhibitors; class 1 places 102, 103, 101 (5, 3, 1
     ' points), class 2 places 101, 102 (5, 2). Fees: 3 x 10 + 2 x 15 + 1 x 20 = 80 class fees,
-    ' 2 x 40 + 3 x 8 = 104 grounds fees; payouts 25 + 15 + 30 + 10 = 80.
+    ' 2 x 40 (two equal charges) + 3 x 8 = 104 grounds fees; payouts 25 + 15 + 30 + 10 = 80.
     Private Const ShowSeed As String = "
 UPDATE ShowData_tbl SET ShoName = 'Spring Classic', ShoCity = 'Ocala', ShoState = 'FL', TotClassUsed = 5;
 UPDATE Class_tbl SET ClassName = 'Western Pleasure', ClassDiv = 1, ClassFee = 10, ClassEnded = 1 WHERE ClassNo = 1;
@@ -31,7 +31,7 @@ INSERT INTO Payout_tbl VALUES (1, '102', 'Bob Brown', 1, 25, 'Comet'), (1, '103'
  (2, '101', 'Ann Avery', 1, 30, 'Blaze'), (2, '102', 'Bob Brown', 2, 10, 'Comet');
 UPDATE FeeNams_tbl SET FeeDesc = 'Stall', FeeAmt = 40 WHERE FeeID = 1;
 UPDATE FeeNams_tbl SET FeeDesc = 'Shavings', FeeAmt = 8 WHERE FeeID = 2;
-INSERT INTO Fees_tbl (FeeQty, FeeExhNum, FeeID, FeePaid) VALUES (2, '101', 1, 1), (3, '102', 2, 0);
+INSERT INTO Fees_tbl (FeeQty, FeeExhNum, FeeID, FeePaid) VALUES (1, '101', 1, 1), (1, '101', 1, 1), (3, '102', 2, 0);
 INSERT INTO CanClass_tbl VALUES ('103', 'Cy Cole', 2, 1, '2024-05-04 09:30:00', 0), ('103', 'Cy Cole', 3, 0, '2024-05-04 09:40:00', 0);
 INSERT INTO MosRsltHist_tbl VALUES (1, '102', 1, 1, 2), (1, '103', 2, 3, 1), (1, '101', 3, 2, 0);"
 
@@ -134,7 +134,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     Public Sub GroundsFees_J45()
         Dim show = NewSeededShow()
         Dim got = RunReport(8)
-        InOrder(got, "Stall", "2 | 101 | 40.00 | 80.00 | Yes", "Section Total | 80.00",
+        InOrder(got, "Stall", "1 | 101 | 40.00 | 40.00 | Yes", "1 | 101 | 40.00 | 40.00 | Yes", "Section Total | 80.00",
                 "Shavings", "3 | 102 | 8.00 | 24.00 | No", "Section Total | 24.00", "Grounds Fees Total | 104.00")
         Assert.Equal(0L, Scalar(show, "SELECT COUNT(*) FROM InvRpt_tbl"))
     End Sub
@@ -190,9 +190,9 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
                                              d.OKbut.PerformClick()
                                          End Sub, Sub(f) CType(f, MosRsltDlg).DoneBut.PerformClick())
         Has(got, "Description: | Western Pleasure")
-        ' member name from the organisation file; judges' placings, a stored 0 as ---
-        InOrder(got, "Blaze | Avery Farm | Ann B. Avery", "3 | 2 | ---", "101", "Comet | Brown Stables | Bob Brown", "1 | 1 | 2",
-                "Dusty | Cole Ranch", "2 | 3 | 1", "Cy Cole | TX")
+        ' member name from the organisation file; judges' placings, a stored 0 as ---, then the MOS place
+        InOrder(got, "Blaze | Avery Farm | Ann B. Avery", "3 | 2 | --- | 3", "101", "Comet | Brown Stables | Bob Brown", "1 | 1 | 2 | 1",
+                "Dusty | Cole Ranch", "2 | 3 | 1 | 2", "Cy Cole | TX")
     End Sub
 
     <Fact>

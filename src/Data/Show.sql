@@ -41,7 +41,7 @@ CREATE TABLE Exh2Prnt_tbl (S_ExhNo TEXT COLLATE NOCASE, S_ExhNam TEXT COLLATE NO
 CREATE TABLE Exh2PrntCnt_tbl (S_ExhNo TEXT COLLATE NOCASE);
 CREATE TABLE InvRpt_tbl (InvType TEXT COLLATE NOCASE, InvQty INT, InvDesc1 TEXT COLLATE NOCASE,
   InvDesc2 TEXT COLLATE NOCASE, InvAmt CURRENCY, InvExhNum TEXT COLLATE NOCASE, InvExhNam TEXT COLLATE NOCASE,
-  InvPaid TEXT COLLATE NOCASE, InvTime TEXT COLLATE NOCASE);
+  InvPaid TEXT COLLATE NOCASE, InvTime TEXT COLLATE NOCASE, InvRecID INTEGER PRIMARY KEY AUTOINCREMENT);
 CREATE TABLE DivRwNumb_tbl (DivID_A INT, ShowExhNo_A TEXT COLLATE NOCASE, SumOfShowPoints_A DOUBLE,
   DivNam_A TEXT COLLATE NOCASE, ShowOwnNam_A TEXT COLLATE NOCASE, DivMemNo_A TEXT COLLATE NOCASE);
 
@@ -67,8 +67,9 @@ CREATE VIEW Del_Q AS SELECT e.* FROM Entries_tbl e JOIN Class_tbl c ON c.ClassNo
 CREATE VIEW DistcntEntries_Q AS SELECT DISTINCT ShowExhNo FROM Entries_tbl;
 CREATE VIEW ClasFees_Q AS SELECT e.ShowExhNo, e.ShowExhNam, e.ClassNo, c.ClassName, e.HorseName, c.ClassFee, e.ClassPaid
   FROM Entries_tbl e JOIN Class_tbl c ON c.ClassNo = e.ClassNo ORDER BY e.ClassNo;
-CREATE VIEW ExhFees_Q AS SELECT f.FeeExhNum, f.FeeID, f.FeeQty, n.FeeDesc, n.FeeAmt,
-  CAST(f.FeeQty * n.FeeAmt AS REAL) AS Sub, f.FeePaid
+-- ExhFees_Q: one row per charge (FeeRecID), the four columns the Checkout grid shows first.
+CREATE VIEW ExhFees_Q AS SELECT f.FeeQty, n.FeeDesc, n.FeeAmt, CAST(f.FeeQty * n.FeeAmt AS REAL) AS Sub,
+  f.FeePaid, f.FeeExhNum, f.FeeID, f.FeeRecID
   FROM Fees_tbl f JOIN FeeNams_tbl n ON n.FeeID = f.FeeID ORDER BY f.FeeExhNum, f.FeeID;
 -- An exhibitor's payouts, plus the classes not yet ended (Checkout flags those).
 CREATE VIEW ExhChkoutPay_Q AS SELECT e.ShowExhNo, e.ShowExhNam, e.ClassNo, p.PYPlace, p.PYAmt, c.ClassEnded, e.EvntTime
@@ -79,7 +80,7 @@ CREATE VIEW FeeOrphans_Q AS SELECT DISTINCT f.FeeExhNum, e.ShowExhNo FROM Fees_t
   LEFT JOIN Entries_tbl e ON e.ShowExhNo = f.FeeExhNum;
 CREATE VIEW InvRpt_Q AS SELECT i.InvType, i.InvQty, i.InvDesc1, i.InvDesc2, i.InvAmt,
   CAST(i.InvQty * i.InvAmt AS REAL) AS RowSub, i.InvPaid, i.InvTime, i.InvExhNum, i.InvExhNam, g.SumOfExtended,
-  t.Sheettot FROM InvRpt_tbl i
+  t.Sheettot, i.InvRecID FROM InvRpt_tbl i
   JOIN (SELECT InvType, CAST(SUM(InvQty * InvAmt) AS REAL) AS SumOfExtended FROM InvRpt_tbl GROUP BY InvType) g
   ON g.InvType = i.InvType
   CROSS JOIN (SELECT CAST(SUM(InvQty * InvAmt) AS REAL) AS Sheettot FROM InvRpt_tbl) t

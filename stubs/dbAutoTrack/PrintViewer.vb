@@ -79,6 +79,7 @@ Namespace Global.dbAutoTrack.DataReports.Viewer
 
             Public Sub New()
                 DoubleBuffered = True
+                ResizeRedraw = True   ' a zoom redraws the whole page at the new size
                 BackColor = Color.White
             End Sub
 
