@@ -77,9 +77,10 @@ Partial Public Class Main
 
     Private Sub ExitMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitMenuItem.Click
 
-        ' Application.Exit raises FormClosing, so the settings save and show close in
-        ' Main_FormClosing run from here too.
-        System.Windows.Forms.Application.Exit()
+        ' Close raises FormClosing, so the settings save and show close in Main_FormClosing run
+        ' from here too. (Under Mono, Application.Exit keeps its form list locked while FormClosing
+        ' runs, and the form finalizers that Environment.Exit runs wait on that lock.)
+        Close()
 
     End Sub
 

@@ -164,6 +164,10 @@ Public Class OrgSettingsTests
     End Function
     <DllImport("libX11")> Private Shared Function XFlush(ByVal d As IntPtr) As Integer
     End Function
+    <DllImport("libX11")> Private Shared Function XKeysymToKeycode(ByVal d As IntPtr, ByVal keysym As IntPtr) As Byte
+    End Function
+    <DllImport("libX11")> Private Shared Function XStringToKeysym(ByVal name As String) As IntPtr
+    End Function
     <DllImport("libX11")> Private Shared Function XCloseDisplay(ByVal d As IntPtr) As Integer
     End Function
 
@@ -182,7 +186,8 @@ Public Class OrgSettingsTests
     <Fact>
     Public Sub J2_J60_CommandLineOpensShowAndPreferencesAreKept()
         ' Main saves the preferences while closing and then ends the process, so a copy of the
-        ' program runs here, given a show to open, and is closed as a window manager closes a window.
+        ' program runs here, given a show to open, and is closed twice: as a window manager closes
+        ' a window, then through File > Exit typed as Alt+F, Up, Up (Recent Files, Exit), Enter.
         Dim dir = Path.Combine(Path.GetTempPath(), "garvebex-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         For Each f In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory)
@@ -191,33 +196,43 @@ Public Class OrgSettingsTests
         Dim prefs = {"ScorSkipPP=True", "ScorCopies= 3", "DefaultState=TX", "ShadeRows=True", "MOSCalLimit=7", "JudgeRotate=True", "TimeFormat=True"}
         File.WriteAllLines(Path.Combine(dir, "BELTADOR.ini"), {"[Settings]"}.Concat(prefs))
         File.Copy(Path.Combine(dir, "Base ns.dat"), Path.Combine(dir, "Test.beltador"))
-        Dim d = XOpenDisplay(IntPtr.Zero)
-        Dim others = MainWindows(d).Keys.ToList()
         Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(dir, "GARVEBEX.exe") & """ """ & Path.Combine(dir, "Test.beltador") & """") With {.UseShellExecute = False}
         psi.EnvironmentVariables("TMPDIR") = dir
-        Using p = Process.Start(psi)
-            Dim main = IntPtr.Zero, title = ""
-            For i = 1 To 300
-                If p.WaitForExit(200) Then Exit For
-                For Each w In MainWindows(d).Where(Function(x) Not others.Contains(x.Key))
-                    main = w.Key : title = w.Value
+        For Each viaMenu In {False, True}
+            Dim d = XOpenDisplay(IntPtr.Zero)
+            Dim others = MainWindows(d).Keys.ToList()
+            Using p = Process.Start(psi)
+                Dim main = IntPtr.Zero, title = ""
+                For i = 1 To 300
+                    If p.WaitForExit(200) Then Exit For
+                    For Each w In MainWindows(d).Where(Function(x) Not others.Contains(x.Key))
+                        main = w.Key : title = w.Value
+                    Next
+                    If title.EndsWith(".beltador") Then Exit For
                 Next
-                If title.EndsWith(".beltador") Then Exit For
-            Next
-            Assert.Equal("Horse Show Assistant  ->  Test.beltador", title)
-            ' ClientMessage WM_PROTOCOLS(WM_DELETE_WINDOW), format 32.
-            Dim ev(23) As Long
-            ev(0) = 33 : ev(3) = d.ToInt64() : ev(4) = main.ToInt64() : ev(6) = 32
-            ev(5) = XInternAtom(d, "WM_PROTOCOLS", False).ToInt64()
-            ev(7) = XInternAtom(d, "WM_DELETE_WINDOW", False).ToInt64()
-            XSendEvent(d, main, False, IntPtr.Zero, ev)
-            XFlush(d)
-            XCloseDisplay(d)
-            Assert.True(p.WaitForExit(60000))
-        End Using
-        Dim ini = File.ReadAllLines(Path.Combine(dir, "BELTADOR.ini"))
-        Assert.Equal(prefs, ini.Where(Function(l) prefs.Contains(l)))
-        Assert.Contains("PrintTitle=False", ini)
+                Assert.Equal("Horse Show Assistant  ->  Test.beltador", title)
+                ' ClientMessage WM_PROTOCOLS(WM_DELETE_WINDOW), format 32; or KeyPress (2) and
+                ' KeyRelease (3) with their modifier state (8 = Alt).
+                For Each k In If(viaMenu, {"2 Alt_L 0", "2 f 8", "3 f 8", "3 Alt_L 8", "2 Up 0", "3 Up 0", "2 Up 0", "3 Up 0", "2 Return 0", "3 Return 0"}, {"33"})
+                    Dim s = k.Split(" "c)
+                    Dim ev(23) As Long
+                    ev(0) = CLng(s(0)) : ev(3) = d.ToInt64() : ev(4) = main.ToInt64()
+                    If viaMenu Then
+                        ev(10) = CLng(s(2)) Or (CLng(XKeysymToKeycode(d, XStringToKeysym(s(1)))) << 32) : ev(11) = 1
+                    Else
+                        ev(5) = XInternAtom(d, "WM_PROTOCOLS", False).ToInt64() : ev(6) = 32
+                        ev(7) = XInternAtom(d, "WM_DELETE_WINDOW", False).ToInt64()
+                    End If
+                    XSendEvent(d, main, False, IntPtr.Zero, ev)
+                Next
+                XFlush(d)
+                XCloseDisplay(d)
+                Assert.True(p.WaitForExit(10000))
+            End Using
+            Dim ini = File.ReadAllLines(Path.Combine(dir, "BELTADOR.ini"))
+            Assert.Equal(prefs, ini.Where(Function(l) prefs.Contains(l)))
+            Assert.Contains("PrintTitle=False", ini)
+        Next
     End Sub
 
     <Fact>
