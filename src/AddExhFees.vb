@@ -52,7 +52,7 @@ Public Class AddExhFees
                 ' rows with no fee picked are dropped. The scan restarts after each removal
                 ' because the row indexes shift.
                 If Grid_AF.Rows(z).Cells("Desc").Value = "" Then
-                    Grid_AF.Rows.Remove(Grid_AF.Rows(z))
+                    f_FeeLst_dv.Delete(z)
                     Exit For
                 Else
                     If z = LastRow Then
@@ -126,6 +126,9 @@ Public Class AddExhFees
                 .DefaultCellStyle.Format = "N2"
             End With
             Grid_AF.Columns.Add(SubCol)
+            ' Mono does not shift the columns behind an added column's DisplayIndex, and puts the
+            ' lower column index first when two share one; 6 puts FeeExhNum after Sub Total.
+            .Columns("FeeExhNum").DisplayIndex = 6
             With .Columns("FeeID")
                 .HeaderText = "Fee ID"
                 .Width = 35
@@ -400,7 +403,7 @@ Public Class AddExhFees
         ' f_RowIsSel is set only by SelRow, which ColMaint never reaches for paid rows, so paid
         ' rows cannot be deleted here.
         If f_RowIsSel Then
-            Grid_AF.Rows.Remove(Grid_AF.Rows(f_LstRowSel)) ' remove the row 
+            f_FeeLst_dv.Delete(f_LstRowSel) ' remove the row (Mono's Rows.Remove leaves it in the table)
             SizeGrid_AFWidth()
             DoTotal()
             f_RowIsSel = False

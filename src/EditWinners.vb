@@ -90,6 +90,7 @@ Public Class EditWinners
     End Sub
     Private Sub Grid3Maint()                            ' Move routine to sub to maint code
         LoadGrid3Dat(Val(L3.Text))                      ' Update grid with new control data
+        ScaleGrid3()                                    ' Mono makes new columns for each new DataSource
         SizeGrid3Width()                                '    Do some grid scaling
     End Sub
     Private Sub ScaleGrid3()
@@ -250,9 +251,9 @@ Public Class EditWinners
             ' Exhibitor order is rebuilt by reloading from the database in query order, after
             ' first saving any edits.
             If Wrkstr = "ShowExhNo" Then                    ' Class NOT sorted by Place
-                .Columns(Wrkstr).SortMode = DataGridViewColumnSortMode.Automatic     ' Make Exh Numbers clickable
                 UpdateRS()
                 Grid3Maint()
+                .Columns(Wrkstr).SortMode = DataGridViewColumnSortMode.Automatic     ' Make Exh Numbers clickable
             Else
                 .Sort(.Columns(Wrkstr), System.ComponentModel.ListSortDirection.Ascending)
             End If

@@ -844,6 +844,8 @@ Partial Public Class Main
             .Show()
             .Focus()
         End With
+        ' Set here as well as in the list's Activated, which Mono raises only on the first click.
+        pHorsDlgOpn = True
         TmrHorsPik.Enabled = True
 
     End Sub

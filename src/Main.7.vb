@@ -121,6 +121,8 @@ Partial Public Class Main
             .Show()
             .Focus()
         End With
+        ' Set here as well as in the list's Activated, which Mono raises only on the first click.
+        pClnDlgOpn = True
         TmrClonNam.Enabled = True
 
     End Sub

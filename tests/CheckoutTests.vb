@@ -65,6 +65,28 @@ Public Class CheckoutTests
     End Sub
 
     <Fact>
+    Public Sub GroundsFeeRowDeleted()
+        ShowWith("101/1")
+        Fees()
+        Exec(pCurShowName, "INSERT INTO Fees_tbl (FeeQty, FeeExhNum, FeeID) VALUES (2, '101', 1), (1, '101', 2)")
+        Dim heads As String = ""
+        Ui.Answer(Sub(f)
+                      Dim a = CType(f, AddExhFees)
+                      heads = String.Join("|", a.Grid_AF.Columns.Cast(Of DataGridViewColumn).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.HeaderText))
+                      ' A click in the first cell of the stall row selects the row.
+                      Dim r = a.Grid_AF.GetCellDisplayRectangle(0, 0, False)
+                      Raise(a.Grid_AF, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
+                      a.DelRow.PerformClick()
+                      ' A row added with no fee picked is dropped by Done.
+                      a.AddRow.PerformClick()
+                      a.DonButt.PerformClick()
+                  End Sub)
+        Ui.Run(Sub() App.MainForm.GndsFees.PerformClick())
+        Assert.Equal("FeeRecID|Quantity|Description|Amount|Sub Total|FeeExhNum|FeePaid|Fee ID", heads)
+        Assert.Equal("101:2:1", Col(pCurShowName, "SELECT FeeExhNum, FeeID, FeeQty FROM Fees_tbl"))
+    End Sub
+
+    <Fact>
     Public Sub CheckoutExhibitorAndMarkPaid()
         Setup()
         Dim before As String = "", after As String = "", open As Boolean

@@ -276,12 +276,14 @@ Public Class ScoringTests
         ShowWith("11/1", "12/1", "21/2", "22/2", "23/2", "24/2")
         SetClass(2, 0, timed:=True)
         pWnersSorted = False
+        Dim heads As String = ""
         Ui.Answer(Sub(f)
                       Dim w = CType(f, EditWinners)
                       w.ClssLst.SelectedIndex = 0
                       TypeCell(w.Grid_3, "11", "Place", "2")
                       TypeCell(w.Grid_3, "12", "Place", "1")
                       w.ClssLst.SelectedIndex = 1
+                      heads = String.Join("|", w.Grid_3.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.HeaderText & " " & c.Width))
                       ' Typed as stored: Mono commits the typed text, not the form CellValidating
                       ' writes back into the editing box (.NET commits that).
                       TypeCell(w.Grid_3, "21", "EvntTime", "01:05.500")
@@ -291,6 +293,8 @@ Public Class ScoringTests
                       w.DoneBut.PerformClick()
                   End Sub)
         Ui.Run(Sub() App.MainForm.WinnersButt.PerformClick())
+        ' The other class keeps the grid's headings, widths and hidden ClassNo.
+        Assert.Equal("Exh. No. 68|Exhibitor Name 164|Time 68", heads)
         Assert.Equal("11:2 12:1", Col(pCurShowName, "SELECT ShowExhNo, Place FROM Entries_tbl WHERE ClassNo = 1 ORDER BY ShowExhNo"))
         ' Timed: ranked by time, equal times share a place, the next time takes the next place.
         Assert.Equal("21:01:05.500:2 22:01:02.000:1 23:01:02.000:1 24:59:59.999:3",

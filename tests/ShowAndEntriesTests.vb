@@ -104,6 +104,33 @@ Public Class ShowAndEntriesTests
     End Sub
 
     <Fact>
+    Public Sub ClonePickAndHorsePick()
+        ShowWith("101/12/M1")
+        ScoringSteps.Exec(Org, "INSERT INTO Horses_tbl (MemNumH, MemHNam) VALUES ('M1', 'Blaze'), ('M1', 'Sparky')")
+        Dim got As String = ""
+        Ui.Answer(Ui.Press("Done"))
+        Ui.Run(Sub()
+                   Dim m = App.MainForm, frms = GARVEBEX.My.MyProject.Forms
+                   ' The lists are shown without waiting; their timers take the pick once the list fades out.
+                   Dim pick = Sub(l As ListBox, i As Integer)
+                                  For t = 1 To 60
+                                      If t = 5 Then l.SelectedIndex = i
+                                      Threading.Thread.Sleep(25)
+                                      Application.DoEvents()
+                                  Next
+                              End Sub
+                   EntrySteps.StartAdd("101")
+                   GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m.DLbox, {EventArgs.Empty})
+                   pick(frms.ClonePikFrm.PopUpNam_list, 0)
+                   got = m.Txt3.Text & " " & m.Txt2.Text
+                   m.ShowHorsLstBut.PerformClick()
+                   pick(frms.HorsPikFrm.PopUpHors_list, 1)
+                   got &= " " & m.Txt2.Text
+               End Sub)
+        Assert.Equal("Rider101 Horse101 Sparky", got)
+    End Sub
+
+    <Fact>
     Public Sub EntryChecksRefuseBadEntries()
         App.NewShow(App.Fresh())
         EntrySteps.ShowExec("UPDATE Class_tbl SET ClassEnded = 1 WHERE ClassNo = 20")
