@@ -213,8 +213,8 @@ Public Class EditHorses
             If f_LoadIsDone3 Then
                 ' f_HeaderHit2 holds the row index of the last cell the mouse entered. A value of
                 ' -1 is the column header row, so clicking a header does not change the current
-                ' horse.
-                If f_HeaderHit2 > -1 Then
+                ' horse. Mono also raises this while no row is selected.
+                If f_HeaderHit2 > -1 AndAlso Grid_H.SelectedRows.Count > 0 Then
                     f_CurHrsName = Grid_H.SelectedRows(0).Cells(1).Value
                 End If
 

@@ -128,8 +128,9 @@ Public Class MemForm
         'SCS via key or mouse seems to fire twice any click after clicking F or U
         If f_OKpending Or f_Udtpending Or f_DoindReload Or f_Iqut3 Then Exit Sub
         ' f_HeaderHit is the row under the mouse from CellMouseEnter. The column header gives -1,
-        ' so a header click does not reload the boxes.
-        If f_LoadIsDone2 Then If f_HeaderHit > -1 Then SetTxtBoxes()
+        ' so a header click does not reload the boxes. Mono also raises this while the old row is
+        ' deselected and none is selected yet.
+        If f_LoadIsDone2 Then If f_HeaderHit > -1 AndAlso Grid_M.SelectedRows.Count > 0 Then SetTxtBoxes()
     End Sub
     Private Sub SetTxtBoxes()
         'Set text boxes from dataview

@@ -105,6 +105,8 @@ Public Class MembersTests
                       m.FindNumBx.Text = "c3"
                       m.FindNumBut.PerformClick()
                       seen.Add(m.Tm.Text & "|" & m.Tn.Text)
+                      m.Grid_M.CurrentCell = m.Grid_M.Rows(0).Cells(1) ' a click on the first row
+                      seen.Add(m.Tm.Text & "|" & m.Tn.Text)
                   End Sub,
                   Sub(f)
                       Dim d = CType(f, FindMemNamDlg)
@@ -113,7 +115,7 @@ Public Class MembersTests
                       d.Grid_FM.Rows(0).Selected = True
                       d.OKBut.PerformClick()
                   End Sub)
-        Assert.Equal({"3|A1|Ann Smith|Age: 30", "B2|Bob Jones|Age: ", "C3|Cy Young"}, seen)
+        Assert.Equal({"3|A1|Ann Smith|Age: 30", "B2|Bob Jones|Age: ", "C3|Cy Young", "A1|Ann Smith"}, seen)
     End Sub
 
     <Fact>
@@ -205,7 +207,7 @@ Public Class MembersTests
                   WhenShown(Of EditHorses)(Sub(h)
                                            h.AddNew3.PerformClick()
                                            h.AddNew3.PerformClick()
-                                           h.Grid_H.Rows(1).Selected = True ' Blaze, Flash
+                                           h.Grid_H.CurrentCell = h.Grid_H.Rows(1).Cells(1) ' a click on Flash (after Blaze)
                                            h.Delete3.PerformClick()
                                            h.DonButt.PerformClick()
                                        End Sub),
