@@ -391,7 +391,9 @@ bxfld:
     End Sub
     Private Sub Grid_S_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs)
         On Error Resume Next
-        If pIdidSearch Or pSkpGrdUp_S Or f_JustHiLtngRows Then Exit Sub
+        ' Mono also raises this while it deselects the rows it is removing (a sort or refill); a
+        ' row selected again then stays in SelectedRows after it is gone, and Dispose throws.
+        If pIdidSearch Or pSkpGrdUp_S Or f_JustHiLtngRows Or Grid_S.SelectedRows.Count = 0 Then Exit Sub
         With Grid_S.SelectedRows(0).Cells
             pCellHitGrid_S_Clas = .Item("ClassNo").Value
             pCellHitGrid_S_ExhNo = .Item("ShowExhNo").Value

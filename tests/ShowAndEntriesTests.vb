@@ -326,6 +326,32 @@ Public Class ShowAndEntriesTests
     End Sub
 
     <Fact>
+    Public Sub SearchAgainAfterSortingByTheExhibitorHeader()
+        App.NewShow(App.Fresh())
+        Dim search As Action(Of Form) = Sub(f)
+                                            EntrySteps.Activated(f)
+                                            CType(f, SearchDlg).SrchTxt.Text = ""
+                                            CType(f, SearchDlg).OKcom.PerformClick()
+                                        End Sub
+        Ui.Answer(search, search)
+        Ui.Run(Sub()
+                   Dim m = App.MainForm
+                   EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "3")
+                   EntrySteps.AddEntry("102", "Flash", "Bo Day", "4")
+                   m.SearchButt.PerformClick()
+                   ' A click on the Exh. No. header, as Mono's grid takes it from the mouse.
+                   Dim g = m.Tab4.Controls.OfType(Of DataGridView).First()
+                   Dim hdr = g.GetCellDisplayRectangle(0, -1, False)
+                   Dim at As New MouseEventArgs(MouseButtons.Left, 1, hdr.X + 5, hdr.Y + 5, 0)
+                   For Each ev In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+                       GetType(DataGridView).GetMethod(ev, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {at})
+                   Next
+                   m.SearchButt.PerformClick()
+                   Assert.Equal("2", m.SrchRecCnt.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NumericExhibitorSort()
         Dim show = App.NewShow(App.Fresh())
         For Each n In {"100", "9", "10"}
