@@ -690,7 +690,10 @@ Partial Public Class Main
         EnabTxtBxes(True)
         SSTab1.Enabled = True
 
-        ' The grid binds to the six-column secondary set, not the full entries set.
+        ' The grid binds to the six-column secondary set, not the full entries set. Mono binds a
+        ' grid anew (new columns, without the ScaleGrid_E layout) when its handle is made, which
+        ' for this grid on a hidden tab is at the tab's first showing, so the handle is made now.
+        Grid_E.Handle.ToString()
         Grid_E.DataSource = pShowDS
         Grid_E.DataMember = "SecDatSet"
         ScaleGrid_E()

@@ -361,7 +361,9 @@ Partial Public Class Main
                 ' Only the class is matched here, so the first row of that class is selected.
                 ' Cells(1) is ClassNo in the column order set by ScaleGrid_E.
                 If .Rows(i).Cells(1).Value = pCellHitGrid_E_Clas Then
-                    .Rows(i).Selected = True
+                    ' Mono repaints the grid on every Selected set, even to the same value, and
+                    ' this runs on each paint.
+                    If Not .Rows(i).Selected Then .Rows(i).Selected = True
                     Exit For
                 End If
             Next

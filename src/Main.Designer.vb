@@ -985,7 +985,7 @@ Partial Class Main
         Me.ExhRecCnt.ForeColor = System.Drawing.Color.DarkGreen
         Me.ExhRecCnt.Location = New System.Drawing.Point(350, 13)
         Me.ExhRecCnt.Name = "ExhRecCnt"
-        Me.ExhRecCnt.Size = New System.Drawing.Size(76, 15)
+        Me.ExhRecCnt.Size = New System.Drawing.Size(76, 17)
         Me.ExhRecCnt.TabIndex = 4
         Me.ExhRecCnt.Text = "ExhRecCnt"
         '
@@ -1003,7 +1003,7 @@ Partial Class Main
         Me.ExhNo.ForeColor = System.Drawing.Color.DarkGreen
         Me.ExhNo.Location = New System.Drawing.Point(86, 13)
         Me.ExhNo.Name = "ExhNo"
-        Me.ExhNo.Size = New System.Drawing.Size(76, 15)
+        Me.ExhNo.Size = New System.Drawing.Size(76, 17)
         Me.ExhNo.TabIndex = 2
         Me.ExhNo.Text = "Exh No."
         '

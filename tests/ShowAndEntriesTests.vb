@@ -285,12 +285,31 @@ Public Class ShowAndEntriesTests
                    EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "3")
                    EntrySteps.AddEntry("102", "Flash", "Bo Day", "4")
                    EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "7")
+                   ' A grid that keeps repainting itself never lets DoEvents return; leaving the tab stops it.
+                   Dim paints As Integer
+                   Dim count As PaintEventHandler = Sub()
+                                                        paints += 1
+                                                        If paints > 5 Then m.SSTab1.SelectedIndex = 0
+                                                    End Sub
+                   AddHandler m.Grid_E.Paint, count
                    m.SSTab1.SelectedIndex = 1
+                   For i = 1 To 20
+                       Threading.Thread.Sleep(10)
+                       Application.DoEvents()
+                   Next
+                   RemoveHandler m.Grid_E.Paint, count
                    Dim shown = m.Grid_E.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("ShowExhNo").Value & "/" & r.Cells("ClassNo").Value).ToArray()
-                   ' Leave the tab: under Mono each paint of Grid_E re-selects its row, which paints again.
+                   Dim heads = m.Grid_E.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Select(Function(c) c.HeaderText).ToArray()
                    m.SSTab1.SelectedIndex = 0
                    Assert.Equal({"101", "2"}, {m.ExhNo.Text, m.ExhRecCnt.Text})
+                   Using bmp As New Bitmap(m.ExhNo.Width, m.ExhNo.Height)
+                       m.ExhNo.DrawToBitmap(bmp, New Rectangle(Point.Empty, bmp.Size))
+                       ' Mono draws no line of text taller than the label's box.
+                       Assert.True(Enumerable.Range(0, bmp.Width * bmp.Height).Any(Function(p) bmp.GetPixel(p Mod bmp.Width, p \ bmp.Width) <> bmp.GetPixel(0, 0)), "Exhibitor No. shows no text")
+                   End Using
                    Assert.Equal({"101/3", "101/7"}, shown)
+                   Assert.Equal({"Exh. Name", "Class", "Horse Name", "Reg No.", "Misc ID"}, heads)
+                   Assert.InRange(paints, 1, 5)
                End Sub)
     End Sub
 
