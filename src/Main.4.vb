@@ -361,7 +361,9 @@ Partial Public Class Main
                 ' Only the class is matched here, so the first row of that class is selected.
                 ' Cells(1) is ClassNo in the column order set by ScaleGrid_E.
                 If .Rows(i).Cells(1).Value = pCellHitGrid_E_Clas Then
-                    .Rows(i).Selected = True
+                    ' Mono repaints the grid on every Selected set, even to the same value, and
+                    ' this runs on each paint.
+                    If Not .Rows(i).Selected Then .Rows(i).Selected = True
                     Exit For
                 End If
             Next
@@ -391,7 +393,9 @@ bxfld:
     End Sub
     Private Sub Grid_S_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs)
         On Error Resume Next
-        If pIdidSearch Or pSkpGrdUp_S Or f_JustHiLtngRows Then Exit Sub
+        ' Mono also raises this while it deselects the rows it is removing (a sort or refill); a
+        ' row selected again then stays in SelectedRows after it is gone, and Dispose throws.
+        If pIdidSearch Or pSkpGrdUp_S Or f_JustHiLtngRows Or Grid_S.SelectedRows.Count = 0 Then Exit Sub
         With Grid_S.SelectedRows(0).Cells
             pCellHitGrid_S_Clas = .Item("ClassNo").Value
             pCellHitGrid_S_ExhNo = .Item("ShowExhNo").Value
