@@ -842,9 +842,9 @@ Partial Public Class Main
             ' The pick list is shown without waiting, so the timer below starts while the list is
             ' still open.
             .Show()
-            .Focus()
+            .Activate()
         End With
-        ' Set here as well as in the list's Activated, which Mono raises only on the first click.
+        ' Set here as well as in the list's Activated, which Mono raises later, via the window manager.
         pHorsDlgOpn = True
         TmrHorsPik.Enabled = True
 

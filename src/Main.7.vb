@@ -119,9 +119,9 @@ Partial Public Class Main
         With ClonePikFrm
             .SelLbl.Text = "Select an exhibitor"
             .Show()
-            .Focus()
+            .Activate()
         End With
-        ' Set here as well as in the list's Activated, which Mono raises only on the first click.
+        ' Set here as well as in the list's Activated, which Mono raises later, via the window manager.
         pClnDlgOpn = True
         TmrClonNam.Enabled = True
 
