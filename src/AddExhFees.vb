@@ -265,7 +265,7 @@ Public Class AddExhFees
                 SetPaidColor()
         End Select
     End Sub
-    Private Sub Grid_AF_CellValidating(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles Grid_AF.CellValidating
+    Private Sub Grid_AF_CellValidating(ByVal sender As System.Object, ByVal e As Object) Handles Grid_AF.CellValidating, Grid_AF.DataError
         ' This event can occur when the cell loses focus or the datagridview is committed back to the datasource table.
         ' Validate the entered cell value here; bad data is recorded as a dataset column error.
         Dim cell As DataGridViewCell = Grid_AF.Item(e.ColumnIndex, e.RowIndex)
@@ -288,6 +288,7 @@ Public Class AddExhFees
                         tb.Text = f_HoldCellVal_6
                     End If
             End Select
+            P_KeepChecked(Grid_AF, e)
         End If
     End Sub
     Private Sub Grid_AF_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid_AF.CellValueChanged

@@ -237,7 +237,7 @@ Public Class EditClasses
     ''' Bad input is not rejected; the cell is reset to the value held when it was entered and an
     ''' error is set on the row.
     ''' </summary>
-    Private Sub Grid_C_CellValidating(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs) Handles Grid_C.CellValidating
+    Private Sub Grid_C_CellValidating(ByVal sender As Object, ByVal e As Object) Handles Grid_C.CellValidating, Grid_C.DataError
         Dim dg As DataGridViewCell = Grid_C(e.ColumnIndex, e.RowIndex)
         Dim vSS As Double
         If dg.IsInEditMode Then
@@ -278,6 +278,7 @@ Public Class EditClasses
                         edittedControl.Text = f_HoldCellVal_1
                     End If
             End Select
+            P_KeepChecked(Grid_C, e)
         End If
     End Sub
 

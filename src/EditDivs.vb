@@ -112,7 +112,7 @@ Public Class EditDivs
         pShowDS.Tables("DivGriData").Rows(e.RowIndex).ClearErrors()       ' equiv to  SetColumnError(ColIDX, ""]
         ClearColZero3(e.RowIndex, e.ColumnIndex)
     End Sub
-    Private Sub Grid_Div_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles Grid_Div.CellValidating
+    Private Sub Grid_Div_CellValidating(ByVal sender As Object, ByVal e As Object) Handles Grid_Div.CellValidating, Grid_Div.DataError
         Dim grdCell As DataGridViewCell = Grid_Div.Item(e.ColumnIndex, e.RowIndex)
         Dim grdctl As Control
         Dim txtLen As Integer
@@ -129,6 +129,7 @@ Public Class EditDivs
                     grdctl.Text = f_HoldCellVal_6
                 End If
             End If
+            P_KeepChecked(Grid_Div, e)
         End If
     End Sub
 End Class

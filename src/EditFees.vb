@@ -200,8 +200,8 @@ Public Class EditFees
 
     '   validates all user entry in the grid frome a single handler
     Private Sub Grid_F_CellValidating(ByVal sender As Object, _
-                ByVal e As DataGridViewCellValidatingEventArgs) _
-                Handles Grid_F.CellValidating
+                ByVal e As Object) _
+                Handles Grid_F.CellValidating, Grid_F.DataError
 
         ' this is run every time a users cell is validated
         Dim thiscell As DataGridViewCell = Grid_F(e.ColumnIndex, e.RowIndex)
@@ -239,6 +239,7 @@ Public Class EditFees
                     EdCntl.Text = f_HoldCellVal_5
                 End If
             End If
+            P_KeepChecked(Grid_F, e)
         End If
     End Sub
 

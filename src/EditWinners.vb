@@ -156,7 +156,7 @@ Public Class EditWinners
         ' box.
         If f_HoldCellVal_2 Is DBNull.Value Then f_HoldCellVal_2 = String.Empty
     End Sub
-    Private Sub Grid_3_CellValidating(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs) Handles Grid_3.CellValidating
+    Private Sub Grid_3_CellValidating(ByVal sender As Object, ByVal e As Object) Handles Grid_3.CellValidating, Grid_3.DataError
         Dim txtBx As Control
         Dim a As Integer
         Dim ckTime As String
@@ -206,6 +206,7 @@ Public Class EditWinners
                     Case Else
                         Exit Sub
                 End Select
+                P_KeepChecked(Grid_3, e)
             End If
         End With
     End Sub

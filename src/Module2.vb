@@ -136,6 +136,32 @@ Module Module2
         If Today < l_Bd.AddYears(l_Age) Then l_Age -= 1
         Return CStr(l_Age)
     End Function
+
+    ''' <summary>
+    ''' Ends a grid's cell check (its CellValidating, which also handles DataError). Mono's grid
+    ''' parses the typed text before it raises CellValidating and stores that afterwards, so the
+    ''' text the check left in the editing box (blank as DBNull) is stored when the edit ends; a
+    ''' text that does not parse raises DataError instead, and ends no edit, so it is stored here.
+    ''' </summary>
+    Public Sub P_KeepChecked(ByVal Grid As DataGridView, ByVal e As Object)
+        Dim l_Box As Control = Grid.EditingControl
+        If l_Box Is Nothing Then Exit Sub
+        Dim l_Cell As DataGridViewCell = Grid.CurrentCell
+        Dim l_Val As Object = If(l_Box.Text = "", DBNull.Value, l_Box.Text)
+        If TypeOf e Is DataGridViewCellValidatingEventArgs Then
+            If l_Box.Text = CStr(e.FormattedValue) Then Exit Sub
+            Dim l_Store As DataGridViewCellEventHandler = Nothing
+            l_Store = Sub(s, a)
+                          RemoveHandler Grid.CellEndEdit, l_Store
+                          If a.ColumnIndex = l_Cell.ColumnIndex And a.RowIndex = l_Cell.RowIndex Then l_Cell.Value = l_Val
+                      End Sub
+            AddHandler Grid.CellEndEdit, l_Store
+        Else
+            l_Cell.Value = l_Val
+            Grid.CancelEdit()
+            If l_Box.Focused Then Grid.Focus()
+        End If
+    End Sub
 #End Region
 
 End Module

@@ -158,4 +158,43 @@ Public Class ClassesTests
         Dim r = EntrySteps.ShowRows("SELECT FeeDesc, FeeAmt FROM FeeNams_tbl WHERE FeeID < 3 ORDER BY FeeID")
         Assert.Equal({"Stall 7.5", "Fee 2 0"}, r.Cast(Of DataRow).Select(Function(x) x(0) & " " & CDbl(x(1))))
     End Sub
+
+    <Fact>
+    Public Sub CellChecksPutBackOrRewriteBadEntries()
+        ShowWith("101/1")
+        InEditClasses(Sub(d)
+                          EntrySteps.EditCell(d.Grid_C, 0, "ClassDiv", "45")
+                          EntrySteps.EditCell(d.Grid_C, 0, "ClassMulti", "-1.256")
+                          EntrySteps.EditCell(d.Grid_C, 0, "ClassFee", "abc")
+                          EntrySteps.EditCell(d.Grid_C, 0, "ClassName", "Halter")
+                      End Sub)
+        Assert.Equal({"1 Halter 0 1.26 1 1 False"}, Classes(1))
+        Ui.Answer(Sub(f)
+                      EntrySteps.EditCell(CType(f, EditDivs).Grid_Div, 0, "DivNam", "")
+                      CType(f, EditDivs).DonButt.PerformClick()
+                  End Sub,
+                  Sub(f)
+                      EntrySteps.EditCell(CType(f, EditFees).Grid_F, 0, "FeeDesc", New String("x"c, 35))
+                      EntrySteps.EditCell(CType(f, EditFees).Grid_F, 0, "FeeAmt", "abc")
+                      CType(f, EditFees).DonButt.PerformClick()
+                  End Sub,
+                  Sub(f)
+                      Dim a = CType(f, AddExhFees)
+                      a.AddRow.PerformClick()
+                      a.Grid_AF.CurrentCell = a.Grid_AF.Rows(0).Cells("Desc")
+                      a.CB1.SelectedIndex = 0
+                      a.CB1.DroppedDown = False
+                      a.Grid_AF.CurrentCell = a.Grid_AF.Rows(0).Cells("FeeQty")
+                      a.Grid_AF.BeginEdit(True)
+                      a.Grid_AF.EditingControl.Text = "-2.6"
+                      a.Grid_AF.CurrentCell = a.Grid_AF.Rows(0).Cells("FeeID")
+                      a.DonButt.PerformClick()
+                  End Sub)
+        Ui.Run(Sub()
+                   App.MainForm.EditDivNamMenuItem.PerformClick()
+                   App.MainForm.EditShowFeesMenuItem.PerformClick()
+                   App.MainForm.GndsFees.PerformClick()
+               End Sub)
+        Assert.Equal("Division 1:Fee 1:0:3", Col(pCurShowName, "SELECT d.DivNam, f.FeeDesc, f.FeeAmt, q.FeeQty FROM DivNams_tbl d, FeeNams_tbl f, Fees_tbl q WHERE d.DivID = 1 AND f.FeeID = 1"))
+    End Sub
 End Class

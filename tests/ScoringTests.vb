@@ -282,8 +282,6 @@ Public Class ScoringTests
                       TypeCell(w.Grid_3, "11", "Place", "2")
                       TypeCell(w.Grid_3, "12", "Place", "1")
                       w.ClssLst.SelectedIndex = 1
-                      ' Typed as stored: Mono commits the typed text, not the form CellValidating
-                      ' writes back into the editing box (.NET commits that).
                       TypeCell(w.Grid_3, "21", "EvntTime", "01:05.500")
                       TypeCell(w.Grid_3, "22", "EvntTime", "01:02.000")
                       TypeCell(w.Grid_3, "23", "EvntTime", "01:02.000")
@@ -295,6 +293,32 @@ Public Class ScoringTests
         ' Timed: ranked by time, equal times share a place, the next time takes the next place.
         Assert.Equal("21:01:05.500:2 22:01:02.000:1 23:01:02.000:1 24:59:59.999:3",
                      Col(pCurShowName, "SELECT ShowExhNo, EvntTime, Place FROM Entries_tbl WHERE ClassNo = 2 ORDER BY ShowExhNo"))
+    End Sub
+
+    <Fact>
+    Public Sub TimesTypedInSecondsRankAndPayInTimeOrder()
+        ShowWith("21/2", "22/2", "23/2", "24/2", "25/2")
+        SetClass(2, 10, timed:=True)
+        Schedule("PaySch_tbl", "P5", 30, 20, 10, 5, 1)
+        SetPayRule(False, 0, 1)
+        pWnersSorted = False
+        Ui.Answer(Sub(f)
+                      Dim w = CType(f, EditWinners)
+                      w.ClssLst.SelectedIndex = 0
+                      For Each t In {"21 58.40", "22 65.23", "23 9.87", "24 58.40", "25 61.5"}
+                          TypeCell(w.Grid_3, t.Split(" "c)(0), "EvntTime", t.Split(" "c)(1))
+                      Next
+                      w.DoneBut.PerformClick()
+                  End Sub)
+        Ui.Run(Sub()
+                   App.MainForm.SecHundrethMenuItem.PerformClick()
+                   App.MainForm.WinnersButt.PerformClick()
+                   App.MainForm.MinSecHundrethMenuItem.PerformClick()
+               End Sub)
+        Assert.Equal("23:00:09.870:1 21:00:58.400:2 24:00:58.400:2 25:01:01.500:3 22:01:05.230:4",
+                     Col(pCurShowName, "SELECT ShowExhNo, EvntTime, Place FROM Entries_tbl ORDER BY Place, ShowExhNo"))
+        EndCls(2)
+        Assert.Equal("23:30 21:20 24:20 25:10 22:5", Col(pCurShowName, "SELECT PYExhNo, PYAmt FROM Payout_tbl ORDER BY PYPlace, PYExhNo"))
     End Sub
 
     <Fact>
