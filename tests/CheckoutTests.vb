@@ -37,6 +37,19 @@ Public Class CheckoutTests
         Return String.Join(" ", c.ClsTot.Text, c.GndFeeTot.Text, c.PayTot.Text, c.SheetTot.Text, c.Unpaid.Text, c.BalAmt.Text)
     End Function
 
+    ''' <summary>Add Row, then the n-th fee picked on row n, and qty (if given) typed as its quantity.</summary>
+    Friend Shared Sub AddFee(ByVal a As AddExhFees, ByVal n As Integer, Optional ByVal qty As String = Nothing)
+        a.AddRow.PerformClick()
+        a.Grid_AF.CurrentCell = a.Grid_AF.Rows(n).Cells("Desc")
+        a.CB1.SelectedIndex = n
+        a.CB1.DroppedDown = False
+        If qty Is Nothing Then Return
+        a.Grid_AF.CurrentCell = a.Grid_AF.Rows(n).Cells("FeeQty")
+        a.Grid_AF.BeginEdit(True)
+        a.Grid_AF.EditingControl.Text = qty
+        a.Grid_AF.CurrentCell = a.Grid_AF.Rows(n).Cells("FeeID")
+    End Sub
+
     <Fact>
     Public Sub GroundsFeesForExhibitor()
         ShowWith("101/1")
@@ -44,18 +57,8 @@ Public Class CheckoutTests
         Dim tot As String = ""
         Ui.Answer(Sub(f)
                       Dim a = CType(f, AddExhFees)
-                      a.AddRow.PerformClick()
-                      a.Grid_AF.CurrentCell = a.Grid_AF.Rows(0).Cells("Desc")
-                      a.CB1.SelectedIndex = 0
-                      a.CB1.DroppedDown = False
-                      a.Grid_AF.CurrentCell = a.Grid_AF.Rows(0).Cells("FeeQty")
-                      a.Grid_AF.BeginEdit(True)
-                      a.Grid_AF.EditingControl.Text = "2"
-                      a.Grid_AF.CurrentCell = a.Grid_AF.Rows(0).Cells("FeeID")
-                      a.AddRow.PerformClick()
-                      a.Grid_AF.CurrentCell = a.Grid_AF.Rows(1).Cells("Desc")
-                      a.CB1.SelectedIndex = 1
-                      a.CB1.DroppedDown = False
+                      AddFee(a, 0, "2")
+                      AddFee(a, 1)
                       tot = a.FeeTot.Text & " " & a.ItemCnt.Text
                       a.DonButt.PerformClick()
                   End Sub)

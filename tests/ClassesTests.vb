@@ -179,16 +179,8 @@ Public Class ClassesTests
                       CType(f, EditFees).DonButt.PerformClick()
                   End Sub,
                   Sub(f)
-                      Dim a = CType(f, AddExhFees)
-                      a.AddRow.PerformClick()
-                      a.Grid_AF.CurrentCell = a.Grid_AF.Rows(0).Cells("Desc")
-                      a.CB1.SelectedIndex = 0
-                      a.CB1.DroppedDown = False
-                      a.Grid_AF.CurrentCell = a.Grid_AF.Rows(0).Cells("FeeQty")
-                      a.Grid_AF.BeginEdit(True)
-                      a.Grid_AF.EditingControl.Text = "-2.6"
-                      a.Grid_AF.CurrentCell = a.Grid_AF.Rows(0).Cells("FeeID")
-                      a.DonButt.PerformClick()
+                      CheckoutTests.AddFee(CType(f, AddExhFees), 0, "-2.6")
+                      CType(f, AddExhFees).DonButt.PerformClick()
                   End Sub)
         Ui.Run(Sub()
                    App.MainForm.EditDivNamMenuItem.PerformClick()
