@@ -21,6 +21,15 @@ Friend Module EntrySteps
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Answers the search dialog with an empty term, which finds every entry.</summary>
+    Function SearchAll() As Action(Of Form)
+        Return Sub(f)
+                   Activated(f)
+                   CType(f, SearchDlg).SrchTxt.Text = ""
+                   CType(f, SearchDlg).OKcom.PerformClick()
+               End Sub
+    End Function
+
     Sub KeyDown(ByVal c As Control, ByVal key As Keys)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
     End Sub
@@ -374,12 +383,7 @@ Public Class ShowAndEntriesTests
     <Fact>
     Public Sub SearchAgainAfterSortingByTheExhibitorHeader()
         App.NewShow(App.Fresh())
-        Dim search As Action(Of Form) = Sub(f)
-                                            EntrySteps.Activated(f)
-                                            CType(f, SearchDlg).SrchTxt.Text = ""
-                                            CType(f, SearchDlg).OKcom.PerformClick()
-                                        End Sub
-        Ui.Answer(search, search)
+        Ui.Answer(EntrySteps.SearchAll(), EntrySteps.SearchAll())
         Ui.Run(Sub()
                    Dim m = App.MainForm
                    EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "3")
@@ -405,12 +409,7 @@ Public Class ShowAndEntriesTests
         Next
         EntrySteps.Reopen(show)
         Dim orders As New List(Of String)
-        Dim search As Action(Of Form) = Sub(f)
-                                            EntrySteps.Activated(f)
-                                            CType(f, SearchDlg).SrchTxt.Text = ""
-                                            CType(f, SearchDlg).OKcom.PerformClick()
-                                        End Sub
-        Ui.Answer(search, search)
+        Ui.Answer(EntrySteps.SearchAll(), EntrySteps.SearchAll())
         Ui.Run(Sub()
                    Dim m = App.MainForm
                    For i = 1 To 2
