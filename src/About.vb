@@ -7,7 +7,7 @@ Public Class About
     End Sub
 
     Private Sub URLlabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles URLlabel.Click
-        System.Diagnostics.Process.Start("http://www.obtelio.com")
+        Process.Start("http://www.obtelio.com")
     End Sub
 
     Private Sub Xit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Xit.Click

@@ -52,4 +52,30 @@ Friend Module App
         Ui.Run(Sub() MainForm.NewMenuItem.PerformClick())
         Return show
     End Function
+
+    Private ReadOnly OpenerDir As String = Path.Combine(Path.GetTempPath(), "garvebex-opener-" & Guid.NewGuid().ToString("N"))
+
+    ''' <summary>
+    ''' Puts first on PATH a desktop opener, an xdg-open script that only writes down the file or link
+    ''' it is given (see Opened).
+    ''' </summary>
+    Sub FakeOpener()
+        If Not Directory.Exists(OpenerDir) Then
+            Directory.CreateDirectory(OpenerDir)
+            File.WriteAllText(OpenerDir & "/xdg-open", "#!/bin/sh" & vbLf & "printf %s ""$1"" > ""$0.tmp"" && mv ""$0.tmp"" ""$0.seen""" & vbLf)
+            Diagnostics.Process.Start("/bin/chmod", "+x """ & OpenerDir & "/xdg-open""").WaitForExit()
+            Environment.SetEnvironmentVariable("PATH", OpenerDir & ":" & Environment.GetEnvironmentVariable("PATH"))
+        End If
+        File.Delete(OpenerDir & "/xdg-open.seen")
+    End Sub
+
+    ''' <summary>What the fake opener was given, once it has run ("" when it is not started).</summary>
+    Function Opened() As String
+        Dim seen = OpenerDir & "/xdg-open.seen"
+        For i = 1 To 50
+            If File.Exists(seen) Then Return File.ReadAllText(seen)
+            Threading.Thread.Sleep(100)
+        Next
+        Return ""
+    End Function
 End Module

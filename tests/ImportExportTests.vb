@@ -24,17 +24,6 @@ Public Class ImportExportTests
         Return sub1 & "BELTADOR.org"
     End Function
 
-    ''' <summary>
-    ''' Runs an import, which ends by opening its log in the desktop's viewer (Process.Start of
-    ''' the .txt). Mono cannot open a document that way ("Access denied"); only that is let through.
-    ''' </summary>
-    Private Shared Sub RunToViewer(ByVal act As Action)
-        Try
-            Ui.Run(act)
-        Catch ex As Exception When ex.Message.Contains("Win32Exception") AndAlso ex.Message.Contains("Process.Start (System.String fileName)")
-        End Try
-    End Sub
-
     <Fact>
     Public Sub J53_ImportMembersFromPreviousVersion()
         Dim dir = App.Fresh()
@@ -44,7 +33,9 @@ Public Class ImportExportTests
         AddMember(old, "C3", "Cy Young", DBNull.Value, "Echo")
         AddMember(OrgFile(dir), "C3", "Cy Other", DBNull.Value, "Echo")
         Ui.Answer(Ui.FilePick(old), Ui.Press("OK"))
-        RunToViewer(Sub() App.MainForm.PrevVerMemImpMenuItem.PerformClick())
+        App.FakeOpener()
+        Ui.Run(Sub() App.MainForm.PrevVerMemImpMenuItem.PerformClick())
+        Assert.Equal(Path.GetDirectoryName(old) & "/Prev import log.txt", App.Opened())
         Assert.Equal("A1:Ann Smith:10:15:" & ShortDate(New Date(1990, 5, 6)) & ",B2:Bob Jones:10:15:,C3:Cy Other:10:15:", Members(dir))
         Assert.Equal("A1:Flash,C3:Echo", OrgHorses(dir))
         Dim log = File.ReadAllText(Path.GetDirectoryName(old) & "/Prev import log.txt")
@@ -56,11 +47,12 @@ Public Class ImportExportTests
     Public Sub PreviousVersionImportTakesVersions21ToCurrentOnly()
         Dim dir = App.Fresh()
         Dim msgs As New List(Of String)
+        App.FakeOpener()
         For Each ver In {2.0, 4.3, 2.1}
             Dim old = OldOrg(dir, ver)
             AddMember(old, "N" & ver, "Member " & ver, DBNull.Value)
             Ui.Answer(Ui.FilePick(old), Ui.Press("OK", msgs), Ui.Press("OK", msgs))
-            RunToViewer(Sub() App.MainForm.PrevVerMemImpMenuItem.PerformClick())
+            Ui.Run(Sub() App.MainForm.PrevVerMemImpMenuItem.PerformClick())
         Next
         Assert.Equal({"Member file version is too old, 2.0", "Member file is from a newer version, can't import"}, msgs.Where(Function(m) Not m.StartsWith("Done")))
         Assert.Equal("N2.1:Member 2.1:10:15:", Members(dir))
@@ -78,7 +70,10 @@ Public Class ImportExportTests
             "C3,Cy Young,4 Road,,Town,TX,75004,,,,x,soon,y,,,notadate"})
         File.WriteAllLines(dir & "horses.csv", {"MemNumH,MemHNam", "A1,Flash", "Z9,Ghost", "C3,", "A1,Flash"})
         Ui.Answer(Ui.FilePick(dir & "members.csv"), Ui.Press("Yes"), Ui.FilePick(dir & "horses.csv"), Ui.Press("OK"))
-        RunToViewer(Sub() App.MainForm.CSVMemImpMenuItem.PerformClick())
+        App.FakeOpener()
+        Ui.Run(Sub() App.MainForm.CSVMemImpMenuItem.PerformClick())
+        Assert.Equal(dir & "CSV import log.txt", App.Opened())
+        Assert.False(File.Exists(dir & "Schema.ini"))
         Assert.Equal("A1:Ann Smith:12:5:" & bd & ",C3:Cy Young:0:0:", Members(dir))
         Assert.Equal(Today, CDate(Rows(OrgFile(dir), "SELECT MemStartDat FROM Members_tbl WHERE MemNum = 'C3'")(0)(0)).Date)
         Assert.Equal("A1:Flash", OrgHorses(dir))

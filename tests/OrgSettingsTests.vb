@@ -195,7 +195,7 @@ Public Class OrgSettingsTests
         Dim others = MainWindows(d).Keys.ToList()
         Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(dir, "GARVEBEX.exe") & """ """ & Path.Combine(dir, "Test.beltador") & """") With {.UseShellExecute = False}
         psi.EnvironmentVariables("TMPDIR") = dir
-        Using p = Process.Start(psi)
+        Using p = Diagnostics.Process.Start(psi)
             Dim main = IntPtr.Zero, title = ""
             For i = 1 To 300
                 If p.WaitForExit(200) Then Exit For

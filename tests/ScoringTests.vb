@@ -121,16 +121,16 @@ Friend Module ScoringSteps
     End Function
 
     ''' <summary>
-    ''' Tools > End Class for one class: preview of the log off, Alt to enable the button, End.
-    ''' Further handlers answer what the ending opens.
+    ''' Tools > End Class for one class: Alt to enable the button, End. With further handlers (they
+    ''' answer what the ending opens) the preview of the log is on, else off.
     ''' </summary>
     Sub EndCls(ByVal cls As Integer, ByVal ParamArray more() As Action(Of Form))
         Ui.Answer(Sub(f)
                       Dim ec = CType(f, EndClass)
-                      ec.PreLog.Checked = False
+                      ec.PreLog.Checked = more.Length > 0
                       ec.EndClssLst.SelectedIndex = CType(ec.EndClssLst.DataSource, DataTable).Rows.Cast(Of DataRow).ToList().FindIndex(Function(r) CInt(r("ClassNo")) = cls)
                       Raise(ec, "OnKeyDown", New KeyEventArgs(Keys.Menu))
-                      ec.EndClss.PerformClick()
+                      Later(ec, Sub() ec.EndClss.PerformClick())
                   End Sub)
         Ui.Answer(more)
         Ui.Run(Sub() App.MainForm.EndClassMenuItem.PerformClick())
@@ -314,6 +314,23 @@ Public Class ScoringTests
         Dim log = Directory.GetFiles(dir, "*Class 3 Log*", SearchOption.AllDirectories)
         Assert.Contains("Payout = 100", File.ReadAllText(log.Single()))
         Ui.Run(Sub() Assert.Equal("Class 3 has Ended", App.MainForm.LastActionNote.Text))
+    End Sub
+
+    <Fact>
+    Public Sub EndClassWithPreviewOpensTheLogThenAsks()
+        Dim dir = ShowWith("31/3/M1", "32/3")
+        Schedule("Points_tbl", "X2", 10, 6)
+        Schedule("PaySch_tbl", "P2", 50, 30)
+        SetPayRule(False, 0, 1)
+        SetClass(3, 20)
+        SetPlaces(3, "31", 1, "32", 2)
+        App.FakeOpener()
+        Dim asked As New List(Of String)
+        EndCls(3, Ui.Press("Yes", asked))
+        Assert.Equal(Directory.GetFiles(dir, "*Class 3 Log*", SearchOption.AllDirectories).Single(), App.Opened())
+        Assert.Equal({"Make results permanent ?"}, asked)
+        Assert.Equal("M1:10", Col(Org, "SELECT MemNum, MemPoints FROM Members_tbl"))
+        Assert.Equal("31:50 32:30", Col(pCurShowName, "SELECT PYExhNo, PYAmt FROM Payout_tbl WHERE PYClassNo = 3 ORDER BY PYPlace"))
     End Sub
 
     <Fact>

@@ -47,14 +47,13 @@ Public Class ShowFileTests
         IO.Directory.CreateDirectory(dir & "BELTADOR Class Log")
         Dim log = IO.Path.Combine(dir & "BELTADOR Class Log", "Class 1.txt")
         IO.File.WriteAllText(log, "Class 1")
-        Dim seen As New List(Of String)
-        Ui.Answer(Ui.FilePick(log), Ui.Press("OK", seen))
+        Ui.Answer(Ui.FilePick(log))
+        App.FakeOpener()
         Ui.Run(Sub()
                    App.MainForm.OpenLogFileMenuItem.PerformClick()
                    Assert.Equal(dir & "BELTADOR Class Log\", App.MainForm.OpenFileDialog1.InitialDirectory)
                End Sub)
-        ' Mono opens no document through Process.Start; the program reports that and goes on.
-        Assert.Equal({"Open show log file failed;  Access denied"}, seen)
+        Assert.Equal(log, App.Opened())
     End Sub
 
     <Fact>
