@@ -201,7 +201,7 @@ Public Class OrgSettingsTests
         For Each viaMenu In {False, True}
             Dim d = XOpenDisplay(IntPtr.Zero)
             Dim others = MainWindows(d).Keys.ToList()
-            Using p = Process.Start(psi)
+            Using p = Diagnostics.Process.Start(psi)
                 Dim main = IntPtr.Zero, title = ""
                 For i = 1 To 300
                     If p.WaitForExit(200) Then Exit For
