@@ -159,7 +159,7 @@ Module Module2
         Else
             l_Cell.Value = l_Val
             Grid.CancelEdit()
-            If l_Box.Focused Then Grid.Focus()
+            Grid.Focus()
         End If
     End Sub
 #End Region

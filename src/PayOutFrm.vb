@@ -158,6 +158,7 @@ Public Class PayOutFrm
                 pShowDS.Tables("Grid_PayDatSet").Rows(e.RowIndex).SetColumnError(e.ColumnIndex, "Bad data entered; old value was retained")
                 tb.Text = f_HoldCellVal_3
             End If
+            P_KeepChecked(Grid_Pay, e)
         End If
     End Sub
     '

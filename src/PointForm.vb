@@ -114,7 +114,7 @@ Public Class PointForm
         End If
     End Sub
 
-    Private Sub Grid_Pnt_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles Grid_Pnt.CellValidating
+    Private Sub Grid_Pnt_CellValidating(ByVal sender As Object, ByVal e As Object) Handles Grid_Pnt.CellValidating, Grid_Pnt.DataError
         Dim f_Cell As DataGridViewCell
         Dim f_Control As Control
         Dim f_Value As Double
@@ -134,6 +134,7 @@ Public Class PointForm
                 pShowDS.Tables("Grid_PntDatSet").Rows(e.RowIndex).SetColumnError(e.ColumnIndex, "Bad data entered; old value was retained")
                 f_Control.Text = f_HoldCellVal_2
             End If
+            P_KeepChecked(Grid_Pnt, e)
         End If
     End Sub
 

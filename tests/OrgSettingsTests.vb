@@ -32,7 +32,7 @@ Public Class OrgSettingsTests
     Public Sub J24_ConfigurePoints()
         Dim dir = App.Fresh()
         Ui.Answer(WhenShown(Of PointForm)(Sub(p)
-                                          TypeCell(p.Grid_Pnt, 1, 3, "2.5")
+                                          TypeCell(p.Grid_Pnt, 1, 3, "-2.5") ' stored as 2.5
                                           p.InterValu2.Text = "1.5"
                                           p.FillIterate.PerformClick()
                                           p.OkButt.PerformClick()
@@ -49,7 +49,7 @@ Public Class OrgSettingsTests
         Dim err As String = ""
         Ui.Answer(WhenShown(Of PayOutFrm)(Sub(p)
                                           p.RB2.Checked = True
-                                          TypeCell(p.Grid_Pay, 0, 1, "50")
+                                          TypeCell(p.Grid_Pay, 0, 1, "-50") ' stored as 50
                                           p.FillRow.PerformClick()
                                           p.MinExh.Text = "four"
                                           p.OkButt.PerformClick()
