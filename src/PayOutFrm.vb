@@ -162,6 +162,16 @@ Public Class PayOutFrm
         End If
     End Sub
     '
+    Private Sub Grid_Pay_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) _
+        Handles Grid_Pay.DataError
+        ' Mono raises this, not CellValidating, for a text that is not a number: the old value is put back.
+        If Grid_Pay.IsCurrentCellInEditMode Then
+            pShowDS.Tables("Grid_PayDatSet").Rows(e.RowIndex).SetColumnError(e.ColumnIndex, "Bad data entered; old value was retained")
+            Grid_Pay.EditingControl.Text = f_HoldCellVal_3
+            P_KeepChecked(Grid_Pay, e)
+        End If
+    End Sub
+    '
     Private Sub FillRow_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
         Handles FillRow.Click
         Dim holdVal As String = CStr(Grid_Pay.Rows(f_HoldRow3).Cells(f_HoldCol3).Value)

@@ -49,6 +49,7 @@ Public Class OrgSettingsTests
         Dim err As String = ""
         Ui.Answer(WhenShown(Of PayOutFrm)(Sub(p)
                                           p.RB2.Checked = True
+                                          TypeCell(p.Grid_Pay, 1, 1, "abc") ' old value kept
                                           TypeCell(p.Grid_Pay, 0, 1, "-50") ' stored as 50
                                           p.FillRow.PerformClick()
                                           p.MinExh.Text = "four"
@@ -66,6 +67,7 @@ Public Class OrgSettingsTests
         Assert.Equal({True, 4, 0.5}, {pPayisPrcnt, pMinExhV, pMinMultiPv})
         Dim r = Rows(OrgFile(dir), "SELECT P1, P20 FROM PaySch_tbl WHERE Place = 1")(0)
         Assert.Equal({50.0, 50.0}, {CDbl(r(0)), CDbl(r(1))})
+        Assert.Equal(0.0, CDbl(Rows(OrgFile(dir), "SELECT P1 FROM PaySch_tbl WHERE Place = 2")(0)(0)))
     End Sub
 
     <Fact>
