@@ -12,6 +12,7 @@ Friend Module Ui
     Private ReadOnly Seen As New List(Of Form)
     Private ReadOnly Unexpected As New List(Of String)
     Private UiThread As Thread
+    Private Stuck As Boolean   ' a Run timed out and still holds the UI thread, so later ones fail at once
     Private Poll As System.Windows.Forms.Timer
 
     ''' <summary>Runs act on the UI thread and rethrows what it throws.</summary>
@@ -34,7 +35,11 @@ Friend Module Ui
                      End Try
                      done.Set()
                  End Sub)
-        If Not done.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("UI work did not finish")
+        If Not done.Wait(TimeSpan.FromMinutes(If(Stuck, 0, 2))) Then
+            Dim msg = If(Stuck, "UI thread still held by an earlier test", "UI work did not finish")
+            Stuck = True
+            Throw New TimeoutException(msg)
+        End If
         Dim lost As String = String.Join("; ", Unexpected)
         Unexpected.Clear()
         Answers.Clear()
@@ -55,6 +60,11 @@ Friend Module Ui
         AddHandler Poll.Tick, AddressOf OnPoll
         Poll.Start()
         For Each a In Work.GetConsumingEnumerable()
+            ' Mono's libgdiplus can corrupt its heap when the finalizer thread frees fonts while this
+            ' thread draws, so finalizers run before the work, and test.runsettings makes the young
+            ' generation big enough that no collection starts them during it.
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
             a()
         Next
         Catch ex As Exception
@@ -62,11 +72,10 @@ Friend Module Ui
     End Sub
 
     Private Sub OnPoll(ByVal sender As Object, ByVal e As EventArgs)
-        ' A dialog component (e.g. Main's SaveFileDialog1) reuses its form, so a closed one is new again.
-        Seen.RemoveAll(Function(s) Not s.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal AndAlso f.Visible AndAlso Not Seen.Contains(f) Then
                 Seen.Add(f)
+                AddHandler f.VisibleChanged, AddressOf Unsee
                 If Answers.Count > 0 Then
                     Try
                         Answers.Dequeue()(f)
@@ -81,6 +90,15 @@ Friend Module Ui
                 Exit For
             End If
         Next
+    End Sub
+
+    ' A dialog component (e.g. Main's SaveFileDialog1) reuses its form, so a closed one is new again,
+    ' even when it opens again before the next tick.
+    Private Sub Unsee(ByVal sender As Object, ByVal e As EventArgs)
+        Dim f = CType(sender, Form)
+        If f.Visible Then Return
+        Seen.Remove(f)
+        RemoveHandler f.VisibleChanged, AddressOf Unsee
     End Sub
 
     ''' <summary>The text of a message box form (Mono keeps it in a private field).</summary>
