@@ -365,7 +365,7 @@ Partial Class CheckOut
         Me.ExNum.ForeColor = System.Drawing.Color.Maroon
         Me.ExNum.Location = New System.Drawing.Point(97, 11)
         Me.ExNum.Name = "ExNum"
-        Me.ExNum.Size = New System.Drawing.Size(85, 17)
+        Me.ExNum.Size = New System.Drawing.Size(85, 19)
         Me.ExNum.TabIndex = 95
         Me.ExNum.Text = "1234567"
         Me.ExNum.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

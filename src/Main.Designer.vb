@@ -1613,7 +1613,7 @@ Partial Class Main
         Me.Label14.ForeColor = System.Drawing.Color.Black
         Me.Label14.Location = New System.Drawing.Point(5, 7)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(101, 13)
+        Me.Label14.Size = New System.Drawing.Size(101, 17)
         Me.Label14.TabIndex = 36
         Me.Label14.Text = "Total Entries:"
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

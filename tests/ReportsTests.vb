@@ -69,6 +69,24 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
+    Public Sub ClassListPagesShowWhole()
+        NewSeededShow()
+        Dim boxes As New List(Of Size)
+        Ui.Answer(Sub(f)
+                      CType(f.Controls.Find("Opt2", True)(0), RadioButton).PerformClick()
+                      CType(f, PrnOp).OkBut.PerformClick()
+                  End Sub,
+                  Sub(f)
+                      boxes.AddRange(CType(f, Rpt_Viewer).PrintViewer1.Controls.OfType(Of FlowLayoutPanel).Single().Controls.Cast(Of Control).Select(Function(c) c.Size))
+                      f.Close()
+                  End Sub)
+        Ui.Run(Sub() App.MainForm.ReportsButt.PerformClick())
+        ' each page box keeps the paper's shape (8.5 x 11) once the viewer is shown, so the whole page fits
+        Assert.NotEmpty(boxes)
+        Assert.All(boxes, Sub(b) Assert.InRange(b.Height / b.Width, 1.28, 1.31))
+    End Sub
+
+    <Fact>
     Public Sub ExhibitorReport_J40()
         Dim show = NewSeededShow()
         Dim got = RunReport(3, PickNo("101"))

@@ -338,11 +338,8 @@ Public Class ShowAndEntriesTests
                    Dim heads = m.Grid_E.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Select(Function(c) c.HeaderText).ToArray()
                    m.SSTab1.SelectedIndex = 0
                    Assert.Equal({"101", "2"}, {m.ExhNo.Text, m.ExhRecCnt.Text})
-                   Using bmp As New Bitmap(m.ExhNo.Width, m.ExhNo.Height)
-                       m.ExhNo.DrawToBitmap(bmp, New Rectangle(Point.Empty, bmp.Size))
-                       ' Mono draws no line of text taller than the label's box.
-                       Assert.True(Enumerable.Range(0, bmp.Width * bmp.Height).Any(Function(p) bmp.GetPixel(p Mod bmp.Width, p \ bmp.Width) <> bmp.GetPixel(0, 0)), "Exhibitor No. shows no text")
-                   End Using
+                   Assert.True(Ui.DrawsText(m.ExhNo), "Exhibitor No. shows no text")
+                   Assert.True(Ui.DrawsText(m.Label14), "Total Entries: shows no text")
                    Assert.Equal({"101/3", "101/7"}, shown)
                    Assert.Equal({"Exh. Name", "Class", "Horse Name", "Reg No.", "Misc ID"}, heads)
                    Assert.InRange(paints, 1, 5)

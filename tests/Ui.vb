@@ -107,6 +107,14 @@ Friend Module Ui
         Return If(fi Is Nothing, "", CStr(fi.GetValue(f)))
     End Function
 
+    ''' <summary>Whether c draws anything but its background (Mono draws no line of text taller than a label's box).</summary>
+    Function DrawsText(ByVal c As Control) As Boolean
+        Using bmp As New Bitmap(c.Width, c.Height)
+            c.DrawToBitmap(bmp, New Rectangle(Point.Empty, bmp.Size))
+            Return Enumerable.Range(0, bmp.Width * bmp.Height).Any(Function(p) bmp.GetPixel(p Mod bmp.Width, p \ bmp.Width) <> bmp.GetPixel(0, 0))
+        End Using
+    End Function
+
     ''' <summary>Clicks the first button on f whose text is caption (ignoring "&amp;").</summary>
     Sub Click(ByVal f As Control, ByVal caption As String)
         For Each c As Control In f.Controls

@@ -83,6 +83,10 @@ Namespace Global.dbAutoTrack.DataReports.Viewer
                 BackColor = Color.White
             End Sub
 
+            ' SetZoom alone sizes the page: the form's autoscale (under Mono's font wider, not taller) would cut off its foot.
+            Protected Overrides Sub ScaleCore(ByVal dx As Single, ByVal dy As Single)
+            End Sub
+
             Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
                 Dim k As Single = Width / (If(Doc.Landscape, 11, 8.5F) * e.Graphics.DpiX)
                 e.Graphics.ScaleTransform(k, k)
