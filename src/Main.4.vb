@@ -363,7 +363,7 @@ Partial Public Class Main
                 If .Rows(i).Cells(1).Value = pCellHitGrid_E_Clas Then
                     ' Mono repaints the grid on every Selected set, even to the same value, and
                     ' this runs on each paint.
-                    If Not .Rows(i).Selected Then .Rows(i).Selected = True
+                    If Not .Rows(i).Selected Then .CurrentCell = .Rows(i).Cells(0)
                     Exit For
                 End If
             Next
@@ -450,7 +450,7 @@ bxfld:
                         .Rows(i).Cells("ShowExhNo").Value = pCellHitGrid_S_ExhNo Then
                     ' Prevents the row selection below from re-entering Grid_S_SelectionChanged.
                     f_JustHiLtngRows = True
-                    .Rows(i).Selected = True
+                    .CurrentCell = .Rows(i).Cells(0)
                     f_JustHiLtngRows = False
                     Exit For
                 End If

@@ -134,7 +134,7 @@ Public Class MemForm
     End Sub
     Private Sub SetTxtBoxes()
         'Set text boxes from dataview
-        If f_JustAddedMem = True Or f_JustUpdtMem = False Then
+        If f_JustAddedMem = False And f_JustUpdtMem = False Then
             f_HoldCellVal_4 = CStr(Grid_M.SelectedRows(0).Cells(0).Value)
         Else
             f_JustAddedMem = False
@@ -238,7 +238,7 @@ Public Class MemForm
         End If
     End Sub
     Private Sub SetCurrentRow(ByVal RowNum As Integer)
-        Grid_M.Rows(RowNum).Selected = True
+        Grid_M.CurrentCell = Grid_M.Rows(RowNum).Cells(0)
         Grid_M.FirstDisplayedScrollingRowIndex = RowNum
     End Sub
     Private Sub FindBx_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FindNumBx.KeyPress
@@ -535,8 +535,9 @@ Public Class MemForm
             DelMemCmd.Dispose()
             f_DidMemDel = True
         Else
-            ' On a declined delete, the held member is reselected by Cancel.
+            ' On a declined delete, the reload keeps the held member and Cancel reselects it.
             f_HoldCellVal_4 = pHldMemN_um
+            f_JustUpdtMem = True
         End If
         ' PerformClick does nothing on a disabled button, so Cancel is enabled first.
         CanBut.Enabled = True

@@ -96,8 +96,6 @@ Public Class MembersTests
         AddMember(org, "B2", "Bob Jones", DBNull.Value)
         AddMember(org, "C3", "Cy Young", DBNull.Value)
         Dim seen As New List(Of String)
-        ' Finds move down the list: Mono's grid keeps the earlier row selected too and lists the
-        ' last one first.
         OnMemForm(Sub(m)
                       seen.Add(m.ExhCntLb.Text & "|" & m.Tm.Text & "|" & m.Tn.Text & "|" & m.AgeLbl.Text)
                       m.FindNamBut.PerformClick()
@@ -139,6 +137,30 @@ Public Class MembersTests
                      {r(0)("MemNum"), r(0)("MemNam"), r(0)("MemCity"), r(0)("MemZip"), r(0)("MemBirthday")})
         Assert.Equal(4.0, CDbl(r(0)("MemPoints")))
         Assert.Equal(Today, CDate(r(0)("MemStartDat")).Date)
+    End Sub
+
+    <Fact>
+    Public Sub J19_J21_HeldMemberShownAfterAddFindAndCancelledDelete()
+        Dim dir = App.Fresh()
+        For Each n In {"M101", "M102", "M103"}
+            AddMember(OrgFile(dir), n, "Name " & n, DBNull.Value)
+        Next
+        Dim seen As New List(Of String)
+        OnMemForm(Sub(m)
+                      Dim shown = Sub() seen.Add(m.Tm.Text & "|" & String.Join(",", m.Grid_M.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value)))
+                      m.AddNew2.PerformClick()
+                      For Each b In {m.Tm, m.Tn, m.Ta1, m.Tc, m.Ts, m.Tz}
+                          b.Text = "M104"
+                      Next
+                      m.OKBut.PerformClick()
+                      shown()
+                      m.FindNumBx.Text = "M102"
+                      m.FindNumBut.PerformClick()
+                      shown()
+                      m.Delete2.PerformClick()
+                      shown()
+                  End Sub, Sub(f) CType(f, DelMem).CanCom.PerformClick())
+        Assert.Equal({"M104|M104", "M102|M102", "M102|M102"}, seen)
     End Sub
 
     Private Shared Function Members(ByVal dir As String) As String

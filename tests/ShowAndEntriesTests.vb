@@ -30,6 +30,19 @@ Friend Module EntrySteps
                End Sub
     End Function
 
+    Function SearchGrid() As DataGridView
+        Return App.MainForm.Tab4.Controls.OfType(Of DataGridView).First()
+    End Function
+
+    ''' <summary>A click on a grid cell (row -1 is the header), as Mono's grid takes it from the mouse.</summary>
+    Sub ClickCell(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer)
+        Dim r = g.GetCellDisplayRectangle(col, row, False)
+        Dim at As New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0)
+        For Each ev In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(ev, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {at})
+        Next
+    End Sub
+
     Sub KeyDown(ByVal c As Control, ByVal key As Keys)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
     End Sub
@@ -335,6 +348,7 @@ Public Class ShowAndEntriesTests
                    Next
                    RemoveHandler m.Grid_E.Paint, count
                    Dim shown = m.Grid_E.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("ShowExhNo").Value & "/" & r.Cells("ClassNo").Value).ToArray()
+                   Dim lit = m.Grid_E.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("ClassNo").Value.ToString()).ToArray()
                    Dim heads = m.Grid_E.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Select(Function(c) c.HeaderText).ToArray()
                    m.SSTab1.SelectedIndex = 0
                    Assert.Equal({"101", "2"}, {m.ExhNo.Text, m.ExhRecCnt.Text})
@@ -344,6 +358,7 @@ Public Class ShowAndEntriesTests
                        Assert.True(Enumerable.Range(0, bmp.Width * bmp.Height).Any(Function(p) bmp.GetPixel(p Mod bmp.Width, p \ bmp.Width) <> bmp.GetPixel(0, 0)), "Exhibitor No. shows no text")
                    End Using
                    Assert.Equal({"101/3", "101/7"}, shown)
+                   Assert.Equal({"7"}, lit) ' one row lit, the current entry's
                    Assert.Equal({"Exh. Name", "Class", "Horse Name", "Reg No.", "Misc ID"}, heads)
                    Assert.InRange(paints, 1, 5)
                End Sub)
@@ -389,16 +404,31 @@ Public Class ShowAndEntriesTests
                    EntrySteps.AddEntry("101", "Dobbin", "Ann Lee", "3")
                    EntrySteps.AddEntry("102", "Flash", "Bo Day", "4")
                    m.SearchButt.PerformClick()
-                   ' A click on the Exh. No. header, as Mono's grid takes it from the mouse.
-                   Dim g = m.Tab4.Controls.OfType(Of DataGridView).First()
-                   Dim hdr = g.GetCellDisplayRectangle(0, -1, False)
-                   Dim at As New MouseEventArgs(MouseButtons.Left, 1, hdr.X + 5, hdr.Y + 5, 0)
-                   For Each ev In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
-                       GetType(DataGridView).GetMethod(ev, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {at})
-                   Next
+                   EntrySteps.ClickCell(EntrySteps.SearchGrid(), 0, -1) ' the Exh. No. header
                    m.SearchButt.PerformClick()
                    Assert.Equal("2", m.SrchRecCnt.Text)
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SearchHeaderSortKeepsThePickedEntry()
+        App.NewShow(App.Fresh())
+        Ui.Answer(EntrySteps.SearchAll())
+        Dim seen As New List(Of String)
+        Ui.Run(Sub()
+                   Dim m = App.MainForm
+                   For Each e In {"101/3", "102/6", "103/8", "102/10"}
+                       EntrySteps.AddEntry(e.Split("/"c)(0), "Dobbin", "Ann Lee", e.Split("/"c)(1))
+                   Next
+                   m.SearchButt.PerformClick()
+                   Dim g = EntrySteps.SearchGrid()
+                   EntrySteps.ClickCell(g, 1, 3) ' 103/8, after 101/3, 102/6, 102/10
+                   For i = 1 To 2                ' Exh. No. ascending, then descending
+                       EntrySteps.ClickCell(g, 0, -1)
+                       seen.Add(m.Txt1.Text & "/" & m.Txt5.Text & " " & String.Join(",", g.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("ShowExhNo").Value & "/" & r.Cells("ClassNo").Value)))
+                   Next
+               End Sub)
+        Assert.Equal({"103/8 103/8", "103/8 103/8"}, seen)
     End Sub
 
     <Fact>
