@@ -136,6 +136,10 @@ Public Class EditWinners
         End With
     End Sub
     Private Sub UpdateRS()              ' Routine to deal with all scenearios for updating table
+        ' Under Mono the row edit begun on the first row at binding ends only when another row is
+        ' entered, so a value typed there (all of a one-entry class) is no change until it is ended
+        ' here. (The first load has no grid data yet.)
+        If Grid_3.DataSource IsNot Nothing Then Grid_3.BindingContext(Grid_3.DataSource).EndCurrentEdit()
         If pShowDS.HasChanges Then
             ' Update(DataSet) writes the table named by the "Table" mapping. pTmp_da is replaced
             ' on every grid load, so each adapter receives this mapping once.
@@ -273,6 +277,11 @@ Public Class EditWinners
                     .Rows(I).Cells("EvntTime").Style.BackColor = Color.Thistle ' this color works best
                 Next
                 Desig.Text = "Time"
+                ' Mono counts hidden columns when it scrolls a cell into view, so Time is put before
+                ' the hidden Place. (Mono orders equal display indexes by column, so Exhibitor Name
+                ' is set back to 1 for .NET, where Time went before it.)
+                .Columns("EvntTime").DisplayIndex = 1
+                .Columns("ShowExhNam").DisplayIndex = 1
             Else                                                    ' Class is scored; not timed.
                 .Columns("Place").Visible = True
                 .Columns("EvntTime").Visible = False

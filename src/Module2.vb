@@ -160,6 +160,15 @@ Module Module2
             l_Cell.Value = l_Val
             Grid.CancelEdit()
             Grid.Focus()
+            ' Mono's grid drops the move of the key that ended the edit (Tab, Enter, an arrow), so
+            ' that key is done again when it is let go, unless the grid has moved meanwhile.
+            Dim l_At As Point = Grid.CurrentCellAddress
+            Dim l_Move As KeyEventHandler = Nothing
+            l_Move = Sub(s, k)
+                         RemoveHandler Grid.KeyUp, l_Move
+                         If Grid.CurrentCellAddress = l_At Then Grid.WindowTarget.OnMessage(Message.Create(Grid.Handle, &H100, New IntPtr(k.KeyData), IntPtr.Zero))
+                     End Sub
+            AddHandler Grid.KeyUp, l_Move
         End If
     End Sub
 #End Region

@@ -44,6 +44,30 @@ Public Class OrgSettingsTests
     End Sub
 
     <Fact>
+    Public Sub J24_TabAfterBadTextMovesOn()
+        Dim dir = App.Fresh()
+        Exec(OrgFile(dir), "UPDATE Points_tbl SET X3 = 5 WHERE Place = 2")
+        Dim moved As Point
+        Ui.Answer(WhenShown(Of PointForm)(Sub(p)
+                                          Dim g = p.Grid_Pnt
+                                          g.CurrentCell = g.Rows(1).Cells(3)
+                                          g.BeginEdit(True)
+                                          g.EditingControl.Text = "q"
+                                          Ui.Key(p, Keys.Tab)
+                                          moved = g.CurrentCellAddress
+                                          g.BeginEdit(True)
+                                          g.EditingControl.Text = "7"
+                                          Ui.Key(p, Keys.Tab)
+                                          p.OkButt.PerformClick()
+                                      End Sub))
+        Ui.Run(Sub() App.MainForm.PointsMenuItem.PerformClick())
+        CheckShown()
+        Assert.Equal(New Point(4, 1), moved)
+        Dim r = Rows(OrgFile(dir), "SELECT X3, X4 FROM Points_tbl WHERE Place = 2")(0)
+        Assert.Equal({5.0, 7.0}, r.ItemArray.Select(Function(v) CDbl(v)))
+    End Sub
+
+    <Fact>
     Public Sub J25_ConfigurePayout()
         Dim dir = App.Fresh()
         Dim err As String = ""

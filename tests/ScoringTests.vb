@@ -300,6 +300,45 @@ Public Class ScoringTests
     End Sub
 
     <Fact>
+    Public Sub OneEntryClassKeepsItsPlaceAndTime()
+        ShowWith("11/1", "21/2")
+        SetClass(2, 0, timed:=True)
+        pWnersSorted = False
+        Ui.Answer(Sub(f)
+                      Dim w = CType(f, EditWinners)
+                      w.ClssLst.SelectedIndex = 0
+                      TypeCell(w.Grid_3, "11", "Place", "1")
+                      w.ClssLst.SelectedIndex = 1
+                      TypeCell(w.Grid_3, "21", "EvntTime", "46")
+                      w.DoneBut.PerformClick()
+                  End Sub)
+        Ui.Run(Sub() App.MainForm.WinnersButt.PerformClick())
+        Assert.Equal("11:1: 21:1:00:46.000", Col(pCurShowName, "SELECT ShowExhNo, Place, EvntTime FROM Entries_tbl ORDER BY ShowExhNo"))
+    End Sub
+
+    <Fact>
+    Public Sub TimedClassKeepsExhibitorsInView()
+        ShowWith("11/1", "12/1", "13/1")
+        SetClass(1, 0, timed:=True)
+        pWnersSorted = False
+        Dim offset As Integer = -1
+        Ui.Answer(Sub(f)
+                      Dim w = CType(f, EditWinners)
+                      w.Grid_3.CurrentCell = w.Grid_3.Rows(0).Cells("EvntTime")
+                      For Each t In {"46", "47"}
+                          w.Grid_3.BeginEdit(True)
+                          w.Grid_3.EditingControl.Text = t
+                          Ui.Key(w, Keys.Enter)
+                      Next
+                      offset = w.Grid_3.HorizontalScrollingOffset
+                      w.DoneBut.PerformClick()
+                  End Sub)
+        Ui.Run(Sub() App.MainForm.WinnersButt.PerformClick())
+        Assert.Equal(0, offset)
+        Assert.Equal("11:00:46.000 12:00:47.000 13:", Col(pCurShowName, "SELECT ShowExhNo, EvntTime FROM Entries_tbl ORDER BY ShowExhNo"))
+    End Sub
+
+    <Fact>
     Public Sub TimesTypedInSecondsRankAndPayInTimeOrder()
         ShowWith("21/2", "22/2", "23/2", "24/2", "25/2")
         SetClass(2, 10, timed:=True)

@@ -136,6 +136,15 @@ Friend Module Ui
                End Sub
     End Function
 
+    ''' <summary>A key pressed and let go, handed to the focused control of f as Mono's message loop does.</summary>
+    Sub Key(ByVal f As Form, ByVal k As Keys)
+        For Each msg In {&H100, &H101}
+            Dim c = AllControls(f).First(Function(x) x.Focused)
+            Dim m = Message.Create(c.Handle, msg, New IntPtr(k), IntPtr.Zero)
+            If msg = &H101 OrElse c.PreProcessControlMessage(m) <> PreProcessControlState.MessageProcessed Then c.WindowTarget.OnMessage(m)
+        Next
+    End Sub
+
     Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
         Dim l As New List(Of Control)
         For Each k As Control In c.Controls
