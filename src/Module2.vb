@@ -156,19 +156,22 @@ Module Module2
                           If a.ColumnIndex = l_Cell.ColumnIndex And a.RowIndex = l_Cell.RowIndex Then l_Cell.Value = l_Val
                       End Sub
             AddHandler Grid.CellEndEdit, l_Store
-        Else
+        ElseIf TypeOf e.Exception.GetBaseException() Is FormatException Then     ' not the data closing
             l_Cell.Value = l_Val
-            Grid.CancelEdit()
-            Grid.Focus()
-            ' Mono's grid drops the move of the key that ended the edit (Tab, Enter, an arrow), so
-            ' that key is done again when it is let go, unless the grid has moved meanwhile.
-            Dim l_At As Point = Grid.CurrentCellAddress
+            If Control.MouseButtons <> MouseButtons.None Then     ' a click
+                Grid.CancelEdit()
+                Grid.Focus()
+                Exit Sub
+            End If
+            ' Mono's grid drops the move of the key that ended the edit (Tab, Enter, an arrow), and
+            ' that key's release too if the box goes first; so the box stays open with the checked
+            ' text until the key is let go, and the key is then done again.
             Dim l_Move As KeyEventHandler = Nothing
             l_Move = Sub(s, k)
-                         RemoveHandler Grid.KeyUp, l_Move
-                         If Grid.CurrentCellAddress = l_At Then Grid.WindowTarget.OnMessage(Message.Create(Grid.Handle, &H100, New IntPtr(k.KeyData), IntPtr.Zero))
+                         RemoveHandler l_Box.KeyUp, l_Move
+                         Grid.WindowTarget.OnMessage(Message.Create(Grid.Handle, &H100, New IntPtr(k.KeyData), IntPtr.Zero))
                      End Sub
-            AddHandler Grid.KeyUp, l_Move
+            AddHandler l_Box.KeyUp, l_Move
         End If
     End Sub
 #End Region

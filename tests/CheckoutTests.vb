@@ -68,6 +68,21 @@ Public Class CheckoutTests
     End Sub
 
     <Fact>
+    Public Sub GroundsFeesClosedWhileAQuantityIsTyped()
+        ShowWith("101/1")
+        Fees()
+        Ui.Answer(Sub(f)
+                      Dim a = CType(f, AddExhFees)
+                      AddFee(a, 0)
+                      a.Grid_AF.CurrentCell = a.Grid_AF.Rows(0).Cells("FeeQty")
+                      a.Grid_AF.BeginEdit(True)
+                      a.Grid_AF.EditingControl.Text = "2"
+                      a.Close()   ' as the window's close box does
+                  End Sub)
+        Ui.Run(Sub() App.MainForm.GndsFees.PerformClick())
+    End Sub
+
+    <Fact>
     Public Sub GroundsFeeRowDeleted()
         ShowWith("101/1")
         Fees()
