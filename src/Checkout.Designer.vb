@@ -398,7 +398,7 @@ Partial Class CheckOut
         Me.Label6.ForeColor = System.Drawing.Color.Black
         Me.Label6.Location = New System.Drawing.Point(5, 7)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(98, 15)
+        Me.Label6.Size = New System.Drawing.Size(98, 16)
         Me.Label6.TabIndex = 96
         Me.Label6.Text = "Total Fees"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -446,7 +446,7 @@ Partial Class CheckOut
         Me.Label7.ForeColor = System.Drawing.Color.Black
         Me.Label7.Location = New System.Drawing.Point(5, 7)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(98, 15)
+        Me.Label7.Size = New System.Drawing.Size(98, 16)
         Me.Label7.TabIndex = 96
         Me.Label7.Text = "Unpaid Fees"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -629,7 +629,7 @@ Partial Class CheckOut
         Me.Label9.ForeColor = System.Drawing.Color.Black
         Me.Label9.Location = New System.Drawing.Point(5, 7)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(98, 15)
+        Me.Label9.Size = New System.Drawing.Size(98, 16)
         Me.Label9.TabIndex = 96
         Me.Label9.Text = "Balance"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

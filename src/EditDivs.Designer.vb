@@ -41,7 +41,7 @@ Partial Class EditDivs
         Me.Label15.ForeColor = System.Drawing.Color.FromArgb(CType(CType(170, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(167, Byte), Integer))
         Me.Label15.Location = New System.Drawing.Point(52, 15)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(236, 15)
+        Me.Label15.Size = New System.Drawing.Size(236, 16)
         Me.Label15.TabIndex = 56
         Me.Label15.Text = "Edit Division names for this show"
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -292,6 +292,21 @@ Public Class EditWinners
             End If
         End With
     End Sub
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        ' Mono's Tab from Time goes to the hidden columns after it and so back to Time; here it
+        ' goes on as the grid does: to the next row's first cell, or from the last row out of the grid.
+        With Grid_3
+            If keyData = Keys.Tab And .ContainsFocus And .CurrentCellAddress.X = 4 Then
+                If .CurrentCellAddress.Y < .RowCount - 1 Then
+                    .CurrentCell = .Item(0, .CurrentCellAddress.Y + 1)
+                Else
+                    ProcessTabKey(True)
+                End If
+                Return True
+            End If
+        End With
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
     ''' <summary>
     ''' Recomputes places for every timed class that has not ended, not just the one on screen. Ties
     ''' share a place and the next distinct time takes the next number, so times 01:02.000,

@@ -110,7 +110,7 @@ Public Class CheckoutTests
         Dim before As String = "", after As String = "", open, drawn As Boolean
         Checkout(Sub(c)
                      before = Totals(c) & " " & c.FeeCnt.Text & " " & c.PayCnt.Text
-                     drawn = Ui.DrawsText(c.ExNum)
+                     drawn = {c.ExNum, c.Label6, c.Label7, c.Label9}.All(AddressOf Ui.DrawsText)
                      open = pNotAllClsEnded
                      c.PaidClasCBx.Checked = True
                      c.PaidXtraCBx.Checked = True
@@ -120,7 +120,7 @@ Public Class CheckoutTests
         ' Classes 35, grounds 68, payout -25 (class 2 and 3 still open), balance = unpaid - payout.
         Assert.Equal("35.00 68.00 -25.00 103.00 103.00 78.00 3 3", before)
         Assert.True(open)
-        Assert.True(drawn, "Exhibitor Number shows no text")
+        Assert.True(drawn, "A caption shows no text")
         Assert.Equal("35.00 68.00 -25.00 103.00 0.00 -25.00", after)
         Assert.Equal("101:1 101:1 101:1 102:0", Col(pCurShowName, "SELECT ShowExhNo, ClassPaid FROM Entries_tbl ORDER BY ShowExhNo").Replace("True", "1").Replace("False", "0"))
         Assert.Equal("1 1 1 0", Col(pCurShowName, "SELECT FeePaid FROM Fees_tbl ORDER BY FeeRecID").Replace("True", "1").Replace("False", "0"))

@@ -135,12 +135,15 @@ Public Class ClassesTests
     <Fact>
     Public Sub EditDivisionNames()
         App.NewShow(App.Fresh())
+        Dim drawn As Boolean
         Ui.Answer(Sub(f)
                       Dim d = CType(f, EditDivs)
+                      drawn = Ui.DrawsText(d.Label15)
                       EntrySteps.EditCell(d.Grid_Div, 0, "DivNam", "Western")
                       d.DonButt.PerformClick()
                   End Sub)
         Ui.Run(Sub() App.MainForm.EditDivNamMenuItem.PerformClick())
+        Assert.True(drawn, "The heading shows no text")
         Dim r = EntrySteps.ShowRows("SELECT DivNam FROM DivNams_tbl WHERE DivID < 3 ORDER BY DivID")
         Assert.Equal({"Western", "Division 2"}, r.Cast(Of DataRow).Select(Function(x) CStr(x(0))))
     End Sub

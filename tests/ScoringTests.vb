@@ -339,6 +339,29 @@ Public Class ScoringTests
     End Sub
 
     <Fact>
+    Public Sub TabAfterATimeStoresItAndMovesOn()
+        ShowWith("11/1", "12/1")
+        SetClass(1, 0, timed:=True)
+        pWnersSorted = False
+        Dim seen As New List(Of String)
+        Ui.Answer(Sub(f)
+                      Dim w = CType(f, EditWinners)
+                      For Each t In {"1.01.5", "0.58.4"}
+                          w.Grid_3.CurrentCell = w.Grid_3.Rows(seen.Count).Cells("EvntTime")
+                          w.Grid_3.BeginEdit(True)
+                          w.Grid_3.EditingControl.Text = t
+                          Ui.Key(w, Keys.Tab)
+                          seen.Add(w.Grid_3.IsCurrentCellInEditMode & " " & w.Grid_3.ContainsFocus & " " & w.Grid_3.CurrentCell.OwningColumn.Name & w.Grid_3.CurrentCellAddress.Y)
+                      Next
+                      w.DoneBut.PerformClick()
+                  End Sub)
+        Ui.Run(Sub() App.MainForm.WinnersButt.PerformClick())
+        ' Tab goes on to the next row's first cell; from the last row, out of the grid.
+        Assert.Equal({"False True ShowExhNo1", "False False EvntTime1"}, seen)
+        Assert.Equal("11:01:01.500 12:00:58.400", Col(pCurShowName, "SELECT ShowExhNo, EvntTime FROM Entries_tbl ORDER BY ShowExhNo"))
+    End Sub
+
+    <Fact>
     Public Sub TimesTypedInSecondsRankAndPayInTimeOrder()
         ShowWith("21/2", "22/2", "23/2", "24/2", "25/2")
         SetClass(2, 10, timed:=True)

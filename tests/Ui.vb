@@ -147,7 +147,8 @@ Friend Module Ui
     ''' <summary>A key pressed and let go, handed to the focused control of f as Mono's message loop does.</summary>
     Sub Key(ByVal f As Form, ByVal k As Keys)
         For Each msg In {&H100, &H101}
-            Dim c = AllControls(f).First(Function(x) x.Focused)
+            Dim c = AllControls(f).FirstOrDefault(Function(x) x.Focused)
+            If c Is Nothing Then Exit Sub       ' the key took the focus to the next control, not yet set
             Dim m = Message.Create(c.Handle, msg, New IntPtr(k), IntPtr.Zero)
             If msg = &H101 OrElse c.PreProcessControlMessage(m) <> PreProcessControlState.MessageProcessed Then c.WindowTarget.OnMessage(m)
         Next
