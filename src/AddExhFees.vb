@@ -69,8 +69,11 @@ Public Class AddExhFees
             Try
                 f_FeeLst_RS_da.Update(pShowDS, "FeeGridDat")
             Catch ex As Exception
-                ' The dialog still closes after this message.
-                MsgBox("Update Exhibitor fees dataset failed;    " & ex.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
+                ' Yes keeps the dialog open with the unsaved fees; No closes it.
+                If MsgBox("Update Exhibitor fees dataset failed;    " & ex.Message & vbCrLf & "Keep the changes and try again?", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo, "Horse Show Assistant") = MsgBoxResult.Yes Then
+                    cb.Dispose()
+                    Exit Sub
+                End If
             End Try
             cb.Dispose()
         End If
@@ -283,11 +286,11 @@ Public Class AddExhFees
                     ' CInt rounds to a whole number using banker's rounding and Abs drops the
                     ' sign, so "-2.6" becomes 3 and "2.5" becomes 2. Any other entry restores the
                     ' value held by CellEnter and records a column error.
-                    If IsNumeric(tb.Text) Then ' validate data entry (if not numeric then write dataset error)
+                    If IsNumeric(tb.Text) AndAlso Math.Abs(CDbl(tb.Text)) < Integer.MaxValue Then ' validate data entry (if not numeric then write dataset error)
                         n = CInt(tb.Text)
                         tb.Text = Math.Round(Math.Abs(n), 2)
                     Else
-                        pShowDS.Tables("FeeGridDat").Rows(e.RowIndex).SetColumnError(e.ColumnIndex, f_BDdat)
+                        f_FeeLst_dv(e.RowIndex).Row.SetColumnError(e.ColumnIndex, f_BDdat)
                         tb.Text = f_HoldCellVal_6
                     End If
             End Select
@@ -319,7 +322,7 @@ Public Class AddExhFees
         ' Resetting the index raises SelectedIndexChanged again, and the flag stops that call from
         ' rewriting the row.
         f_CBskip = True ' prevent this block from triggering again
-        CB1.SelectedIndex = 0
+        CB1.SelectedIndex = -1
         f_CBskip = False
     End Sub
     Private Sub Grid_AF_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid_AF.CellClick
@@ -339,9 +342,10 @@ Public Class AddExhFees
         If Not IsDBNull(dr) Then
             f_HoldCellVal_6 = dr
         End If
-        ' The grid row index is used as the table row index. Clearing here removes an error left
-        ' by an earlier bad entry.
-        pShowDS.Tables("FeeGridDat").Rows(e.RowIndex).ClearErrors()
+        ' The grid row is mapped to its table row through the view. Clearing here removes an error left
+        ' by an earlier bad entry. While a deleted row is leaving the grid, Mono enters a row that the
+        ' view no longer holds.
+        If e.RowIndex < f_FeeLst_dv.Count Then f_FeeLst_dv(e.RowIndex).Row.ClearErrors()
         ColMaint(e.RowIndex, e.ColumnIndex)
     End Sub
     Private Sub MovFocus()

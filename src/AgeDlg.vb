@@ -12,7 +12,7 @@ Public Class AgeDlg
 
     Private Sub OkBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkBut.Click
         ' Both ages must be numbers, since they go into the report's SQL text as they are.
-        If Not (IsNumeric(Text1.Text) And IsNumeric(Text2.Text)) Then
+        If Not (IsNumeric(Text1.Text) AndAlso IsNumeric(Text2.Text) AndAlso Math.Abs(CDbl(Text1.Text)) < Integer.MaxValue AndAlso Math.Abs(CDbl(Text2.Text)) < Integer.MaxValue) Then
             MsgBox("Enter the age span as two numbers", MsgBoxStyle.Information, "Horse Show Assistant")
             Exit Sub
         End If

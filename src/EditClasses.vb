@@ -270,7 +270,7 @@ Public Class EditClasses
                 Case "ClassDiv"
                     ' CInt rounds, so "30.4" passes and "30.6" fails. ChkInt then maps the value
                     ' to 1..99.
-                    If IsNumeric(edittedControl.Text) AndAlso CInt(edittedControl.Text) < 31 Then
+                    If IsNumeric(edittedControl.Text) AndAlso Math.Abs(CDbl(edittedControl.Text)) < Integer.MaxValue AndAlso CInt(edittedControl.Text) < 31 Then
                         If pMemConn IsNot Nothing AndAlso pMemConn.State = ConnectionState.Open Then pMemConn.Close()
                         edittedControl.Text = ChkInt(edittedControl.Text)
                     Else

@@ -174,7 +174,7 @@ Public Class EditWinners
                 ' cases, but changing the SELECT does.
                 Select Case e.ColumnIndex                   '## <----- ALLOW ONLY NUMERICS IN THIS COLUMN
                     Case 2                                  ' Validate Place column number is "numeric"
-                        If IsNumeric(txtBx.Text) Then
+                        If IsNumeric(txtBx.Text) AndAlso Math.Abs(CDbl(txtBx.Text)) < Integer.MaxValue Then
                             ' CInt rounds and Abs drops the sign, so "2.6" becomes 3 and "-3"
                             ' becomes 3.
                             a = CInt(txtBx.Text)

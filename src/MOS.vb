@@ -1250,7 +1250,7 @@ Public Class MOS
         Dim LocVal As Integer
         ' Values outside 2-20 or non-numeric text leave the previous value and restore it in the
         ' box. Math.Abs turns "-5" into 5.
-        If IsNumeric(CalTo.Text) Then
+        If IsNumeric(CalTo.Text) AndAlso Math.Abs(CDbl(CalTo.Text)) < Integer.MaxValue Then
             LocVal = CInt(Math.Abs(Val(CalTo.Text)))
             If LocVal <= 20 And LocVal > 1 Then ' Calculate only within range  
                 f_CalToHld = LocVal

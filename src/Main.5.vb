@@ -115,7 +115,7 @@ Partial Public Class Main
         End If
         If Txt5.Enabled Then
             If Txt5.Text <> "" Then
-                If Not IsNumeric(Txt5.Text) Then
+                If Not (IsNumeric(Txt5.Text) AndAlso Math.Abs(CDbl(Txt5.Text)) < Integer.MaxValue) Then
                     pBoxErr = 5
                     Exit Sub
                 End If

@@ -271,7 +271,7 @@ Public Class PayOutFrm
     Private Sub CheckPayBoxes()
         ' Only the first bad box is reported: 1 is MinExh, 2 is MinMultiP.
         f_PayBoxErr = 0
-        If Not IsNumeric(MinExh.Text) Then
+        If Not (IsNumeric(MinExh.Text) AndAlso Math.Abs(CDbl(MinExh.Text)) < Integer.MaxValue) Then
             f_PayBoxErr = 1
             Exit Sub
         End If

@@ -134,7 +134,7 @@ Public Class PayOutSht
     End Sub
     Private Sub XitStuf2()
         LblAray3.Clear()
-        If IsNumeric(CopBox2.Text) Then
+        If IsNumeric(CopBox2.Text) AndAlso Math.Abs(CDbl(CopBox2.Text)) < Integer.MaxValue Then
             ' A negative entry such as "-3" is stored as 3.
             pNumPayCopes = Math.Abs(Val(CopBox2.Text))
         End If

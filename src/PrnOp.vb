@@ -94,7 +94,7 @@ Public Class PrnOp
         If pPrnType = 6 Or pPrnType = 17 Then
             ' If either box is not numeric, the limits keep their previous values, 1 and 100 when
             ' set in Load.
-            If IsNumeric(Text1.Text) And IsNumeric(Text2.Text) Then
+            If IsNumeric(Text1.Text) AndAlso IsNumeric(Text2.Text) AndAlso Math.Abs(CDbl(Text1.Text)) < Integer.MaxValue AndAlso Math.Abs(CDbl(Text2.Text)) < Integer.MaxValue Then
                 pMinAge = Text1.Text
                 pMaxAge = Text2.Text
             End If

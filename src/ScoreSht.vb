@@ -98,7 +98,7 @@ Public Class ScoreSht
     Private Sub XitStuf()
         Call LblAray2.Clear()
         ' Non-numeric text keeps the previous count, and "-2" becomes 2.
-        If IsNumeric(Me.CopBox.Text) Then pNumScrCopes = CInt(Math.Abs(Val(Me.CopBox.Text)))
+        If IsNumeric(Me.CopBox.Text) AndAlso Math.Abs(CDbl(Me.CopBox.Text)) < Integer.MaxValue Then pNumScrCopes = CInt(Math.Abs(Val(Me.CopBox.Text)))
     End Sub
     Private Sub LabelHoverEventProcP(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Lab2Chg As Label = sender

@@ -94,7 +94,7 @@ Public Class ShoDataBELTADOR
             Exit Sub
         End If
 
-        If Not IsNumeric(ShoTxClss.Text) Then
+        If Not (IsNumeric(ShoTxClss.Text) AndAlso Math.Abs(CDbl(ShoTxClss.Text)) < Integer.MaxValue) Then
             f_ShoBoxErr = 5
             Exit Sub
         Else

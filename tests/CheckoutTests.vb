@@ -58,6 +58,10 @@ Public Class CheckoutTests
         Ui.Answer(Sub(f)
                       Dim a = CType(f, AddExhFees)
                       AddFee(a, 0, "2")
+                      a.Grid_AF.CurrentCell = a.Grid_AF.Rows(0).Cells("FeeQty")   ' a quantity too big is put back
+                      a.Grid_AF.BeginEdit(True)
+                      a.Grid_AF.EditingControl.Text = "99999999999"
+                      a.Grid_AF.CurrentCell = a.Grid_AF.Rows(0).Cells("FeeID")
                       AddFee(a, 1)
                       tot = a.FeeTot.Text & " " & a.ItemCnt.Text
                       a.DonButt.PerformClick()
