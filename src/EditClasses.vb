@@ -7,6 +7,7 @@ Public Class EditClasses
     Private f_rsExcel2 As New ADODB.Recordset
     Private f_CelCol As Color = Color.FromArgb(197, 197, 240)
     Private f_BdrCol As Color = Color.FromArgb(172, 172, 189)
+    Private f_UpdateFailed As Boolean
 
     Private Sub EditClasses_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         f_HoldCellVal_1 = Nothing
@@ -44,7 +45,7 @@ Public Class EditClasses
 
     Private Sub OkBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkBut.Click
         UpdateClasses()
-        Me.Close()
+        If Not f_UpdateFailed Then Me.Close()
     End Sub
 
     Private Sub CanButt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CanButt.Click
@@ -143,10 +144,11 @@ Public Class EditClasses
 
         Dim CBuild1 As OleDbCommandBuilder
 
+        f_UpdateFailed = False
         If pShowDS.HasChanges = True Then       '    only update db if needed
             ' Maps the adapter's default "Table" source to the grid table so Update(pShowDS)
             ' writes only that table.
-            pTmp_da.TableMappings.Add("Table", "Grid_CDatSet")
+            If Not pTmp_da.TableMappings.Contains("Table") Then pTmp_da.TableMappings.Add("Table", "Grid_CDatSet")
             ' The command builder derives the insert, update and delete commands from the
             ' adapter's SELECT * query.
             CBuild1 = New OleDbCommandBuilder(pTmp_da)
@@ -154,6 +156,7 @@ Public Class EditClasses
                 pTmp_da.Update(pShowDS)
             Catch ex As Exception
                 MsgBox("Update Classes dataset failed;    " & ex.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
+                f_UpdateFailed = True
             End Try
             CBuild1.Dispose()
             ' Runs after the save so the query reads the timing flags just written to Class_tbl.
