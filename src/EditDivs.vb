@@ -34,9 +34,12 @@ Public Class EditDivs
             Try
                 f_Div_RS_da.Update(pShowDS, "DivGriData")
             Catch exc As Exception
-                ' The form still closes after this message. FormClosing then removes the table, so
-                ' the failed edits are lost.
-                MsgBox("Update Division dataset failed;    " & exc.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
+                ' Yes keeps the form open, so the edits are kept and can be saved again; No closes
+                ' it, and FormClosing then removes the table with the failed edits.
+                If MsgBox("Update Division dataset failed;    " & exc.Message & vbCrLf & "Keep the changes and try again?", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo, "Horse Show Assistant") = MsgBoxResult.Yes Then
+                    W_CmdBlder_div.Dispose()
+                    Exit Sub
+                End If
             End Try
             W_CmdBlder_div.Dispose()
         End If
