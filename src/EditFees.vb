@@ -65,10 +65,13 @@ Public Class EditFees
             Try
                 f_Fee_RS_da.Update(pShowDS, "FeeGriData")
             Catch ex As Exception
-                ' The form closes even after a failed update, and the unsaved fee table is then
-                ' dropped on closing.
-                MsgBox("Update fees dataset failed;    " & ex.Message, _
-                    MsgBoxStyle.Critical, "Horse Show Assistant")
+                ' Yes keeps the form open with the unsaved fee edits; No closes it, and the fee
+                ' table is then dropped on closing.
+                If MsgBox("Update fees dataset failed;    " & ex.Message & vbCrLf & "Keep the changes and try again?", _
+                    MsgBoxStyle.Critical Or MsgBoxStyle.YesNo, "Horse Show Assistant") = MsgBoxResult.Yes Then
+                    cb.Dispose()
+                    Exit Sub
+                End If
             End Try
             cb.Dispose()
         End If
