@@ -383,7 +383,7 @@ Public Class EndClass
         ' The log is closed before the preview so its text is on disk when the viewer opens it.
         If Makeslog Then p_sw.Close()
 
-        If pPrevEndLog Then
+        If pPrevEndLog AndAlso Makeslog Then
             Dim UsersRes As MsgBoxResult
             Dim proc As Process = Process.Start(strm1)
             ' This blocks until the viewer is closed, so the question is asked only after the log
@@ -427,7 +427,7 @@ NoudtDat:
         MH_ConM.Close()
 
         If Not Un_Peas Then UpdChkLoop()    'This is to wait for ado update
-        My.Forms.Main.LastActionNote.Text = "Class " & f_ClsClkNo & " has Ended"
+        If Not Un_Peas Then My.Forms.Main.LastActionNote.Text = "Class " & f_ClsClkNo & " has Ended"
         Cursor = Cursors.Default
 
         CanBut.PerformClick()
