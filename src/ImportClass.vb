@@ -60,7 +60,7 @@ Partial Public Class ImportClass
         ' Jet reads a worksheet as a table named "[Sheet$]".
         pSheetSelected = "[" & SheetsList.SelectedItem.ToString & "$]"
         FillClsDescLst()
-        OKBut.Enabled = True
+        OKBut.Enabled = ClsDescLst.Items.Count > 0
     End Sub
 
     Private Sub FillClsDescLst()
@@ -75,6 +75,17 @@ Partial Public Class ImportClass
         f_cnExcel.Open("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & f_Fname & ";Extended Properties=""Excel 8.0;HDR=YES;""")
 
         f_rsExcel.Open(pSheetSelected, f_cnExcel, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
+        If Err.Number <> 0 Then
+            MsgBox("Can't read the sheet selected  " & Err.Description, MsgBoxStyle.Critical, "Horse Show Assistant")
+            f_cnExcel.Close()
+            ClsDescLst.Items.Clear()
+            ClsFeeLst.Items.Clear()
+            ClsMultiLst.Items.Clear()
+            ClsPayLst.Items.Clear()
+            ClsDivLst.Items.Clear()
+            ClsTimLst.Items.Clear()
+            Exit Sub
+        End If
 
         ClsDescLst.Items.Clear()
         ClsFeeLst.Items.Clear()
