@@ -26,6 +26,7 @@ Partial Public Class Main
         Dim PayInvNewRow As DataRow
         Dim PayInvRowNbr As Integer
         Dim InvRptDS As DataSet = New DataSet
+        Dim InvLogoImg As System.Drawing.Image = Nothing
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -73,6 +74,7 @@ Partial Public Class Main
                 ' on with the next source row.
                 pTmp_da.Update(pShowDS, "InvDestRS")
             Catch e As Exception
+                If GenInvNewRow.RowState = DataRowState.Added Then GenInvNewRow.RejectChanges()
                 MsgBox("Adding Riders to current Receipt failed;    " & e.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
             End Try
         Next
@@ -107,6 +109,7 @@ Partial Public Class Main
                 pShowDS.Tables("InvDestRS").Rows.Add(GenInvNewRow)
                 pTmp_da.Update(pShowDS, "InvDestRS")
             Catch e As Exception
+                If GenInvNewRow.RowState = DataRowState.Added Then GenInvNewRow.RejectChanges()
                 MsgBox("Adding Grounds Fees to current Receipt failed;    " & e.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
             End Try
         Next
@@ -142,6 +145,7 @@ Partial Public Class Main
                 pShowDS.Tables("InvDestRS").Rows.Add(GenInvNewRow)
                 pTmp_da.Update(pShowDS, "InvDestRS")
             Catch e As Exception
+                If GenInvNewRow.RowState = DataRowState.Added Then GenInvNewRow.RejectChanges()
                 MsgBox("Adding Classes to current Receipt failed;    " & e.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
             End Try
         Next
@@ -187,6 +191,7 @@ Partial Public Class Main
                 pShowDS.Tables("InvDestRS").Rows.Add(PayInvNewRow)
                 pTmp_da.Update(pShowDS, "InvDestRS")
             Catch e As Exception
+                If PayInvNewRow.RowState = DataRowState.Added Then PayInvNewRow.RejectChanges()
                 MsgBox("Adding Payouts to current Receipt failed;    " & e.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
             End Try
         Next
@@ -220,7 +225,10 @@ Partial Public Class Main
 
                 'Set Orginization Header
                 If P_CheckLogo() = True Then
-                    .RptLogo.Image = System.Drawing.Bitmap.FromFile(pOrgLogoPath)
+                    Using LogoFileImg As System.Drawing.Image = System.Drawing.Image.FromFile(pOrgLogoPath)
+                        InvLogoImg = New System.Drawing.Bitmap(LogoFileImg)
+                    End Using
+                    .RptLogo.Image = InvLogoImg
                 End If
                 .Org1.Text = pOrgName
                 .Org2.Text = pOrgAdd1
@@ -275,6 +283,7 @@ Partial Public Class Main
                     'Do Nothing with it
                 End Try
                 Viewer.Close()
+                Viewer.Dispose()
 
 
             End With
@@ -284,6 +293,7 @@ Partial Public Class Main
             pShowDS.Tables.Remove("InvDestRS")
             InvRptDS.Clear()
             InvRptDS.Dispose()
+            If InvLogoImg IsNot Nothing Then InvLogoImg.Dispose()
 
             Call P_DelTbleRecs("InvRpt_tbl", pShowConn)
             Cursor.Current = Cursors.Default
@@ -333,6 +343,7 @@ Partial Public Class Main
                 pShowDS.Tables("GndFeeDestRS").Rows.Add(GnFeeDestNewRow)
                 pTmp_da.Update(pShowDS, "GndFeeDestRS")
             Catch e As Exception
+                If GnFeeDestNewRow.RowState = DataRowState.Added Then GnFeeDestNewRow.RejectChanges()
                 MsgBox("Adding Grounds Fees to current report failed;    " & e.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
             End Try
         Next
@@ -411,6 +422,8 @@ Partial Public Class Main
                     'Do Nothing with it
                 End Try
                 Viewer.Close()
+                Viewer.Dispose()
+                If .RptLogo.Image IsNot Nothing Then .RptLogo.Image.Dispose()
 
             End With
         Finally
@@ -505,6 +518,8 @@ Partial Public Class Main
                     'Do Nothing with it
                 End Try
                 Viewer.Close()
+                Viewer.Dispose()
+                If .RptLogo.Image IsNot Nothing Then .RptLogo.Image.Dispose()
 
             End With
 
