@@ -142,6 +142,7 @@ Partial Public Class Main
                     Try
                         rptViewer.PrintViewer1.Document.Print() 'added on 1/26/05
                     Catch ex As Exception
+                        MsgBox("Printing the cancelled class report failed;    " & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Horse Show Assistant")
                     End Try
 
                 Else
@@ -154,6 +155,8 @@ Partial Public Class Main
                     ' never shown.
                     rptViewer.Close()
                 End If
+                rptViewer.Dispose()
+                If .RptLogo.Image IsNot Nothing Then .RptLogo.Image.Dispose()
 
             End With
 
@@ -211,7 +214,7 @@ Partial Public Class Main
             pShowDS.Tables.Remove("CntClasNam")
 
             'Next, strip off the last comma and space
-            exhClasList = Mid(exhClasList, 1, Len(exhClasList) - 2)
+            If Len(exhClasList) >= 2 Then exhClasList = Mid(exhClasList, 1, Len(exhClasList) - 2)
             Debug.Print(Len(exhClasList))
             '***********************************************************************
 
@@ -293,6 +296,8 @@ Partial Public Class Main
                 End Try
 
                 rptViewer.Close()
+                rptViewer.Dispose()
+                If .RptLogo.Image IsNot Nothing Then .RptLogo.Image.Dispose()
 
             End With
 
@@ -396,6 +401,7 @@ Partial Public Class Main
             End Try
 
             rptViewer.Close()
+            rptViewer.Dispose()
 
         Finally
             newDS.Clear()
@@ -489,8 +495,10 @@ Partial Public Class Main
 
                 ' The division and class name in the heading are read from the first row of the
                 ' results only.
-                .L32.Text = newDS.Tables(0).Rows(0).Item("ClassDiv")
-                .L33.Text = newDS.Tables(0).Rows(0).Item("ClassName")
+                If newDS.Tables(0).Rows.Count > 0 Then
+                    .L32.Text = newDS.Tables(0).Rows(0).Item("ClassDiv")
+                    .L33.Text = newDS.Tables(0).Rows(0).Item("ClassName")
+                End If
 
                 .Fnote.Text = "Registered to:  " & pRegNam
                 .L40.Text = pShoName
@@ -528,6 +536,7 @@ Partial Public Class Main
             Catch ex As Exception
             End Try
             rptViewer.Close()
+            rptViewer.Dispose()
 
         Finally
             newDS.Clear()
