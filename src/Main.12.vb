@@ -83,6 +83,7 @@ Partial Class Main
             GoTo EndOfProc
         End If
         Cursor.Current = Cursors.WaitCursor
+        Try
         pTmp_da.Fill(pShowDS, "SrceRS")
         pTmp_da.Dispose()
         RecSrceBELTADORCnt = pShowDS.Tables("SrceRS").Rows.Count ' get total records
@@ -136,6 +137,7 @@ Partial Class Main
                 Catch ex As Exception
                     RecErrors += 1
                     err = True
+                    If HRS.RowState = DataRowState.Added Then HRS.RejectChanges()
                     If LogOk Then S.WriteLine("Could not add Member No. '" & MMemNam & "' because,")
                     If LogOk Then S.WriteLine(ex.Message)
                     If LogOk Then S.WriteLine(SepLine)
@@ -188,6 +190,7 @@ Partial Class Main
                     Catch ex As Exception
                         RecErrors += 1
                         err = True
+                        If HRS.RowState = DataRowState.Added Then HRS.RejectChanges()
                         If LogOk Then S.WriteLine("Could not add horse '" & HFostStr & "' for '" & MMemNum & "' because,")
                         If LogOk Then S.WriteLine(ex.Message)
                         If LogOk Then S.WriteLine(SepLine)
@@ -209,6 +212,9 @@ Partial Class Main
         If LogOk Then S.WriteLine(CStr(RecCopied) & " Members added")
         If LogOk Then S.WriteLine(CStr(HRecCopied) & " Horses added")
         If LogOk Then S.WriteLine(CStr(RecErrors) & " Errors/Discrepances")
+        Catch ex As Exception
+            MsgBox("Import failed;    " & ex.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
+        End Try
 EndOfProc:
         If LogOk Then S.Close()
         ChDir(CurPath)
@@ -223,7 +229,7 @@ EndOfProc:
         CloseImportConn()
         Cursor.Current = Cursors.Default
         MsgBox("Done; For any results see  " & LogFile, MsgBoxStyle.Information, "Horse Show Assistant")
-        Process.Start(LogFile)
+        If LogOk Then Process.Start(LogFile)
         Return
     End Sub
 End Class

@@ -362,6 +362,7 @@ EndMsgEd:
             pShowDS.Tables("MemCSVtmp").Rows.Add(NewRow)
             pMemDetail_da.Update(pShowDS, "MemCSVtmp")
         Catch ExcErr As Exception
+            If NewRow.RowState = DataRowState.Added Then NewRow.RejectChanges()
             MsgBox("Update database with new CSV Member failed;    " & _
                                 ExcErr.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
         End Try
@@ -392,6 +393,7 @@ EndMsgEd:
             pShowDS.Tables("HrseCSVtmp").Rows.Add(NewRow)
             pMemDetail_da.Update(pShowDS, "HrseCSVtmp")
         Catch ExcErr As Exception
+            If NewRow.RowState = DataRowState.Added Then NewRow.RejectChanges()
             MsgBox("Update database with new CSV Horse failed;    " & _
                                 ExcErr.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
         End Try
