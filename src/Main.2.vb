@@ -129,6 +129,10 @@ Partial Public Class Main
         ' The fill comes first so the text is painted on top of it.
         g.FillRectangle(br, e.Bounds)
         g.DrawString(strTitle, ft, frontBr, r, sf)
+        br.Dispose()
+        frontBr.Dispose()
+        ft.Dispose()
+        sf.Dispose()
     End Sub
 
 #End Region
