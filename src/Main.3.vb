@@ -142,10 +142,10 @@ Partial Public Class Main
                     FileCopy(pBELTADORPath + "Base ns.dat", l_FilNam)
                 Catch ex As Exception
                     MsgBox("Show file creation failed;  " & ex.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
-                Finally
-                    pCurShowName = l_FilNam
-                    DoOpen()
+                    Exit Sub
                 End Try
+                pCurShowName = l_FilNam
+                DoOpen()
             Else
                 MsgBox("Missing Program File(s) B001", MsgBoxStyle.Critical, "Horse Show Assistant, File Creation Error")
             End If
@@ -427,6 +427,7 @@ Partial Public Class Main
                         FileCopy(l_FilNam, pBELTADORPath + "BELTADOR ns.org")
                     Catch ex As Exception
                         MsgBox("Open restore file failed;  " & ex.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
+                        Exit Sub
                     End Try
                     MsgBox("You must restart BELTADOR to load changes", MsgBoxStyle.Information, "Horse Show Assistant")
                 Else
@@ -526,6 +527,10 @@ Partial Public Class Main
             pTmp_da.Fill(pShowDS, "MMDatSet")
         Catch ex As Exception
             MsgBox("Mail Merge dataset failed;  " & ex.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
+            l_PrevObj.Close()
+            pTmp_da.Dispose()
+            pMemConn.Close()
+            Exit Sub
         End Try
 
         Dim l_NumMem As Integer = pShowDS.Tables("MMDatSet").Rows.Count
