@@ -158,6 +158,7 @@ Partial Public Class Main
         f_TmpConn = P_GetOleDBConn(pCurShowName, M)
         pTmp_da = New OleDbDataAdapter("SELECT * from ShowData_tbl", f_TmpConn)
         Dim Show_ds As New DataSet
+        Try
         pTmp_da.Fill(Show_ds, "ShoDatSet")
         pShoName = ""
         pShoCity = ""
@@ -173,10 +174,12 @@ Partial Public Class Main
             pTotClassUsed = .Item("TotClassUsed")
             pShowVer = .Item("Version")
         End With
+        Finally
         Show_ds.Clear()
         Show_ds.Dispose()
         pTmp_da.Dispose()
         f_TmpConn.Close()
+        End Try
     End Sub
     Private Function SetMenuItem(ByVal name As String, _
                                  ByVal enabled As Boolean)
@@ -504,7 +507,7 @@ bxfld2:
         If pJustAddedOne Then
             ' After an add, the view is filtered to the exact entry just added by exhibitor
             ' number, class and name.
-            pPri_dv.RowFilter = "ShowExhNo = '" & pL_Num_d & "' AND ClassNo = " & pL_Cls_d & " AND ShowExhNam = '" & pL_Nam_d & "'"
+            pPri_dv.RowFilter = "ShowExhNo = '" & Replace(pL_Num_d, "'", "''") & "' AND ClassNo = " & pL_Cls_d & " AND ShowExhNam = '" & Replace(pL_Nam_d, "'", "''") & "'"
         Else
             pPri_dv.RowFilter = ""
         End If
@@ -581,7 +584,7 @@ bxfld2:
         DoCanBut()
         GetShoRecCnt()
         Cursor.Current = Cursors.Default
-        BoxsToMatchLastAdded("ClassNo = " & pL_Cls_d & " AND ShowExhNo = '" & pL_Num_d & "'")
+        BoxsToMatchLastAdded("ClassNo = " & pL_Cls_d & " AND ShowExhNo = '" & Replace(pL_Num_d, "'", "''") & "'")
         pNeedToAddSinceDel = False
     End Sub
     Private Sub BoxsToMatchLastAdded(ByVal LastAddFilter As String)
