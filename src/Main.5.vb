@@ -35,7 +35,7 @@ Partial Public Class Main
                 ' This builds a row filter with the class unquoted and the exhibitor quoted, e.g.
                 ' ClassNo = 12 AND ShowExhNo = '105'.
                 BoxsToMatchLastAdded("ClassNo = " & pL_Cls_d & " AND " & _
-                                    "ShowExhNo = '" & pL_Num_d & "'")
+                                    "ShowExhNo = '" & Replace(pL_Num_d, "'", "''") & "'")
             Else
                 '
                 ThisExhNum = pL_Num_d
@@ -52,7 +52,7 @@ Partial Public Class Main
                 pL_Cls_d = ThisClsNo
                 '
                 BoxsToMatchLastAdded("ClassNo = " & pL_Cls_d & " AND " & _
-                                    "ShowExhNo = '" & pL_Num_d & "'")
+                                    "ShowExhNo = '" & Replace(pL_Num_d, "'", "''") & "'")
             End If
         End If
         Txt1.BackColor = Color.FromArgb(CType(199, Byte), CType(235, Byte), CType(195, Byte))
@@ -144,7 +144,7 @@ Partial Public Class Main
                                                     pShowConn)
                     pTmp_da.Fill(pShowDS, "TmpDatSet")
                     pTmp_dv = New DataView(pShowDS.Tables("TmpDatSet"))
-                    pTmp_dv.RowFilter = "ShowExhNo = '" & Txt1.Text & "' and ClassNo = " & _
+                    pTmp_dv.RowFilter = "ShowExhNo = '" & Replace(Txt1.Text, "'", "''") & "' and ClassNo = " & _
                             thisClNo
                     Len_TestVar = pTmp_dv.Count
                     pShowDS.Tables.Remove("TmpDatSet")
@@ -167,7 +167,7 @@ Partial Public Class Main
                                                         pShowConn)
                         pTmp_da.Fill(pShowDS, "TmpDatSet")
                         pTmp_dv = New DataView(pShowDS.Tables("TmpDatSet"))
-                        pTmp_dv.RowFilter = "ShowExhNo = '" & Txt1.Text & "' and ClassNo = " & _
+                        pTmp_dv.RowFilter = "ShowExhNo = '" & Replace(Txt1.Text, "'", "''") & "' and ClassNo = " & _
                                                 thisClNo
                         Len_TestVar = pTmp_dv.Count
                         pShowDS.Tables.Remove("TmpDatSet")
@@ -216,7 +216,7 @@ Partial Public Class Main
         pTmp_da = New OleDbDataAdapter("SELECT MemNum FROM Members_tbl", pMemConn)
         pTmp_da.Fill(pShowDS, "TmpDatSet")
         pTmp_dv = New DataView(pShowDS.Tables("TmpDatSet"))
-        pTmp_dv.RowFilter = "MemNum = '" & Txt6.Text & "'"
+        pTmp_dv.RowFilter = "MemNum = '" & Replace(Txt6.Text, "'", "''") & "'"
         Len_TestVar = pTmp_dv.Count
         pTmp_dv.RowFilter = ""
         pShowDS.Tables.Remove("TmpDatSet")
@@ -391,6 +391,9 @@ Member_ok:
             Catch Excep As Exception
                 MsgBox("Update database with new Exhibitor failed;    " & _
                         Excep.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
+                If TmpRow.RowState = DataRowState.Added Then .Tables("PriDatSet").Rows.Remove(TmpRow)
+                CBld.Dispose()
+                Exit Sub
             End Try
         End With
         CBld.Dispose()

@@ -123,6 +123,35 @@ Public Class ShowAndEntriesTests
         Assert.Equal(12, CInt(r(0)("ClassNo")))
         Assert.Equal("Exh. 101  (Dobbin) was added to class 12", Text(Function(m) m.LastActionNote.Text))
         Assert.Equal("1", Text(Function(m) m.RecCnt.Text))
+        ' A name with an apostrophe, OK by F12 from the name box
+        Ui.Run(Sub()
+                   Dim m = App.MainForm
+                   EntrySteps.StartAdd("102")
+                   m.Txt2.Text = "Comet" : m.Txt5.Text = "12" : m.Txt8.Text = "Ann Lee" : m.Txt9.Text = "OH"
+                   m.Txt3.Focus()
+                   m.Txt3.Text = "Ann O'Neil"
+                   EntrySteps.KeyDown(m.Txt3, Keys.F12)
+               End Sub)
+        Assert.Equal("Ann O'Neil", EntrySteps.ShowRows("SELECT ShowExhNam FROM Entries_tbl WHERE ShowExhNo = '102'")(0)(0))
+        Assert.Equal("Ann O'Neil", Text(Function(m) m.Txt3.Text))
+        ' Classes 11 to 13 at once, for an exhibitor already in class 12: the other two are still added
+        Dim msgs As New List(Of String)
+        Ui.Answer(Sub(f)
+                      For Each n In {"LBL_11", "LBL_12", "LBL_13"}
+                          EntrySteps.ClickOn(f.Controls(n))
+                      Next
+                      Ui.Click(f, "Done")
+                  End Sub, Ui.Press("OK", msgs), Ui.Press("OK", msgs))
+        Ui.Run(Sub()
+                   Dim m = App.MainForm
+                   EntrySteps.StartAdd("103")
+                   m.Txt2.Text = "Dusty" : m.Txt3.Text = "Cy Cole" : m.Txt8.Text = "Cy Cole" : m.Txt9.Text = "OH"
+                   m.MultiClsBut.PerformClick()
+                   m.Txt1.Text = "101"
+                   m.OKBut.PerformClick()
+               End Sub)
+        Assert.Equal(1, msgs.Count)
+        Assert.Equal({"11", "12", "13"}, EntrySteps.ShowRows("SELECT ClassNo FROM Entries_tbl WHERE ShowExhNo = '101' ORDER BY ClassNo").Cast(Of DataRow).Select(Function(x) CStr(x(0))))
     End Sub
 
     <Fact>
