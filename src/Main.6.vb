@@ -679,6 +679,10 @@ Partial Public Class Main
             pTmp_da.Update(pShowDS, "UpdDatSet")
         Catch ex As Exception
             MsgBox("Update Exh. dataset failed;  " & ex.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
+            tmpLCmd.Dispose()
+            pShowDS.Tables.Remove("UpdDatSet")
+            pTmp_da.Dispose()
+            Exit Sub
         End Try
         tmpLCmd.Dispose()
 
@@ -772,7 +776,7 @@ Partial Public Class Main
 
         AT6OleDbData_dv = New DataView(pShowDS.Tables("FndMemSet"))
 
-        AT6OleDbData_dv.RowFilter = "MemNum = '" & MemNumIn & "'"
+        AT6OleDbData_dv.RowFilter = "MemNum = '" & Replace(MemNumIn, "'", "''") & "'"
 
         Dim tmpmatched As Boolean
         If AT6OleDbData_dv.Count = 0 Then
