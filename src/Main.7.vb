@@ -467,14 +467,15 @@ Partial Public Class Main
             Rptviewer = New Rpt_Viewer
             Rptviewer.PrintViewer1.Document = RptSSht.Document
             If pScorSkipPP Then
-                ' With pScorSkipPP set, copies print with no preview. A failed copy is skipped and
-                ' the next one is still tried, and pNumScrCopes of 0 prints nothing.
+                ' With pScorSkipPP set, copies print with no preview. A failed copy is reported and
+                ' ends the printing, and pNumScrCopes of 0 prints nothing.
                 For COPYNR = 1 To pNumScrCopes
                     Try
                         Rptviewer.PrintViewer1.Document.Print()
 
                     Catch ex As Exception
-
+                        MsgBox("Printing score sheets failed;    " & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Horse Show Assistant")
+                        Exit For
                     End Try
                 Next
             Else
@@ -485,6 +486,7 @@ Partial Public Class Main
                 End Try
                 Rptviewer.Close()
             End If
+            Rptviewer.Dispose()
 
         Finally
             ' Runs on success and on failure alike, so the dataset is always released and the wait
@@ -501,6 +503,7 @@ Partial Public Class Main
         Dim Rs As New DataSet
 
         Dim RptCL As RptShoClassList
+        Dim LogoImg As System.Drawing.Image = Nothing
         Dim RptViewer As Rpt_Viewer
 
         Try
@@ -521,7 +524,8 @@ Partial Public Class Main
                 .MarginTop = 0.5
                 .MarginBottom = 0.5
                 If P_CheckLogo() = True Then
-                    .RptLogo.Image = System.Drawing.Image.FromFile(pOrgLogoPath)
+                    LogoImg = System.Drawing.Image.FromFile(pOrgLogoPath)
+                    .RptLogo.Image = LogoImg
                 End If
 
                 .RepDateT.Text = Format(Date.Now, "MMMM d, yyyy")
@@ -566,9 +570,11 @@ Partial Public Class Main
             Catch ex As Exception
             End Try
             RptViewer.Close()
+            RptViewer.Dispose()
 
             ' Next section is standard and doesn't change much between reports
         Finally
+            If LogoImg IsNot Nothing Then LogoImg.Dispose()
             Rs.Clear()
             Rs.Dispose()
             Cursor.Current = Cursors.Default
@@ -579,6 +585,7 @@ Partial Public Class Main
         Dim DA As OleDbDataAdapter
         Dim Rs As New DataSet
         Dim RptEx As RptExh
+        Dim LogoImg As System.Drawing.Image = Nothing
         Dim RptViewer As Rpt_Viewer
 
         Dim DR As DataRow
@@ -599,7 +606,8 @@ Partial Public Class Main
                 .MarginTop = 0.5
                 .MarginBottom = 0.5
                 If P_CheckLogo() = True Then
-                    .RptLogo.Image = System.Drawing.Image.FromFile(pOrgLogoPath)
+                    LogoImg = System.Drawing.Image.FromFile(pOrgLogoPath)
+                    .RptLogo.Image = LogoImg
                 End If
                 .Org1.Text = pOrgName
                 .Org2.Text = pOrgAdd1
@@ -689,7 +697,9 @@ Partial Public Class Main
             Catch ex As Exception
             End Try
             RptViewer.Close()
+            RptViewer.Dispose()
         Finally
+            If LogoImg IsNot Nothing Then LogoImg.Dispose()
             Rs.Clear()
             Rs.Dispose()
             Cursor.Current = Cursors.Default
