@@ -100,6 +100,9 @@ Partial Public Class Main
 
                 End Try
                 MsgFrm.Close()
+                MsgFrm.Dispose()
+                If .RptLogo.Image IsNot Nothing Then .RptLogo.Image.Dispose()
+                .Dispose()
 
             End With
         Finally
@@ -226,6 +229,8 @@ Partial Public Class Main
 
             End Try
             MsgFrm.Close()
+            MsgFrm.Dispose()
+            If RRep.RptLogo.Image IsNot Nothing Then RRep.RptLogo.Image.Dispose()
         Finally
             ds.Clear() : ds.Dispose()
             Cursor.Current = System.Windows.Forms.Cursors.Default
@@ -302,6 +307,7 @@ Partial Public Class Main
 
             End Try
             MsgFrm.Close()
+            MsgFrm.Dispose()
 
         Finally
             ds.Clear() : ds.Dispose()
@@ -384,6 +390,7 @@ Partial Public Class Main
 
             End Try
             MsgFrm.Close()
+            MsgFrm.Dispose()
 
         Finally
             ds.Clear() : ds.Dispose()
