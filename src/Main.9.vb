@@ -41,7 +41,7 @@ Partial Public Class Main
             ' EOS_stat_Q must return at least one row; with none, Rows(0) throws and the method
             ' leaves after the Finally runs.
             Dim qrow As DataRow = rsE.Tables(0).Rows(0)
-            TotHorsep = Format(qrow("CountOfHorseName"), "##,###")
+            TotHorsep = Format(qrow("CountOfHorseName"), "#,##0")
             Totsalesp = Format(qrow("SumOfExtSales"), "#,##0.00")
             ' A null sum, such as a show with no payouts recorded, is shown as 0.
             If qrow("SumOfPYAmt") Is DBNull.Value Then d_PayTotp = 0 Else _
@@ -280,6 +280,8 @@ Partial Public Class Main
             End Try
 
             v.Close()
+            v.Dispose()
+            If rep.RptLogo.Image IsNot Nothing Then rep.RptLogo.Image.Dispose()
             rep = Nothing
         Finally
 
@@ -353,6 +355,7 @@ Partial Public Class Main
 
             End Try
             v.Close()
+            v.Dispose()
 
         Finally
 
@@ -428,9 +431,11 @@ Partial Public Class Main
             If pPaySkipPP = True Then
                 For PayCnt2Prn = 1 To pNumPayCopes
                     Try
-                        ' A failed copy is skipped and the remaining copies are still attempted.
+                        ' A failed copy is reported and ends the printing.
                         w.PrintViewer1.Document.Print()
                     Catch ex As Exception
+                        MsgBox("Printing payout sheets failed;    " & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Horse Show Assistant")
+                        Exit For
                     End Try
                 Next
             Else
@@ -441,6 +446,7 @@ Partial Public Class Main
 
                 w.Close()
             End If
+            w.Dispose()
 
         Finally
 
