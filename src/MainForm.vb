@@ -35,6 +35,7 @@ Partial Public Class Main
                         pTmp_da.Fill(pShowDS, "SchemDatSet")
                     Catch ex As Exception
                         MsgBox("Payout dataset read query failed, files may be corrupt;  " & ex.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
+                        If pMemConn IsNot Nothing Then pMemConn.Close()
                         Exit Sub
                     End Try
                     ' transfer to local variable
@@ -64,6 +65,7 @@ Partial Public Class Main
                             pTmp_da.Fill(pShowDS, "SchemDatSet")
                         Catch ex As Exception
                             MsgBox("Payout dataset write query failed, files may be corrupt;  " & ex.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
+                            If pMemConn IsNot Nothing Then pMemConn.Close()
                             Exit Sub
                         End Try
 
@@ -80,17 +82,20 @@ Partial Public Class Main
                             .Item("Version") = ver
                         End With
 
+                        Dim updFailed As Boolean = False
                         Try
-                            ' A failed update is only reported; the table copy below still runs.
+                            ' A failed update is reported and the table copy below is skipped.
                             pTmp_da.Update(pShowDS)
                         Catch ex As Exception
                             MsgBox("Update Payout dataset failed;    " & ex.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
+                            updFailed = True
                         End Try
 
                         pShowDS.Tables.Remove("SchemDatSet")
                         cmdbldr.Dispose()
                         pTmp_da.Dispose()
                         pMemConn.Close()
+                        If updFailed Then Exit Sub
 
                         '-----------------------------------------------------------------------
 
@@ -123,17 +128,17 @@ Partial Public Class Main
 
                             f_TmpCmd.Dispose()
 
+                            pCurScmName = P_GetJstFnameNoExt(shoPth)
+                            INIWrite(pBELTADORPath & "BELTADOR.ini", "Settings", "CurSchemeName", pCurScmName)
+
                         Catch ex As Exception
                             MsgBox("Load scheme failed, files may be corrupt;  " & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Horse Show Assistant")
                             f_TmpConn.Close()
                             Exit Sub
 
                         Finally
-                            ' Finally also runs after the Catch exits, so BELTADOR.ini records the
-                            ' scheme name even when the copy failed; closing an already closed
+                            ' Finally also runs after the Catch exits; closing an already closed
                             ' connection again is allowed.
-                            pCurScmName = P_GetJstFnameNoExt(shoPth)
-                            INIWrite(pBELTADORPath & "BELTADOR.ini", "Settings", "CurSchemeName", pCurScmName)
                             f_TmpConn.Close()
 
                         End Try
@@ -172,6 +177,7 @@ Partial Public Class Main
             f_backupDV = New DataView(pShowDS.Tables("DivOwnRS"))
         Catch ex As Exception
             MsgBox("Could not open Exh table for Owner names;    " & ex.Message, vbOKOnly + vbInformation, "Horse Show Assistant")
+            Exit Sub
         End Try
 
         pTmp_da = New OleDbDataAdapter("SELECT DISTINCT * FROM DivRptPre_Q", pShowConn)
@@ -377,11 +383,13 @@ Partial Public Class Main
                 If pScorSkipPP Then
                     Dim i As Integer
                     ' Prints pNumScrCopes copies without preview; zero or less prints nothing, and
-                    ' a failed copy is skipped silently.
+                    ' a failed copy is reported and ends the printing.
                     For i = 1 To pNumScrCopes
                         Try
                             PrintPreview.PrintViewer1.Document.Print()
                         Catch ex As Exception
+                            MsgBox("Printing score sheets failed;    " & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Horse Show Assistant")
+                            Exit For
                         End Try
                     Next i
                 Else
@@ -394,6 +402,7 @@ Partial Public Class Main
                     End Try
                     PrintPreview.Close()
                 End If
+                PrintPreview.Dispose()
 
             End With
         Finally
