@@ -71,9 +71,9 @@ Public Class OrgDataBELTADOR
         pOrgPhone = OTxtPh.Text
         pOrgFax = OTxtFx.Text
         pOrgEmail = OTxtEm.Text
-        ' Val reads only the leading number, so "1,234.50" passes IsNumeric but saves as 1.
+        ' CDbl reads the text with the current culture, so "1,234.50" saves as 1234.5.
         ' Math.Abs turns "-12.50" into 12.5, so the fee is never stored negative.
-        pOrgMemFee = Math.Abs(Val(OTxtMf.Text))
+        pOrgMemFee = Math.Abs(CDbl(OTxtMf.Text))
 
         ' Only the first row of OrgData_tbl is written, so the table must hold at least one row.
         With tmpOrgdat.Tables("ORGDatSet").Rows(0)
@@ -226,7 +226,7 @@ Public Class OrgDataBELTADOR
         'start browse from current path
         With OpenLogoDlg
             .FileName = pOrgLogoPath
-            .Filter = "JPEG Files (*.jpeg)|*.jpg|Image Files (*.bmp)|*.bmp| All Files (*.*)|*.*"
+            .Filter = "JPEG Files (*.jpeg)|*.jpg;*.jpeg|Image Files (*.bmp)|*.bmp| All Files (*.*)|*.*"
             ' FilterIndex is 1-based, so the JPEG filter is selected.
             .FilterIndex = 1
             If .ShowDialog = DialogResult.OK Then
@@ -236,7 +236,9 @@ Public Class OrgDataBELTADOR
         If tfile <> "" Then
             ' The old picture is cleared first, so a missing or unreadable file leaves the box
             ' empty.
+            Dim oldImg As Image = LogoPic.Image
             LogoPic.Image = Nothing
+            If oldImg IsNot Nothing Then oldImg.Dispose()
             Try
                 If P_FileExists(tfile) Then
                     pOrgLogoPath = tfile
