@@ -6,7 +6,7 @@ Imports System.Data.OleDb
 Public Class PayOutFrm
     Dim f_HoldCellVal_3 As String
     Dim f_HoldRow3 As Integer
-    Dim f_HoldCol3 As Integer
+    Dim f_HoldCol3 As Integer = 1
     Dim f_BckColor As Color
     Dim f_LoadIsDone As Boolean
     Dim f_xx As Integer
@@ -87,6 +87,8 @@ Public Class PayOutFrm
                 pTmp_da.Update(pShowDS, "Grid_PayDatSet")
             Catch ex As Exception
                 MsgBox("Update payout-A dataset failed;    " & ex.Message, MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, "Horse Show Assistant")
+                cb.Dispose()
+                Exit Sub
             End Try
             'update cutoff in OrgData_tbl
             Dim drx1 As DataRow = pShowDS.Tables("PaySetup").Rows(0)
@@ -104,6 +106,8 @@ Public Class PayOutFrm
                 f_Tmp_da2.Update(pShowDS, "PaySetup")
             Catch ex As Exception
                 MsgBox("Update payout-B dataset failed;    " & ex.Message, MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, "Horse Show Assistant")
+                cb.Dispose()
+                Exit Sub
             End Try
             Me.Close()
             cb.Dispose()
@@ -247,6 +251,7 @@ Public Class PayOutFrm
             .Columns(0).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
             .Columns(0).Width = 40
             .Columns(0).ReadOnly = True
+            .Columns(0).SortMode = DataGridViewColumnSortMode.NotSortable
             .Columns(0).DefaultCellStyle.BackColor = Color.Plum
             .ColumnHeadersHeight = 46
             .ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
@@ -332,7 +337,8 @@ Public Class PayOutFrm
         ' Column 0 is the read-only Place column, so column 20 wraps to 0 and the +1 lands on
         ' column 1.
         If ColNdex = 20 Then ColNdex = 0
-        Grid_Pay.Rows(0).Cells(ColNdex + 1).Selected = True
+        ' A click that ended the edit has already moved the current cell, and stays.
+        If Grid_Pay.CurrentCellAddress.Y = RowNdex Then Grid_Pay.CurrentCell = Grid_Pay.Rows(0).Cells(ColNdex + 1)
         Grid_Pay.BeginEdit(True)
     End Sub
 
