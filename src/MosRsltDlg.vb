@@ -137,7 +137,8 @@ Public Class MosRsltDlg
         Dim sendr As Label, ClaDesc As String
         sendr = CType(sender, Label)
         ' Doubled so the label shows a literal ampersand, not an access-key underline.
-        ClaDesc = Replace(f_ClsNamArayM(Val(sendr.Text)), "&", "&&")
+        ClaDesc = ""
+        If Val(sendr.Text) <= UBound(f_ClsNamArayM) Then ClaDesc = Replace(f_ClsNamArayM(Val(sendr.Text)), "&", "&&")
         LabDesc.Text = "Class " & sendr.Text & "," & vbNewLine & ClaDesc
     End Sub
 

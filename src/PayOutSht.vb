@@ -42,6 +42,7 @@ Public Class PayOutSht
         pShowDS.Tables.Remove("PayPrn")
         pTmp_da.Dispose()
 
+        XitStuf2()
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 
@@ -144,7 +145,10 @@ Public Class PayOutSht
         Dim f_ClkdLbl As Label = CType(sender, Label)
         Dim f_Descript As String
         ' Labels treat "&" as a mnemonic prefix, so doubling it shows a literal ampersand.
-        f_Descript = Replace(f_ClsNamArayP(Val(f_ClkdLbl.Text)), "&", "&&")
+        f_Descript = ""
+        If Val(f_ClkdLbl.Text) <= UBound(f_ClsNamArayP) Then
+            f_Descript = Replace(f_ClsNamArayP(Val(f_ClkdLbl.Text)), "&", "&&")
+        End If
         LabDesc.Text = "Class " & f_ClkdLbl.Text & "," & vbNewLine & f_Descript
     End Sub
     Private Sub MultiClass_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseHover

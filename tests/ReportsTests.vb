@@ -48,6 +48,8 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
 
     <Fact>
     Public Sub EndOfShow_J38()
+        App.NewShow(App.Fresh())
+        Assert.Contains(RunReport(1), Function(l) l.Contains("Total horses shown in this show:"))   ' no entries yet
         NewSeededShow()
         Dim warned As Boolean
         Dim got = RunReport(1, Sub(p) warned = p.Label2.Visible)
@@ -163,8 +165,10 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
         Dim got = RunReport(9, Nothing, Sub(f)
                                             Dim d = CType(f, PayOutSht)
                                             d.LabelClickEventProc2(d.Controls("1"), EventArgs.Empty)
+                                            d.CopBox2.Text = "3"
                                             d.OKbut.PerformClick()
                                         End Sub, Sub(f) CType(f, PayOutSht).DoneBut.PerformClick())
+        Assert.Equal(3, pNumPayCopes)   ' the copies typed before OK
         Has(got, "Description: | Western Pleasure", "Total Entries: | 2 | Show Date: | 01/01/2009")
         InOrder(got, "1 | 102 | Bob Brown | Comet | 25.00", "2 | 103 | Cy Cole | Dusty | 15.00", "Class Total Pay Out: | 40.00")
         Dim shown As String = Nothing
