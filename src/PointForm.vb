@@ -1,7 +1,7 @@
 Public Class PointForm
     Private f_HoldCellVal_2 As String
     Private f_HoldRow As Integer
-    Private f_HoldCol As Integer
+    Private f_HoldCol As Integer = 1
     Private f_Tmp2Conn As OleDb.OleDbConnection
     Private f_DoingIteratePnt As Boolean
 
@@ -44,11 +44,13 @@ Public Class PointForm
             pTmp_da.Update(pShowDS, "Grid_PntDatSet")
         Catch MyExcp As Exception
             MsgBox("Update points dataset failed;    " & MyExcp.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
+            ' The form stays open with the edits; Cancel leaves without them.
+            Tmp_Cmd.Dispose()
+            Exit Sub
         End Try
 
         Tmp_Cmd.Dispose()
 
-        ' The form closes even if Update failed, and FormClosing then drops the edited table.
         Me.Close()
     End Sub
 
@@ -78,6 +80,7 @@ Public Class PointForm
             .Columns(0).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
             .Columns(0).Width = 40
             .Columns(0).ReadOnly = True
+            .Columns(0).SortMode = DataGridViewColumnSortMode.NotSortable
             .ColumnHeadersHeight = 46
 
             .ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
@@ -215,7 +218,8 @@ Public Class PointForm
     ''' </summary>
     Private Sub JmpMethod(ByVal RowNdex As Integer, ByVal ColNdex As Integer)
         If ColNdex = 20 Then ColNdex = 0
-        Grid_Pnt.Rows(0).Cells(ColNdex + 1).Selected = True
+        ' A click that ended the edit has already moved the current cell, and stays.
+        If Grid_Pnt.CurrentCellAddress.Y = RowNdex Then Grid_Pnt.CurrentCell = Grid_Pnt.Rows(0).Cells(ColNdex + 1)
 
         Grid_Pnt.BeginEdit(True)
 

@@ -31,6 +31,15 @@ Public Class OrgSettingsTests
     <Fact>
     Public Sub J24_ConfigurePoints()
         Dim dir = App.Fresh()
+        ' Fill Row before any cell is picked copies the row's first points cell
+        Exec(OrgFile(dir), "UPDATE Points_tbl SET X1 = 5 WHERE Place = 1")
+        Ui.Answer(WhenShown(Of PointForm)(Sub(p)
+                                          p.FillRow.PerformClick()
+                                          p.OkButt.PerformClick()
+                                      End Sub))
+        Ui.Run(Sub() App.MainForm.PointsMenuItem.PerformClick())
+        CheckShown()
+        Assert.Equal(5.0, CDbl(Val1(OrgFile(dir), "SELECT X20 FROM Points_tbl WHERE Place = 1")))
         Ui.Answer(WhenShown(Of PointForm)(Sub(p)
                                           TypeCell(p.Grid_Pnt, 1, 3, "-2.5") ' stored as 2.5
                                           p.InterValu2.Text = "1.5"
@@ -163,7 +172,7 @@ Public Class OrgSettingsTests
                                                 o.OTxtMf.Text = "ten"
                                                 o.OKBut.PerformClick()
                                                 err = o.ErrorProvider4.GetError(o.OTxtMf)
-                                                o.OTxtMf.Text = "25.5"
+                                                o.OTxtMf.Text = "1,234.5"
                                                 o.SetLogo.PerformClick()
                                                 o.LogoChkBx.Checked = True
                                                 o.OKBut.PerformClick()
@@ -172,7 +181,7 @@ Public Class OrgSettingsTests
         CheckShown()
         Assert.Equal("Must be a numeric value", err)
         Dim r = Rows(OrgFile(dir), "SELECT OrgName, OrgCity, OrgMemFee, OrgLogo, UseLogo FROM OrgData_tbl")(0)
-        Assert.Equal({"Valley Riders", "Waco", "25.5", logo, "True"}, {r(0), r(1), CDbl(r(2)).ToString(), r(3), CBool(r(4)).ToString()})
+        Assert.Equal({"Valley Riders", "Waco", "1234.5", logo, "True"}, {r(0), r(1), CDbl(r(2)).ToString(), r(3), CBool(r(4)).ToString()})
         Assert.Equal("Valley Riders", pOrgName)
     End Sub
 
