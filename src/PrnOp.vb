@@ -48,6 +48,7 @@ Public Class PrnOp
     Private Sub OkBut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OkBut.Click
         Dim ExRow, MemRow As DataRow
         Dim ExCB, MemCB As OleDb.OleDbCommandBuilder
+        Dim ExUpdFail As Boolean = False
 
         If pPrnType = 3 Then
             pTmp_da = New OleDb.OleDbDataAdapter("SELECT * FROM Exh2Prnt_tbl", pShowConn)
@@ -65,12 +66,14 @@ Public Class PrnOp
                 pTmp_da.Update(pShowDS, "Exh2Prnt")
             Catch ex As Exception
                 MsgBox("Update table with new Exh-to-Print failed;    " & ex.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
+                ExUpdFail = True
             End Try
             ExCB.Dispose()
             ' Removes the table so the next Fill into this DataSet starts from an empty table of
             ' the same name.
             pShowDS.Tables.Remove("Exh2Prnt")
             pTmp_da.Dispose()
+            If ExUpdFail Then Exit Sub
         End If
         If pPrnType = 5 Then
             pTmp_da = New OleDb.OleDbDataAdapter("SELECT * FROM MemPro2Prn_tbl", pMemConn)
@@ -85,10 +88,12 @@ Public Class PrnOp
                 pTmp_da.Update(pShowDS, "Mem2Prnt")
             Catch ex As Exception
                 MsgBox("Update table with new MemPro-to-Print failed;    " & ex.Message, MsgBoxStyle.Critical, "Horse Show Assistant")
+                ExUpdFail = True
             End Try
             MemCB.Dispose()
             pShowDS.Tables.Remove("Mem2Prnt")
             pTmp_da.Dispose()
+            If ExUpdFail Then Exit Sub
         End If
 
         If pPrnType = 6 Or pPrnType = 17 Then
@@ -270,7 +275,7 @@ Public Class PrnOp
             NamDS.Clear()
             NamDS.Dispose()
             SelNam.Enabled = True
-            SelNam.SelectedIndex = 0
+            If SelNam.Items.Count > 0 Then SelNam.SelectedIndex = 0
         End Try
 
     End Sub
