@@ -6,14 +6,18 @@ Imports System
 Public Class SearchDlg
 
     Dim f_NotNum As Boolean
+    Dim f_Activated As Boolean
 
 
     Private Sub SearchDlg_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
 
+        If f_Activated Then Exit Sub
+        f_Activated = True
+
         SrchTxt.Text = pSWhold
 
-        ' Activated runs each time the dialog regains focus, so Exhibitor No. is re-ticked each
-        ' time.
+        ' Activated runs each time the dialog regains focus, so a flag limits these defaults to
+        ' the first activation after the dialog opens.
         ExhNumChk.Checked = True    'Default 
 
         OKcom.Enabled = True
@@ -59,7 +63,7 @@ Public Class SearchDlg
                 Timer1.Start()
                 Exit Sub
             Else
-                m_Criteria = m_Criteria & "ClassNo  = " & pSW & [xOr]
+                m_Criteria = m_Criteria & "ClassNo  = " & CDbl(pSW).ToString(System.Globalization.CultureInfo.InvariantCulture) & [xOr]
             End If
         End If
 
@@ -105,6 +109,10 @@ Public Class SearchDlg
 
         Me.Close()
 
+    End Sub
+
+    Private Sub SearchDlg_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        f_Activated = False
     End Sub
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CanCom.Click
