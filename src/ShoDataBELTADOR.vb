@@ -25,6 +25,7 @@ Public Class ShoDataBELTADOR
             ' data passed validation; continue on 
             strSQL = "SELECT * from ShowData_tbl"
 
+            Dim OldNam = pShoName, OldCty = pShoCity, OldSta = pShoState, OldDat = pDateOfEvent, OldTot = pTotClassUsed
             pShoName = ShoTxNam.Text
             pShoCity = ShoTxCty.Text
             pShoState = ShoTxSta.Text
@@ -52,6 +53,11 @@ Public Class ShoDataBELTADOR
                 pTmp_da.UpdateCommand.ExecuteNonQuery()
             Catch a_Exception As Exception
                 MessageBox.Show("Update Show Information dataset failed;  " & a_Exception.Message)
+                pShoName = OldNam
+                pShoCity = OldCty
+                pShoState = OldSta
+                pDateOfEvent = OldDat
+                pTotClassUsed = OldTot
             End Try
             ' Runs whether or not the update failed, so the scratch table does not stay in the
             ' shared dataset.
