@@ -25,7 +25,7 @@ Public Class ImportExportTests
     End Function
 
     <Fact>
-    Public Sub J53_ImportMembersFromPreviousVersion()
+    Public Sub ImportMembersFromPreviousVersion()
         Dim dir = App.Fresh()
         Dim old = OldOrg(dir, 3.1)
         AddMember(old, "A1", "Ann Smith", ShortDate(New Date(1990, 5, 6)), "Flash")
@@ -59,7 +59,7 @@ Public Class ImportExportTests
     End Sub
 
     <Fact>
-    Public Sub J54_ImportMembersAndHorsesFromCsvLogsBadRows()
+    Public Sub ImportMembersAndHorsesFromCsvLogsBadRows()
         Dim dir = App.Fresh()
         Dim bd = ShortDate(New Date(1990, 5, 6))
         File.WriteAllLines(dir & "members.csv", {
@@ -84,7 +84,7 @@ Public Class ImportExportTests
     End Sub
 
     <Fact>
-    Public Sub J55_ExportShowData()
+    Public Sub ExportShowData()
         Dim dir = App.Fresh()
         Dim show = App.NewShow(dir)
         Ui.Run(Sub() App.MainForm.CloseMenuItem.PerformClick())
@@ -99,7 +99,7 @@ Public Class ImportExportTests
     End Sub
 
     <Fact>
-    Public Sub J56_MailMergeFile()
+    Public Sub MailMergeFile()
         Dim dir = App.Fresh()
         AddMember(OrgFile(dir), "A1", "Ann Smith", DBNull.Value)
         AddMember(OrgFile(dir), "B2", "Bob Jones", DBNull.Value)

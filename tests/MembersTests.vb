@@ -89,7 +89,7 @@ Public Class MembersTests
     End Sub
 
     <Fact>
-    Public Sub J18_BrowseFindsByNameAndNumberAndShowsAge()
+    Public Sub BrowseFindsByNameAndNumberAndShowsAge()
         Dim dir = App.Fresh()
         Dim org = OrgFile(dir)
         AddMember(org, "A1", "Ann Smith", ShortDate(Today.AddYears(-30).AddDays(-1)))
@@ -117,7 +117,7 @@ Public Class MembersTests
     End Sub
 
     <Fact>
-    Public Sub J19_AddMember()
+    Public Sub AddNewMember()
         Dim dir = App.Fresh()
         OnMemForm(Sub(m)
                       m.AddNew2.PerformClick()
@@ -140,7 +140,7 @@ Public Class MembersTests
     End Sub
 
     <Fact>
-    Public Sub J19_J21_HeldMemberShownAfterAddFindAndCancelledDelete()
+    Public Sub HeldMemberShownAfterAddFindAndCancelledDelete()
         Dim dir = App.Fresh()
         For Each n In {"M101", "M102", "M103"}
             AddMember(OrgFile(dir), n, "Name " & n, DBNull.Value)
@@ -170,7 +170,7 @@ Public Class MembersTests
 
 
     <Fact>
-    Public Sub J20_UpdateMemberMovesItsHorses()
+    Public Sub UpdateMemberMovesItsHorses()
         Dim dir = App.Fresh()
         AddMember(OrgFile(dir), "A1", "Ann Smith", DBNull.Value, "Flash", "Dash")
         AddMember(OrgFile(dir), "B2", "Bob Jones", DBNull.Value, "Echo")
@@ -185,7 +185,7 @@ Public Class MembersTests
     End Sub
 
     <Fact>
-    Public Sub J21_DeleteMemberAndItsHorses()
+    Public Sub DeleteMemberAndItsHorses()
         Dim dir = App.Fresh()
         AddMember(OrgFile(dir), "A1", "Ann Smith", DBNull.Value, "Flash")
         AddMember(OrgFile(dir), "B2", "Bob Jones", DBNull.Value, "Echo")
@@ -203,7 +203,7 @@ Public Class MembersTests
     End Sub
 
     <Fact>
-    Public Sub J22_ResetMembershipZeroesPointsAndAddsFeeToBalance()
+    Public Sub ResetMembershipZeroesPointsAndAddsFeeToBalance()
         Dim dir = App.Fresh()
         Exec(OrgFile(dir), "UPDATE OrgData_tbl SET OrgMemFee = 40")
         Ui.Run(Sub() P_GetOrgData())
@@ -221,7 +221,7 @@ Public Class MembersTests
     End Sub
 
     <Fact>
-    Public Sub J23_EditMemberHorses()
+    Public Sub EditMemberHorses()
         Dim dir = App.Fresh()
         AddMember(OrgFile(dir), "A1", "Ann Smith", DBNull.Value, "Flash")
         Dim msgs As New List(Of String)

@@ -29,7 +29,7 @@ Public Class OrgSettingsTests
     End Sub
 
     <Fact>
-    Public Sub J24_ConfigurePoints()
+    Public Sub ConfigurePoints()
         Dim dir = App.Fresh()
         ' Fill Row before any cell is picked copies the row's first points cell
         Exec(OrgFile(dir), "UPDATE Points_tbl SET X1 = 5 WHERE Place = 1")
@@ -53,7 +53,7 @@ Public Class OrgSettingsTests
     End Sub
 
     <Fact>
-    Public Sub J24_TabAfterBadTextMovesOn()
+    Public Sub TabAfterBadTextMovesOn()
         Dim dir = App.Fresh()
         Exec(OrgFile(dir), "UPDATE Points_tbl SET X3 = 5 WHERE Place = 2")
         Dim moved As Point
@@ -77,7 +77,7 @@ Public Class OrgSettingsTests
     End Sub
 
     <Fact>
-    Public Sub J25_ConfigurePayout()
+    Public Sub ConfigurePayout()
         Dim dir = App.Fresh()
         Dim err As String = ""
         Ui.Answer(WhenShown(Of PayOutFrm)(Sub(p)
@@ -104,7 +104,7 @@ Public Class OrgSettingsTests
     End Sub
 
     <Fact>
-    Public Sub J26_SaveScheme()
+    Public Sub SaveScheme()
         Dim dir = App.Fresh()
         Exec(OrgFile(dir), "UPDATE Points_tbl SET X5 = 7 WHERE Place = 2")
         Exec(OrgFile(dir), "UPDATE OrgData_tbl SET CutOff = 3")
@@ -127,7 +127,7 @@ Public Class OrgSettingsTests
     End Function
 
     <Fact>
-    Public Sub J27_LoadScheme()
+    Public Sub LoadScheme()
         Dim dir = App.Fresh()
         Dim f = MakeScheme(dir, "Spring", 4.2)
         Ui.Answer(Ui.FilePick(f), Ui.Press("Yes"))
@@ -159,7 +159,7 @@ Public Class OrgSettingsTests
     End Sub
 
     <Fact>
-    Public Sub J57_OrganizationDetailAndLogo()
+    Public Sub OrganizationDetailAndLogo()
         Dim dir = App.Fresh()
         Dim logo = dir & "logo.bmp"
         Using b As New Bitmap(4, 4)
@@ -219,7 +219,7 @@ Public Class OrgSettingsTests
     End Function
 
     <Fact>
-    Public Sub J2_J60_CommandLineOpensShowAndPreferencesAreKept()
+    Public Sub CommandLineOpensShowAndPreferencesAreKept()
         ' Main saves the preferences while closing and then ends the process, so a copy of the
         ' program runs here, given a show to open, and is closed twice: as a window manager closes
         ' a window, then through File > Exit typed as Alt+F, Up, Up (Recent Files, Exit), Enter.
@@ -271,7 +271,7 @@ Public Class OrgSettingsTests
     End Sub
 
     <Fact>
-    Public Sub J61_RegisterIsRefusedAndDemoModeStays()
+    Public Sub RegisterIsRefusedAndDemoModeStays()
         Dim dir = App.Fresh()
         Dim msgs As New List(Of String)
         For Each nk In {({"Valley Riders Club", "ABCDE-12345-FGHIJ-67890"}), ({"0000000000", "00000000000"}), ({"Unregistered Org", "****-****-****-****-****"})}
@@ -292,7 +292,7 @@ Public Class OrgSettingsTests
     End Sub
 
     <Fact>
-    Public Sub J62_UnregisterReturnsToDemoMode()
+    Public Sub UnregisterReturnsToDemoMode()
         Dim dir = App.Fresh()
         ' A PC registered before: the key in the registry and the name in the org file.
         Dim hadKey = Registry.LocalMachine.OpenSubKey(RegKey) IsNot Nothing
@@ -325,7 +325,7 @@ Public Class OrgSettingsTests
     End Sub
 
     <Fact>
-    Public Sub J63_CreateMemberBackup()
+    Public Sub CreateMemberBackup()
         Dim dir = App.Fresh()
         AddMember(OrgFile(dir), "A1", "Ann Smith", DBNull.Value)
         Ui.Answer(Ui.FilePick(dir & "Save1.hsab"))
@@ -334,7 +334,7 @@ Public Class OrgSettingsTests
     End Sub
 
     <Fact>
-    Public Sub J64_RestoreFromBackup()
+    Public Sub RestoreFromBackup()
         Dim dir = App.Fresh()
         Dim bak = dir & "Save1.hsab"
         File.Copy(OrgFile(dir), bak)
@@ -347,7 +347,7 @@ Public Class OrgSettingsTests
     End Sub
 
     <Fact>
-    Public Sub J65_About()
+    Public Sub AboutShowsVersionAndRegistration()
         App.Fresh()
         Dim seen As String = ""
         Ui.Answer(Sub(f)
@@ -363,7 +363,7 @@ Public Class OrgSettingsTests
     End Sub
 
     <Fact>
-    Public Sub J66_ManualMissingDoesNothing()
+    Public Sub ManualMissingDoesNothing()
         Dim dir = App.Fresh()
         Assert.False(File.Exists(dir & "beltador4man.pdf"))
         ' Any dialog or exception fails Run.

@@ -47,7 +47,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Function
 
     <Fact>
-    Public Sub EndOfShow_J38()
+    Public Sub EndOfShow()
         App.NewShow(App.Fresh())
         Assert.Contains(RunReport(1), Function(l) l.Contains("Total horses shown in this show:"))   ' no entries yet
         NewSeededShow()
@@ -63,7 +63,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
-    Public Sub ClassList_J39()
+    Public Sub ClassList()
         NewSeededShow()
         Dim got = RunReport(2)
         InOrder(got, "Western Pleasure | 3", "Barrel Race | 2", "Halter | 1", "Blank | 0", "Blank | 0")
@@ -89,7 +89,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
-    Public Sub ExhibitorReport_J40()
+    Public Sub ExhibitorReport()
         Dim show = NewSeededShow()
         Dim got = RunReport(3, PickNo("101"))
         Has(got, "Exhibitor Name: | Ann Avery | Owner's Name: | Avery Farm", "Total classes for this exhibitor: | 2 | Number of classes for this show: | 5")
@@ -102,7 +102,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
-    Public Sub MemberRoster_J41()
+    Public Sub MemberRoster()
         NewSeededShow()
         Dim got As New List(Of String)
         Ui.Answer(Viewer(got))
@@ -112,7 +112,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
-    Public Sub MemberProfile_J42()
+    Public Sub MemberProfile()
         NewSeededShow()
         Dim got As New List(Of String), locked As Boolean
         Ui.Answer(Sub(f)
@@ -129,7 +129,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
-    Public Sub MemberAgeGroup_J43()
+    Public Sub MemberAgeGroup()
         NewSeededShow()
         Dim got As New List(Of String)
         Ui.Answer(AgeSpan("10", "17"), Viewer(got))
@@ -141,7 +141,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
-    Public Sub ShowCallout_J44()
+    Public Sub ShowCallout()
         NewSeededShow()
         Dim got = RunReport(7, Sub(p) p.ChkMem.Checked = True)
         Has(got, "Show CallOut MEMBERS | Classes in Show | 5 | Total Entries: | 4 | Show Date: | 01/01/2009")
@@ -151,7 +151,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
-    Public Sub GroundsFees_J45()
+    Public Sub GroundsFees()
         Dim show = NewSeededShow()
         Dim got = RunReport(8)
         InOrder(got, "Stall", "1 | 101 | 40.00 | 40.00 | Yes", "1 | 101 | 40.00 | 40.00 | Yes", "Section Total | 80.00",
@@ -160,7 +160,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
-    Public Sub PayoutSheet_J46()
+    Public Sub PayoutSheet()
         NewSeededShow()
         Dim got = RunReport(9, Nothing, Sub(f)
                                             Dim d = CType(f, PayOutSht)
@@ -177,7 +177,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
-    Public Sub DivisionCallout_J47()
+    Public Sub DivisionCallout()
         NewSeededShow()
         Dim got = RunReport(11)
         InOrder(got, "p1: 1 | 1 | 1 | 102 | Comet | Bob Brown | M2 | 5", "p1: 1 | 1 | 3 | 101 | Blaze | Ann Avery | M1 | 1", "p1: Exhibitors in this division | 3",
@@ -185,7 +185,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
-    Public Sub DivisionPoints_J48()
+    Public Sub DivisionPoints()
         Dim show = NewSeededShow()
         Dim got = RunReport(12)
         ' per division, most points first, placed 1, 2, 3
@@ -195,7 +195,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
-    Public Sub CancelledClasses_J49()
+    Public Sub CancelledClasses()
         NewSeededShow()
         Dim got = RunReport(13)
         ' the refund counts only the cancelled class that was paid
@@ -204,7 +204,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
-    Public Sub MosResults_J50()
+    Public Sub MosResults()
         NewSeededShow()
         Dim got = RunReport(14, Nothing, Sub(f)
                                              Dim d = CType(f, MosRsltDlg)
@@ -218,7 +218,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
-    Public Sub CustomHighPoints_J51()
+    Public Sub CustomHighPoints()
         Dim show = NewSeededShow()
         Dim got = RunReport(16, Nothing, Sub(f)
                                              Dim d = CType(f, CusHiPnts)
@@ -233,7 +233,7 @@ INSERT INTO Horses_tbl VALUES ('M1', 'Blaze'), ('M1', 'Sparky'), ('M2', 'Comet')
     End Sub
 
     <Fact>
-    Public Sub MemberHighPoints_J52()
+    Public Sub MemberHighPoints()
         NewSeededShow()
         Dim got As New List(Of String)
         Ui.Answer(AgeSpan("10", "17"), Viewer(got))
