@@ -75,17 +75,6 @@ Partial Public Class ImportClass
         f_cnExcel.Open("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & f_Fname & ";Extended Properties=""Excel 8.0;HDR=YES;""")
 
         f_rsExcel.Open(pSheetSelected, f_cnExcel, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
-        If Err.Number <> 0 Then
-            MsgBox("Can't read the sheet selected  " & Err.Description, MsgBoxStyle.Critical, "Horse Show Assistant")
-            f_cnExcel.Close()
-            ClsDescLst.Items.Clear()
-            ClsFeeLst.Items.Clear()
-            ClsMultiLst.Items.Clear()
-            ClsPayLst.Items.Clear()
-            ClsDivLst.Items.Clear()
-            ClsTimLst.Items.Clear()
-            Exit Sub
-        End If
 
         ClsDescLst.Items.Clear()
         ClsFeeLst.Items.Clear()
@@ -93,6 +82,12 @@ Partial Public Class ImportClass
         ClsPayLst.Items.Clear()
         ClsDivLst.Items.Clear()
         ClsTimLst.Items.Clear()
+        ' A sheet that could not be opened leaves the lists empty.
+        If Err.Number <> 0 Then
+            MsgBox("Can't read the sheet selected  " & Err.Description, MsgBoxStyle.Critical, "Horse Show Assistant")
+            f_cnExcel.Close()
+            Exit Sub
+        End If
         Cursor.Current = Cursors.WaitCursor
 
         f_rsExcel.MoveLast()
