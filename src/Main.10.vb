@@ -225,9 +225,7 @@ Partial Public Class Main
 
                 'Set Orginization Header
                 If P_CheckLogo() = True Then
-                    Using LogoFileImg As System.Drawing.Image = System.Drawing.Image.FromFile(pOrgLogoPath)
-                        InvLogoImg = New System.Drawing.Bitmap(LogoFileImg)
-                    End Using
+                    InvLogoImg = System.Drawing.Bitmap.FromFile(pOrgLogoPath)
                     .RptLogo.Image = InvLogoImg
                 End If
                 .Org1.Text = pOrgName

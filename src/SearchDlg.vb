@@ -111,10 +111,6 @@ Public Class SearchDlg
 
     End Sub
 
-    Private Sub SearchDlg_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        f_Activated = False
-    End Sub
-
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CanCom.Click
 
         Me.DialogResult = DialogResult.Cancel
