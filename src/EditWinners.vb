@@ -226,6 +226,8 @@ Public Class EditWinners
             Srql = "SELECT ShowExhNo, ShowExhNam, Place, ClassNo, EvntTime FROM Entries_tbl WHERE ClassNo = " & ClsVar _
             & " ORDER BY ShowExhNo"
         End If
+        ' Sorted by results: by place, or by time in a timed class, then as above.
+        If pWnersSorted Then Srql = Replace(Srql, "ORDER BY", "ORDER BY " & If(f_ClsIsTime, "EvntTime", "Place") & ",")
         ' Fill adds to an existing table, so the old class's rows must be removed first or the two
         ' classes would mix.
         If Not pShowDS.Tables("Grid3DatSet") Is Nothing Then
@@ -253,14 +255,16 @@ Public Class EditWinners
                     Wrkstr = "Place"                        ' GTG.  Class sorted by place
                 End If
             End If
-            ' Exhibitor order is rebuilt by reloading from the database in query order, after
-            ' first saving any edits.
+            ' Either order is rebuilt by reloading from the database in query order, after first
+            ' saving any edits. (In a sorted view an edited row moves as the user leaves it, and
+            ' Mono's grid fails on that.)
             If Wrkstr = "ShowExhNo" Then                    ' Class NOT sorted by Place
                 UpdateRS()
                 Grid3Maint()
                 .Columns(Wrkstr).SortMode = DataGridViewColumnSortMode.Automatic     ' Make Exh Numbers clickable
             Else
-                .Sort(.Columns(Wrkstr), System.ComponentModel.ListSortDirection.Ascending)
+                UpdateRS()
+                Grid3Maint()
             End If
             .Rows(0).Cells(0).Selected = True               ' Reselect zero for 1st cell -
             .Rows(0).Cells(0).Selected = False              ' ...to avoid grid paint issue
@@ -375,8 +379,9 @@ RowDone:
     End Sub
 
     Private Sub Grid_3_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid_3.CellEnter, Grid_3.CellDoubleClick
-        ' grid row is already initialized to be selected; prevent that
-        If e.ColumnIndex <> 2 And e.ColumnIndex <> 4 Then Grid_3.Rows(e.RowIndex).Cells(e.ColumnIndex).Selected = False
+        ' grid row is already initialized to be selected; prevent that (a header double-click gives
+        ' RowIndex -1)
+        If e.RowIndex >= 0 And e.ColumnIndex <> 2 And e.ColumnIndex <> 4 Then Grid_3.Rows(e.RowIndex).Cells(e.ColumnIndex).Selected = False
     End Sub
 
     Private Sub Grid_3_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid_3.CellEndEdit

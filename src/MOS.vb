@@ -447,8 +447,8 @@ Public Class MOS
     Private Sub Grid_MOS_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid_MOS.CellClick, Grid_MOS.CellDoubleClick
         ' Save track of which cell is clicked
         f_HoldCol5 = e.ColumnIndex
-        ' Column 0 is the read-only place column and cannot be cleared.
-        If f_HoldCol5 = 0 Then
+        ' Column 0 is the read-only place column and cannot be cleared; nor can a header (RowIndex -1).
+        If f_HoldCol5 = 0 Or e.RowIndex < 0 Then
             ClrCel.Enabled = False
             Grid_MOS.ClearSelection()
         Else

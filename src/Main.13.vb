@@ -186,8 +186,7 @@ Partial Public Class Main
                 ' MemCSVtmp also receives each row this loop adds, so a member number repeated
                 ' later in the same file is skipped as a duplicate too.
                 If MemCsv_V.Count < 1 Then
-                    AddOneCvsMem()
-                    MemAdd = MemAdd + 1
+                    If AddOneCvsMem() Then MemAdd = MemAdd + 1
                 Else
                     If DoesMemFile Then MyFileCRLog.WriteLine("Member import> CSV Row " & CSVPtr & " Member No. exsists; not added")
                 End If
@@ -262,8 +261,7 @@ Partial Public Class Main
                         ' horse name match.
                         HrseCsv_V.RowFilter = "MemNumH = '" & Replace(f_CsvAray(0), "'", "''") & "' And MemHNam = '" & Replace(f_CsvAray(1), "'", "''") & "'"
                         If HrseCsv_V.Count = 0 Then
-                            AddOneCvsHrse()
-                            HrseAdd = HrseAdd + 1
+                            If AddOneCvsHrse() Then HrseAdd = HrseAdd + 1
                         Else
                             If DoesMemFile Then MyFileCRLog.WriteLine("Horse import> CSV Row " & CSVPtr & " Member already has that horse; not added")
                         End If
@@ -321,9 +319,9 @@ EndMsgEd:
     ''' <summary>
     ''' Writes the member row currently in f_CsvAray through pMemDetail_da. The command builder
     ''' supplies the INSERT for that adapter's SELECT * FROM Members_tbl. Each row is saved to the
-    ''' database at once, not batched.
+    ''' database at once, not batched. Returns False when the save fails.
     ''' </summary>
-    Private Sub AddOneCvsMem()
+    Private Function AddOneCvsMem() As Boolean
         'Add one CSV file record to the BELTADOR database
         Dim CommandBuild As OleDb.OleDbCommandBuilder
         Dim NewRow As DataRow
@@ -361,6 +359,7 @@ EndMsgEd:
         Try
             pShowDS.Tables("MemCSVtmp").Rows.Add(NewRow)
             pMemDetail_da.Update(pShowDS, "MemCSVtmp")
+            AddOneCvsMem = True
         Catch ExcErr As Exception
             If NewRow.RowState = DataRowState.Added Then NewRow.RejectChanges()
             MsgBox("Update database with new CSV Member failed;    " & _
@@ -369,12 +368,12 @@ EndMsgEd:
 
         CommandBuild.Dispose()
 
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Relies on pMemDetail_da having been reassigned to the Horses_tbl query before it is called.
     ''' </summary>
-    Private Sub AddOneCvsHrse()
+    Private Function AddOneCvsHrse() As Boolean
         'Add one CSV file record to the BELTADOR database
         Dim CommandBuild As OleDb.OleDbCommandBuilder
         Dim NewRow As DataRow
@@ -392,6 +391,7 @@ EndMsgEd:
         Try
             pShowDS.Tables("HrseCSVtmp").Rows.Add(NewRow)
             pMemDetail_da.Update(pShowDS, "HrseCSVtmp")
+            AddOneCvsHrse = True
         Catch ExcErr As Exception
             If NewRow.RowState = DataRowState.Added Then NewRow.RejectChanges()
             MsgBox("Update database with new CSV Horse failed;    " & _
@@ -400,7 +400,7 @@ EndMsgEd:
 
         CommandBuild.Dispose()
 
-    End Sub
+    End Function
 
     Private Sub ExportShowPointsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportShowPointsMenuItem.Click
         Dim SavePath As String = ""

@@ -67,12 +67,18 @@ Public Class ImportExportTests
             "A1,Ann Smith,1 Road,,Town,TX,75001,555,a@x.org,R1,-12,01/02/2020,5,AM1,MI1," & bd,
             "B2,Bob Jones,2 Road,,,TX,75002,,,,,,,,,",
             "a1,Ann Again,3 Road,,Town,TX,75003,,,,,,,,,",
-            "C3,Cy Young,4 Road,,Town,TX,75004,,,,x,soon,y,,,notadate"})
-        File.WriteAllLines(dir & "horses.csv", {"MemNumH,MemHNam", "A1,Flash", "Z9,Ghost", "C3,", "A1,Flash"})
-        Ui.Answer(Ui.FilePick(dir & "members.csv"), Ui.Press("Yes"), Ui.FilePick(dir & "horses.csv"), Ui.Press("OK"))
+            "C3,Cy Young,4 Road,,Town,TX,75004,,,,x,soon,y,,,notadate",
+            "D4,Dee Refused,5 Road,,Town,TX,75005,,,,,,,,,"})
+        File.WriteAllLines(dir & "horses.csv", {"MemNumH,MemHNam", "A1,Flash", "Z9,Ghost", "C3,", "A1,Flash", "A1,Refused"})
+        ' The org file refuses D4 and the horse Refused: neither is counted.
+        Exec(OrgFile(dir), "CREATE TRIGGER r1 BEFORE INSERT ON Members_tbl WHEN NEW.MemNum = 'D4' BEGIN SELECT RAISE(ABORT, 'refused'); END")
+        Exec(OrgFile(dir), "CREATE TRIGGER r2 BEFORE INSERT ON Horses_tbl WHEN NEW.MemHNam = 'Refused' BEGIN SELECT RAISE(ABORT, 'refused'); END")
+        Dim msgs As New List(Of String)
+        Ui.Answer(Ui.FilePick(dir & "members.csv"), Ui.Press("Yes"), Ui.FilePick(dir & "horses.csv"), Ui.Press("OK", msgs), Ui.Press("OK", msgs), Ui.Press("OK"))
         App.FakeOpener()
         Ui.Run(Sub() App.MainForm.CSVMemImpMenuItem.PerformClick())
         Assert.Equal(dir & "CSV import log.txt", App.Opened())
+        Assert.Equal({"Update database with new CSV Member failed", "Update database with new CSV Horse failed"}, msgs.Select(Function(m) m.Split(";"c)(0)))
         Assert.False(File.Exists(dir & "Schema.ini"))
         Assert.Equal("A1:Ann Smith:12:5:" & bd & ",C3:Cy Young:0:0:", Members(dir))
         Assert.Equal(Today, CDate(Rows(OrgFile(dir), "SELECT MemStartDat FROM Members_tbl WHERE MemNum = 'C3'")(0)(0)).Date)

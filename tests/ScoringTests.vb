@@ -367,6 +367,25 @@ Public Class ScoringTests
         SetClass(2, 10, timed:=True)
         Schedule("PaySch_tbl", "P5", 30, 20, 10, 5, 1)
         SetPayRule(False, 0, 1)
+        ' Sorted by results (class 1, which the dialog loads first, has no entries): a time typed
+        ' with Enter leaves the rows in place until the class is loaded again.
+        pWnersSorted = True
+        Dim order As New List(Of String)
+        For Each t In {"46", ""}
+            Ui.Answer(Sub(f)
+                          Dim w = CType(f, EditWinners)
+                          If t <> "" Then
+                              w.Grid_3.CurrentCell = w.Grid_3.Rows(2).Cells("EvntTime")
+                              w.Grid_3.BeginEdit(True)
+                              w.Grid_3.EditingControl.Text = t
+                              Ui.Key(w, Keys.Enter)
+                          End If
+                          order.Add(String.Join(" ", w.Grid_3.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("ShowExhNo").Value)))
+                          w.DoneBut.PerformClick()
+                      End Sub)
+            Ui.Run(Sub() App.MainForm.WinnersButt.PerformClick())
+        Next
+        Assert.Equal({"21 22 23 24 25", "21 22 24 25 23"}, order)
         pWnersSorted = False
         Ui.Answer(Sub(f)
                       Dim w = CType(f, EditWinners)
