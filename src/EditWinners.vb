@@ -258,13 +258,10 @@ Public Class EditWinners
             ' Either order is rebuilt by reloading from the database in query order, after first
             ' saving any edits. (In a sorted view an edited row moves as the user leaves it, and
             ' Mono's grid fails on that.)
+            UpdateRS()
+            Grid3Maint()
             If Wrkstr = "ShowExhNo" Then                    ' Class NOT sorted by Place
-                UpdateRS()
-                Grid3Maint()
                 .Columns(Wrkstr).SortMode = DataGridViewColumnSortMode.Automatic     ' Make Exh Numbers clickable
-            Else
-                UpdateRS()
-                Grid3Maint()
             End If
             .Rows(0).Cells(0).Selected = True               ' Reselect zero for 1st cell -
             .Rows(0).Cells(0).Selected = False              ' ...to avoid grid paint issue
